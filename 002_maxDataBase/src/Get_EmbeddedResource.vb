@@ -91,6 +91,24 @@ Public Class Get_EmbeddedResource
         End Get
     End Property
 
+    ''' <summary>
+    ''' Text of the embedded script &lt;name&gt;.sql (empty when there is none). For a procedure or view
+    ''' (nOrder given) the order is raised: 3 for a procedure or function, 4 for a view.
+    ''' </summary>
+    Public Function [Get](cName As String, ByRef nOrder As Integer?) As StringBuilder
+        Dim sb As New StringBuilder
+        Using st = currentAssembly.GetManifestResourceStream(resourceName(cName, "sql"))
+            If st Is Nothing Then Return sb
+            Using rd As New System.IO.StreamReader(st, Encoding.UTF8)
+                sb.Append(rd.ReadToEnd)
+            End Using
+        End Using
+        If nOrder.HasValue Then
+            nOrder += If(System.Text.RegularExpressions.Regex.IsMatch(sb.ToString, "create\s+(or\s+replace\s+)?view", System.Text.RegularExpressions.RegexOptions.IgnoreCase), 4, 3)
+        End If
+        Return sb
+    End Function
+
     Private _GetAll As List(Of Tuple(Of String, StringBuilder, Integer, Integer))
     ''' <summary>
     ''' Each tuple is (script name, script text from [Get], priority, group). The list is built
