@@ -1,0 +1,18 @@
+' Stand-in for DevComponents.Editors.IpAddressInput (not served): a TextBox holding an IP address.
+Namespace DevComponents.Editors
+    Public Class IpAddressInput
+        Inherits Windows.Forms.TextBox
+
+        Public ReadOnly Property BackgroundStyle As New DotNetBar.ElementStyle
+        Public Property AutoOverwrite As Boolean
+
+        Public Property Value As String
+            Get
+                Return Text
+            End Get
+            Set(v As String)
+                Text = v
+            End Set
+        End Property
+    End Class
+End Namespace
