@@ -37,7 +37,7 @@ Namespace maxLib
         Public Class payments
             Public Property name As String
             Public Property value As Decimal
-            Public Property changeFor As Decimal
+            Public Property changeFor As String
             Public Property prepaid As Boolean
         End Class
 

@@ -7,7 +7,7 @@ Namespace maxLib
             Public Property valor As Decimal
             Public Property valorVoucher As Decimal
             Public Property taxaEntrega As Decimal
-            Public Property troco As Decimal
+            Public Property troco As String
             Public Property usuario As Usuario_Plom
             Public Property endereco As Endereco_Plom
             Public Property formaPagamento As FormaPagamento_Plom

@@ -12,6 +12,12 @@ Namespace maxLib.maxCadastros
             Public Property UF As String = ""
             Public Property CEP As String = ""
 
+            ''' <summary>The address in one line: "street, number, complement - district - city/UF - CEP".</summary>
+            Public Function toFormat() As String
+                Dim cRua = String.Join(", ", {Logradouro, Numero, Complemento}.Where(Function(c) Not String.IsNullOrWhiteSpace(c)).Select(Function(c) c.Trim))
+                Return String.Join(" - ", {cRua, Bairro, String.Join("/", {Cidade, UF}.Where(Function(c) Not String.IsNullOrWhiteSpace(c)).Select(Function(c) c.Trim)), CEP}.Where(Function(c) Not String.IsNullOrWhiteSpace(c)).Select(Function(c) c.Trim))
+            End Function
+
             Public Sub Dispose() Implements IDisposable.Dispose
             End Sub
         End Class

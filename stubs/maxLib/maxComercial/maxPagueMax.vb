@@ -5,6 +5,7 @@
 ' status CFISTAPMX) and records the day processed in setting PagueMax/DatProc. The settings
 ' (maxPagueMaxConfig) are module PGM of MXCUNCFI (e.g. VFA: days before DatProc to read again).
 Imports maxUtilitarios
+Imports maxUtilitarios.Extensoes
 Imports maxUtilitarios.Componentes.BancoDados
 Imports Newtonsoft.Json.Linq
 
@@ -37,6 +38,7 @@ Namespace maxLib.maxComercial
                     End If
                 End Using
             Next
+            maxUtilitarios.Componentes.Utilitarios.maxUtility.csUtiGravar("PagueMax", "DatProc", cDatFim.StoD)
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose

@@ -7,6 +7,13 @@ Namespace maxLib.maxProdutos
         Public Property mxConn As maxConexao
         Public Property MXLISCFI As maxDataSet
 
+        ''' <summary>A product short of stock (maxInsertPED.V_Estoq_Geral_Cpl).</summary>
+        Public Structure sCheck
+            Public cProduto As String
+            Public nQuantidade As Decimal
+            Public nEstoque As Decimal
+        End Structure
+
         ''' <summary>Field CFI&lt;cCampo&gt;EST of the current product in store nLoja (e.g. "EST": the quantity); 0 when none.</summary>
         Public Function EstCampo(cCampo As String, nLoja As Short, nTabela As Short) As Decimal
             Using cmd = mxConn.NewCommand(String.Format("SELECT CFI{0}EST FROM MXESTCFI WHERE CFIPROEST = @pro AND CFINLJEST = @nlj LIMIT 1", cCampo))

@@ -81,5 +81,27 @@ Namespace maxUtilitarios.Extensoes
         Public Function StrDef(nValue As Object, nLen As Integer, nDec As Integer) As String
             Return Math.Round(Convert.ToDecimal(nValue), nDec, MidpointRounding.AwayFromZero).ToString("F" & nDec, CultureInfo.InvariantCulture).PadLeft(nLen)
         End Function
+
+        ''' <summary>A date as "dd/MM/yyyy"; "" for the empty date.</summary>
+        Public Function fDate(dValue As Object) As String
+            Return fDate(dValue, "DDMMAAAA")
+        End Function
+
+        ''' <summary>
+        ''' The address of a document: cName?name=value&amp;... (values escaped when lEscape), e.g.
+        ''' "csRelImpPedDAO?SR_RECNO=5&amp;CFICODPED=10".
+        ''' </summary>
+        Public Function DefineURL(cName As String, aValues As List(Of Modelos.sValues), Optional lEscape As Boolean = True) As String
+            Return cName & "?" & String.Join("&", aValues.Select(Function(v) v.Nome & "=" & If(lEscape, Uri.EscapeDataString(UtoC(v.Valor)), UtoC(v.Valor))))
+        End Function
+
+        ''' <summary>The value of cKey in an address made by DefineURL; "" when it has none.</summary>
+        Public Function GetURLValue(cURL As String, cKey As String) As String
+            For Each cPart In If(cURL, "").Split("?"c).Last.Split("&"c)
+                Dim a = cPart.Split({"="c}, 2)
+                If a.Length = 2 AndAlso a(0).Equals(cKey, StringComparison.OrdinalIgnoreCase) Then Return Uri.UnescapeDataString(a(1))
+            Next
+            Return ""
+        End Function
     End Module
 End Namespace

@@ -91,5 +91,11 @@ Namespace maxUtilitarios.Extensoes
                 If oTarget.Table.Columns.Contains(oCol.ColumnName) Then oTarget(oCol.ColumnName) = oSource(oCol)
             Next
         End Sub
+
+        ''' <summary>True for a DataSet with a table that has rows (called as ds.ContemDados).</summary>
+        <System.Runtime.CompilerServices.Extension>
+        Public Function ContemDados(ds As DataSet) As Boolean
+            Return ds IsNot Nothing AndAlso ds.Tables.Cast(Of DataTable).Any(Function(dt) dt.Rows.Count > 0)
+        End Function
     End Module
 End Namespace

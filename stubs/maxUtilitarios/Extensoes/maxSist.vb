@@ -40,5 +40,30 @@ Namespace maxUtilitarios.Extensoes
             Dim asm = If(Reflection.Assembly.GetEntryAssembly(), Reflection.Assembly.GetExecutingAssembly())
             Return asm.GetName().Version.ToString()
         End Function
+
+        ''' <summary>Command-line parameter nPos (1 = the first after the program); cDefault when there is none.</summary>
+        Public Function csParametro(nPos As Integer, Optional cDefault As String = Nothing) As String
+            Dim aArgs = Environment.GetCommandLineArgs()
+            Return If(nPos < aArgs.Length, aArgs(nPos), cDefault)
+        End Function
+
+        ''' <summary>True when the command line holds cParam (case ignored); with no cParam, when it has a parameter nPos.</summary>
+        Public Function csConfParametro(cParam As String, Optional nPos As Integer = 0) As Boolean
+            Dim aArgs = Environment.GetCommandLineArgs()
+            If cParam Is Nothing Then Return nPos < aArgs.Length
+            Return aArgs.Skip(1).Any(Function(c) String.Equals(c, cParam, StringComparison.OrdinalIgnoreCase))
+        End Function
+
+        Private nLockedWindow As IntPtr
+
+        ''' <summary>
+        ''' Stand-in for user32's LockWindowUpdate (not to be had here): one window at a time may be
+        ''' locked; 0 unlocks it. Drawing is not held back.
+        ''' </summary>
+        Public Function LockWindowUpdate(hWnd As IntPtr) As Boolean
+            If hWnd <> IntPtr.Zero AndAlso nLockedWindow <> IntPtr.Zero Then Return False
+            nLockedWindow = hWnd
+            Return True
+        End Function
     End Module
 End Namespace

@@ -71,5 +71,55 @@ Namespace maxUtilitarios.Extensoes
         Public Function NoEmpty(xValue As Object, Optional cBefore As String = "", Optional cAfter As String = "", Optional lX As Boolean = True) As String
             Return If(maxValid.Empty(xValue), "", cBefore & xValue.ToString & cAfter)
         End Function
+
+        ''' <summary>A number as text with zeros on the left: StrZero(5, 3, 0) gives "005".</summary>
+        Public Function StrZero(nValue As Object, nLen As Integer, Optional nDec As Integer = 0) As String
+            Return CDec(Val(nValue)).ToString("F" & nDec, Globalization.CultureInfo.InvariantCulture).PadLeft(nLen, "0"c)
+        End Function
+
+        ''' <summary>The items joined by cSep, each quoted ('a','b') with lQuote and trimmed with lTrim.</summary>
+        Public Function strJoin(aItems As Object(), cSep As String, Optional lX As Boolean = False, Optional lQuote As Boolean = False, Optional lTrim As Boolean = False) As String
+            Return String.Join(cSep, aItems.Select(Function(o) If(o, "").ToString).Select(Function(c) If(lTrim, c.Trim, c)).Select(Function(c) If(lQuote, QuotedStr(c), c)))
+        End Function
+
+        Public Function strToArray(cText As String, cSep As String) As String()
+            Return If(cText, "").Split({cSep}, StringSplitOptions.None)
+        End Function
+
+        ''' <summary>The inverse of ChrDosToWin: Windows text in the DOS code page.</summary>
+        <Extension>
+        Public Function ChrWinToDos(cText As String) As String
+            If cText Is Nothing Then Return cText
+            Return Text.Encoding.GetEncoding(1252).GetString(Text.Encoding.GetEncoding(850).GetBytes(cText))
+        End Function
+
+        ''' <summary>The text trimmed, with each run of spaces made one.</summary>
+        <Extension>
+        Public Function TiraEspacos(cText As String) As String
+            Return Text.RegularExpressions.Regex.Replace(If(cText, "").Trim, " {2,}", " ")
+        End Function
+
+        ''' <summary>The text padded with spaces or cut to nLen characters.</summary>
+        <Extension>
+        Public Function PadR(cText As String, nLen As Integer) As String
+            Return If(cText, "").PadRight(nLen).Substring(0, nLen)
+        End Function
+
+        ''' <summary>True when the text holds any of the pieces.</summary>
+        <Extension>
+        Public Function mxContains(cText As String, aPieces As String(), Optional lIgnoreCase As Boolean = False) As Boolean
+            Return aPieces.Any(Function(c) If(cText, "").IndexOf(c, If(lIgnoreCase, StringComparison.OrdinalIgnoreCase, StringComparison.Ordinal)) >= 0)
+        End Function
+
+        ''' <summary>cBefore + text + cAfter, or "" when the text is empty (called as c.NoEmpty(...)).</summary>
+        <Extension>
+        Public Function NoEmpty(cValue As String, Optional cBefore As String = "", Optional cAfter As String = "", Optional lX As Boolean = True) As String
+            Return NoEmpty(CObj(cValue), cBefore, cAfter, lX)
+        End Function
+
+        ''' <summary>Store and code as "store-code" with the code in 6 digits, e.g. (2, 15) gives "2-000015".</summary>
+        Public Function FormataLojCod(nLoja As Object, nCodigo As Object) As String
+            Return $"{Convert.ToInt64(nLoja)}-{Convert.ToInt64(nCodigo):000000}"
+        End Function
     End Module
 End Namespace

@@ -44,5 +44,11 @@ Namespace maxUtilitarios.Extensoes
         Public Function isOnlyNumber(cText As String) As Boolean
             Return Not String.IsNullOrEmpty(cText) AndAlso cText.All(AddressOf Char.IsDigit)
         End Function
+
+        ''' <summary>True for Decimal.MinValue, the mark of a value not yet loaded.</summary>
+        <Extension>
+        Public Function mxIsNull(nValue As Decimal) As Boolean
+            Return nValue = Decimal.MinValue
+        End Function
     End Module
 End Namespace

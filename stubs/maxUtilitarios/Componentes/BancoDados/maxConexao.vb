@@ -115,7 +115,7 @@ Namespace maxUtilitarios.Componentes.BancoDados
 
         Public Function ExecuteSQL(cSql As String, ByRef dt As DataTable, Optional nTimeout As Integer = 0) As Boolean
             Try
-                If dt Is Nothing Then dt = New DataTable
+                dt = New DataTable
                 Using cmd = NewCommand(cSql, nTimeout), da As New NpgsqlDataAdapter(cmd)
                     da.Fill(dt)
                 End Using

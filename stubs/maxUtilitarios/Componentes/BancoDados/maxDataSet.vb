@@ -58,7 +58,12 @@ Namespace maxUtilitarios.Componentes.BancoDados
                 Using cmd = mxConn.NewCommand(cSql)
                     If aValues IsNot Nothing Then
                         For i = 0 To aValues.Count - 1
-                            cmd.Parameters.AddWithValue("p" & i, If(aValues(i), DBNull.Value))
+                            ' Text goes untyped, as a literal would, so that PostgreSQL reads it as the column's type.
+                            If TypeOf aValues(i) Is String Then
+                                cmd.Parameters.Add(New NpgsqlParameter("p" & i, NpgsqlTypes.NpgsqlDbType.Unknown) With {.Value = aValues(i)})
+                            Else
+                                cmd.Parameters.AddWithValue("p" & i, If(aValues(i), DBNull.Value))
+                            End If
                         Next
                     End If
                     Using da As New NpgsqlDataAdapter(cmd)
@@ -268,6 +273,15 @@ Namespace maxUtilitarios.Componentes.BancoDados
             mxRecLock()
             mxReplace(cField, xValue)
             If lUnlock Then mxUnlock()
+        End Sub
+
+        ''' <summary>Takes the rows of tb (e.g. rows not yet written) as its own, the first current.</summary>
+        Public Sub LoadTable(tb As DataTable, Optional lX As Boolean = False)
+            _mxRetTable = tb
+            _pos = 0
+            _changed.Clear()
+            _appending = False
+            _curRow = Nothing
         End Sub
 
         Public Sub mxClose()

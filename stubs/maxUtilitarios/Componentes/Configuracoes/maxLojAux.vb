@@ -45,6 +45,23 @@ Namespace maxUtilitarios.Componentes.Configuracoes
                 _ini = ini
             End Sub
 
+            ''' <summary>Writes [cSection] cKey = cValue into the INI file (made beside the program when there is none).</summary>
+            Public Shared Sub HB_IniSetVar(cSection As String, cKey As String, cValue As String)
+                Dim cPath = If(IniPath(), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MXCFGCFI.INI"))
+                Dim aLines = If(IO.File.Exists(cPath), IO.File.ReadAllLines(cPath, Text.Encoding.UTF8).ToList, New List(Of String))
+                Dim nSec = aLines.FindIndex(Function(l) l.Trim.Equals("[" & cSection & "]", StringComparison.OrdinalIgnoreCase))
+                If nSec < 0 Then
+                    aLines.Add("[" & cSection & "]")
+                    nSec = aLines.Count - 1
+                End If
+                Dim nEnd = aLines.FindIndex(nSec + 1, Function(l) l.Trim.StartsWith("["))
+                If nEnd < 0 Then nEnd = aLines.Count
+                Dim nKey = aLines.FindIndex(nSec + 1, nEnd - nSec - 1, Function(l) l.Contains("=") AndAlso l.Substring(0, l.IndexOf("=")).Trim.Equals(cKey, StringComparison.OrdinalIgnoreCase))
+                If nKey >= 0 Then aLines(nKey) = cKey & "=" & cValue Else aLines.Insert(nEnd, cKey & "=" & cValue)
+                IO.File.WriteAllLines(cPath, aLines, Text.Encoding.UTF8)
+                StartReadINI()
+            End Sub
+
             Public Shared Function HB_IniGetVar(cSection As String, cKey As String, Optional cDefault As String = "") As String
                 Dim cValue As String = Nothing
                 Return If(hIniFile.TryGetValue(cSection & "|" & cKey, cValue), cValue, cDefault)

@@ -1,0 +1,16 @@
+' Stand-in for maxLib.maxCadastros.maxCadastrosFuncoes: look-ups in the registers.
+Imports maxUtilitarios.Componentes.BancoDados
+
+Namespace maxLib.maxCadastros
+    Public Module maxCadastrosFuncoes
+        ''' <summary>True when the painter code is in MXPINCFI.</summary>
+        Public Function pinLocaliza(cCodigo As String) As Boolean
+            Using oConn As New maxConexao(eConnection.Default, NameOf(pinLocaliza))
+                Using cmd = oConn.NewCommand("SELECT COUNT(*) FROM MXPINCFI WHERE TRIM(CFICODPIN) = @cod")
+                    cmd.Parameters.AddWithValue("cod", If(cCodigo, "").Trim)
+                    Return CLng(cmd.ExecuteScalar()) > 0
+                End Using
+            End Using
+        End Function
+    End Module
+End Namespace

@@ -1,0 +1,170 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports maxLib.maxRestaurante
+Imports maxUtilitarios.Componentes.Configuracoes
+Imports Npgsql
+Imports Xunit
+
+' 005's Form1 binds port 4040 and takes the queue MXFILCFI: its tests run one at a time.
+<Collection("PrintServerCysania")>
+Public Class csPrintServerCysaniaTests
+    Private Const CONN As String = "Host=127.0.0.1;Port=5432;Database=cs_cardapio;Username=erp;Password=erp"
+
+    Private Shared Function Sql(cSql As String, ParamArray aPar As Object()) As Object
+        Using c As New NpgsqlConnection(CONN)
+            c.Open()
+            Using cmd As New NpgsqlCommand(cSql, c)
+                For Each x In aPar
+                    cmd.Parameters.AddWithValue(x)
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Shared Function Chama(f As Object, cMetodo As String, ParamArray aArgs As Object()) As Object
+        Return f.GetType.GetMethod(cMetodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, aArgs)
+    End Function
+
+    Private Shared Function Campo(f As Object, cNome As String) As Object
+        Return f.GetType.GetField(cNome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+    End Function
+
+    ''' <summary>Form1 shown (its Load runs) with UnidadePadrao = cUnidade; oTeste runs; the port is freed.</summary>
+    Private Shared Sub ComForm(cUnidade As String, oTeste As Action(Of csPrintServerCysania.Form1))
+        Dim cAntes As String = maxWinReg.csGetValue("UnidadePadrao")
+        Dim f As New csPrintServerCysania.Form1
+        Try
+            maxWinReg.csSetValue("UnidadePadrao", cUnidade)
+            f.Show()
+            maxWinReg.csSetValue("UnidadePadrao", If(cAntes, ""))
+            oTeste(f)
+        Finally
+            maxWinReg.csSetValue("UnidadePadrao", If(cAntes, ""))
+            Dim oSock = TryCast(Campo(f, "serverSocket"), Net.Sockets.Socket)
+            If oSock IsNot Nothing Then oSock.Close()
+            f.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Function Impresso(cImpressora As String) As String
+        Dim cArq = maxCysaniaImpressao.ArquivoImpressora(cImpressora)
+        Return If(File.Exists(cArq), File.ReadAllText(cArq), "")
+    End Function
+
+    ''' <summary>Lets the form's timers run until the rows are out of the queue (at most 20 s).</summary>
+    Private Shared Sub EsvaziaFila(ParamArray aRecnos As Object())
+        For i = 1 To 420
+            If i < 400 AndAlso CLng(Sql("select count(*) from mxfilcfi where sr_recno = any($1)", aRecnos.Select(Function(x) CInt(x)).ToArray)) = 0 Then i = 400
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Job1_StartsOnThisMachineAndBindsItsAddress()
+        ComForm("127.0.0.1", Sub(f) Assert.Equal("Web Server Started ...[127.0.0.1:4040]", f.Text))
+    End Sub
+
+    <Fact>
+    Public Sub ServerCheck_TakesTheHostOfAUncPath()
+        ComForm("\\127.0.0.1\PG", Sub(f)
+                                      Assert.Equal("127.0.0.1", maxUtilitarios.Componentes.BancoDados.maxConexaoParametros.Values(0).Host)
+                                      Assert.Equal("Web Server Started ...[127.0.0.1:4040]", f.Text)
+                                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ServerCheck_AnotherHostStopsAtTheMessageWithoutStarting()
+        ' The program itself (it ends its own process), with its own registry (Mono: $HOME/.mono/registry).
+        Dim cHome = Path.Combine(Path.GetTempPath(), "h005_" & Guid.NewGuid.ToString("N"))
+        Dim cReg = Path.Combine(cHome, ".mono", "registry", "CurrentUser", "software", "norrilia", "control shop")
+        Directory.CreateDirectory(cReg)
+        File.WriteAllText(Path.Combine(cReg, "values.xml"), "<values><value name=""UnidadePadrao"" type=""string"">outroservidor</value></values>")
+        Dim oInfo As New ProcessStartInfo("mono", "csPrintServerCysania.exe") With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
+        oInfo.EnvironmentVariables("HOME") = cHome
+        Using oProc = Process.Start(oInfo)
+            Try
+                Assert.False(oProc.WaitForExit(8000)) ' waiting at "Este módulo deve ser executado exclusivamente no servidor."
+                Using oCli As New Net.Sockets.TcpClient
+                    Assert.ThrowsAny(Of Net.Sockets.SocketException)(Sub() oCli.Connect("127.0.0.1", 4040))
+                End Using
+            Finally
+                oProc.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job2_PrintsTwoQueuedTicketsInOrderAndEmptiesTheQueue()
+        Dim cPrn = "T" & Guid.NewGuid.ToString("N")
+        Dim n1 = Sql("insert into mxfilcfi (cfitxtfil) values ($1) returning sr_recno", "MESA 1 - PIZZA|A|" & cPrn)
+        Dim n2 = Sql("insert into mxfilcfi (cfitxtfil) values ($1) returning sr_recno", "MESA 2 - SUCO|B|" & cPrn)
+        ComForm("127.0.0.1", Sub(f) EsvaziaFila(n1, n2))
+        Assert.Equal(0L, CLng(Sql("select count(*) from mxfilcfi where sr_recno in ($1, $2)", n1, n2)))
+        Dim cTxt = Impresso(cPrn)
+        Assert.InRange(cTxt.IndexOf("MESA 1 - PIZZA"), 0, cTxt.IndexOf("MESA 2 - SUCO") - 1)
+    End Sub
+
+    <Fact>
+    Public Sub QueueText_DecodesQuotesCommasAndTime()
+        Dim cPrn = "T" & Guid.NewGuid.ToString("N")
+        Dim n1 = Sql("insert into mxfilcfi (cfitxtfil) values ($1) returning sr_recno",
+                     "X ¨A¨//" & Chr(19) & "B" & Chr(19) & " (select to_char(now(), 'HH24:MI:SS'))|C|" & cPrn)
+        ComForm("127.0.0.1", Sub(f) EsvaziaFila(n1))
+        Assert.Matches("^X 'A','B' '\d{1,2}:\d{2}:\d{2}[^']*'\n", Impresso(cPrn))
+    End Sub
+
+    <Fact>
+    Public Sub Job3_PrintsTheBillOfTheNewestOpenOrderAndMarksTheRequestInterno()
+        Dim nRpa = CInt(Sql("select coalesce(max(cficodrpa), 0) + 1 from mxrpacfi"))
+        Dim nPed = CInt(Sql("select coalesce(max(cficodped), 0) + 10 from mxpedcfi"))
+        Sql("insert into mxrpacfi (cficodrpa, cfistarpa) values ($1, $2)", nRpa, CInt(maxCysania.eStatusRPA.Imprimir))
+        Sql("insert into mxpedcfi (cficodped, cfioriped, cfitpvped, cfistaped, cfirpaped) values ($1, 'M', '1', 'Orçam', $4), ($2, 'C', '1', 'Orçam', $4), ($3, 'M', '1', 'Orcam', $4)",
+            nPed, nPed + 2, nPed - 1, nRpa)
+        Dim f As New csPrintServerCysania.Form1
+        For i = 1 To 20
+            If CInt(Sql("select cfistarpa from mxrpacfi where cficodrpa = $1", nRpa)) <> CInt(maxCysania.eStatusRPA.Imprimir) Then Exit For
+            Chama(f, "BackgroundWorker3_DoWork", f, Nothing)
+        Next
+        f.Dispose()
+        Assert.Equal(CInt(maxCysania.eStatusRPA.Interno), CInt(Sql("select cfistarpa from mxrpacfi where cficodrpa = $1", nRpa)))
+        Assert.Contains("CONTA - Pedido " & nPed & vbLf, Impresso("conta").Replace(vbCrLf, vbLf))
+    End Sub
+
+    <Fact>
+    Public Sub Job4_Port4040AnswersTheAlivePage()
+        ComForm("127.0.0.1", Sub(f)
+                                 Chama(f, "Timer2_Tick", f, EventArgs.Empty)
+                                 Using oCli As New Net.WebClient
+                                     Assert.Contains("<h1>csPrinterServer Ativo</h1>", oCli.DownloadString("http://127.0.0.1:4040/"))
+                                 End Using
+                             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Job5_CloseIsRefusedWithAMessageAndCtrlQCloses()
+        ComForm("127.0.0.1", Sub(f)
+                                 ' The refusal's message box is closed by a timer that ticks in its modal loop.
+                                 Dim aMsgs As New List(Of Form)
+                                 Using tm As New Timer With {.Interval = 300}
+                                     AddHandler tm.Tick, Sub()
+                                                             For Each o In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot f).ToList
+                                                                 aMsgs.Add(o)
+                                                                 o.Close()
+                                                             Next
+                                                         End Sub
+                                     tm.Start()
+                                     f.Close()
+                                     tm.Stop()
+                                 End Using
+                                 Assert.NotEmpty(aMsgs)
+                                 Assert.False(f.IsDisposed)
+                                 Assert.True(f.Visible)
+                                 Chama(f, "Form1_KeyUp", f, New KeyEventArgs(Keys.Control Or Keys.Q))
+                                 Application.DoEvents()
+                                 Assert.True(f.IsDisposed)
+                             End Sub)
+    End Sub
+End Class
