@@ -32,5 +32,11 @@ Namespace DevComponents.DotNetBar
                 _title.Text = value
             End Set
         End Property
+
+        ''' <summary>The title docks first (back of the z-order), so a child docked Fill starts below it.</summary>
+        Protected Overrides Sub OnControlAdded(e As Windows.Forms.ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            _title.SendToBack()
+        End Sub
     End Class
 End Namespace

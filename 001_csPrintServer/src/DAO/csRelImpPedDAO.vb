@@ -263,7 +263,7 @@ Namespace DAO
 
             item.lImpAssinatura = False
             item.impAssinatura = String.Empty
-            item.lClicsDraderia = False
+            item.lClicsPantanal = False
             item.lImpVencimento = False
             item.lImpRecebimento = "N"
             item.DCP = maxCFG.CFIDCPCTR
@@ -350,7 +350,7 @@ Namespace DAO
         ''' row. An empty list throws when it is indexed.
         ''' </summary>
         Public Function GenerateBaseParameters(ByVal oParamImp As Model.IcsRelImpPedParam) As Model.IcsRelImpPedParam
-            oParamImp.lClicsDraderia = DRADERIA
+            oParamImp.lClicsPantanal = PANTANAL
             oParamImp.lImpAssinatura = If(maxOperacoesComerciaisFuncoesImpressao.lImpAssinatura(lstReservas(0).Status), "S", "N")
 
             oParamImp.LogoEmpresa = DefImageEmpresa()

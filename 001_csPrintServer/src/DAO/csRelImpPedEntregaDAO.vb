@@ -93,6 +93,7 @@ Namespace DAO
                         .AddFields("IPE.CFIQTDIPE")
                         .AddFields("IPE.CFIQENIPE")
                         .AddFields("IPE.CFIOBSIPE")
+                        .AddFields("IPE.CFICORIPE")
                         .AddWhere("IPE.CFIPETIPE", _oPet.oDS.MXPETCFI.mxFieldValue("CFICODPET"))
                         .AddWhere("IPE.CFINLJIPE", _oPet.oDS.MXPETCFI.mxFieldValue("CFINLJPET"))
                         ' Only items with CFIQTRIPE equal to zero and a positive CFIQTPIPE reach
@@ -193,7 +194,7 @@ Namespace DAO
                                         Case "F"
                                             .CFIPROIPE = CStr(oRow.Item("CFIFABIPE")).NoEmpty("", "", False).Trim
                                         Case Else
-                                            If mxFAJ.mxInvalidCod.Execute("K", oRow.Item("CFIPROIPE") OrElse Not maxValid.Empty(oRow.Item("CFICORIPE"))) Then .CFIPROIPE = ""
+                                            If mxFAJ.mxInvalidCod.Execute("K", oRow.Item("CFIPROIPE")) OrElse Not maxValid.Empty(oRow.Item("CFICORIPE")) Then .CFIPROIPE = ""
                                     End Select
                                 End With
                                 _itensSeparacao.Add(oItem)

@@ -2,9 +2,16 @@
 Namespace DevComponents.Editors
     Public Class IpAddressInput
         Inherits Windows.Forms.TextBox
+        Implements ComponentModel.ISupportInitialize
 
         Public ReadOnly Property BackgroundStyle As New DotNetBar.ElementStyle
         Public Property AutoOverwrite As Boolean
+
+        Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Public Property Value As String
             Get

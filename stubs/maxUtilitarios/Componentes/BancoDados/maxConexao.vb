@@ -18,7 +18,7 @@ Namespace maxUtilitarios.Componentes.BancoDados
         Public Property mxErro As Boolean
         Public Property mxErroMsg As String = ""
         Public Property mxTransMode As Boolean = True
-        Public Property mxSqlConn As NpgsqlConnection
+        Public Property mxSqlConn As Devart.Data.PostgreSql.PgSqlConnection
         Public ReadOnly Property mxNome As String
 
         Private _trans As NpgsqlTransaction
@@ -26,7 +26,7 @@ Namespace maxUtilitarios.Componentes.BancoDados
 
         Public Sub New(Optional eConn As eConnection = eConnection.Default, Optional cNome As String = "", Optional oOwner As Object = Nothing, Optional lOpen As Boolean = False)
             mxNome = cNome
-            mxSqlConn = New NpgsqlConnection(maxConexaoParametros.ForConnection(eConn).ConnectionString())
+            mxSqlConn = New Devart.Data.PostgreSql.PgSqlConnection(maxConexaoParametros.ForConnection(eConn).ConnectionString())
             If lOpen Then mxOpen()
         End Sub
 
@@ -89,7 +89,7 @@ Namespace maxUtilitarios.Componentes.BancoDados
         ''' <summary>A command on this connection, inside the transaction in course.</summary>
         Public Function NewCommand(cSql As String, Optional nTimeout As Integer = 0) As NpgsqlCommand
             mxOpen()
-            Dim cmd As New NpgsqlCommand(cSql, mxSqlConn, _trans)
+            Dim cmd As New NpgsqlCommand(cSql, mxSqlConn.Inner, _trans)
             If nTimeout > 0 Then cmd.CommandTimeout = nTimeout
             Return cmd
         End Function

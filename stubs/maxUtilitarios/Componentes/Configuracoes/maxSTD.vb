@@ -63,14 +63,30 @@ Namespace maxUtilitarios.Componentes.Configuracoes
             End Get
         End Property
 
-        ''' <summary>The modules in use: INI [ModoSistema] USA_IFOOD=S and so on.</summary>
-        Public Shared ReadOnly Property USA_IFOOD As Boolean = Flag("USA_IFOOD")
-        Public Shared ReadOnly Property USA_ECOMMERCE As Boolean = Flag("USA_ECOMMERCE")
-        Public Shared ReadOnly Property USA_ECONNEX As Boolean = Flag("USA_ECONNEX")
-        Public Shared ReadOnly Property USA_PLOM As Boolean = Flag("USA_PLOM")
-        Public Shared ReadOnly Property USA_NOTOUME As Boolean = Flag("USA_NOTOUME")
-        Public Shared ReadOnly Property USA_PAGUEMAX As Boolean = Flag("USA_PAGUEMAX")
-        Public Shared ReadOnly Property USA_ACCOUNT As Boolean = Flag("USA_ACCOUNT")
-        Public Shared ReadOnly Property USA_REPLICACAO As Boolean = Flag("USA_REPLICACAO")
+        ''' <summary>The modules in use: INI [ModoSistema] USA_IFOOD=S and so on (read at each call).</summary>
+        Public Shared Function USA_IFOOD() As Boolean
+            Return Flag("USA_IFOOD")
+        End Function
+        Public Shared Function USA_ECOMMERCE() As Boolean
+            Return Flag("USA_ECOMMERCE")
+        End Function
+        Public Shared Function USA_ECONNEX() As Boolean
+            Return Flag("USA_ECONNEX")
+        End Function
+        Public Shared Function USA_PLOM() As Boolean
+            Return Flag("USA_PLOM")
+        End Function
+        Public Shared Function USA_NOTOUME() As Boolean
+            Return Flag("USA_NOTOUME")
+        End Function
+        Public Shared Function USA_PAGUEMAX() As Boolean
+            Return Flag("USA_PAGUEMAX")
+        End Function
+        Public Shared Function USA_ACCOUNT() As Boolean
+            Return Flag("USA_ACCOUNT")
+        End Function
+        Public Shared Function USA_REPLICACAO() As Boolean
+            Return Flag("USA_REPLICACAO")
+        End Function
     End Class
 End Namespace
