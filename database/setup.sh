@@ -12,6 +12,11 @@ for db in cs_cardapio cs_replica; do
   psql_su "-c 'CREATE DATABASE $db OWNER erp'"
 done
 PGPASSWORD=erp psql -v ON_ERROR_STOP=1 -q -h 127.0.0.1 -U erp -d cs_cardapio -f database/schema.sql
+# Replication target (008 csReplicacaoDados): the same tables; the service signs in as postgres, then as
+# maxrpl, both with the system password maxSTD.CS_SENHA (erp).
+PGPASSWORD=erp psql -v ON_ERROR_STOP=1 -q -h 127.0.0.1 -U erp -d cs_replica -f database/schema.sql
+psql_su "-c \"ALTER ROLE postgres PASSWORD 'erp'\""
+psql_su "-c \"DO \\\$\\\$BEGIN IF NOT EXISTS (SELECT FROM pg_roles WHERE rolname='maxrpl') THEN CREATE ROLE maxrpl LOGIN SUPERUSER PASSWORD 'erp'; END IF; END\\\$\\\$\""
 exe=002_maxDataBase/example/bin/Release/net48/maxDataBaseExample.exe
 dotnet build -c Release 002_maxDataBase/example/maxDataBaseExample.vbproj -v q -nologo >/dev/null
 mono "$exe"

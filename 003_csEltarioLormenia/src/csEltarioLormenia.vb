@@ -129,6 +129,8 @@ End Sub
 
 Private Sub csIntegraEltario_Resize(sender As Object, e As EventArgs) Handles Me.Resize
 
+   ' A hidden form (in the tray) takes no Resize: under Mono the MinimizeBox changes of an export raise one.
+   If Not Me.Visible Then Exit Sub
    ' Before hiding, the pickers are reset to the backing dates and made invisible. From then on
    ' the date properties read the fields that the timer and ExportaTodos update.
    If Me.WindowState = FormWindowState.Minimized Then
@@ -768,7 +770,8 @@ End Sub
 Private Sub FormataNotify(ByVal cText        As String, _
                  Optional ByVal cBallonText  As String = "")
 
-   niExporta.Text    = $"{ Me.Text }{ Chr(13) }{ Chr(10) }{ cText }"
+   ' NotifyIcon.Text takes at most 63 characters: the title and the status line together exceed it.
+   niExporta.Text    = cText
    niExporta.Visible = True
    ' The balloon is shown at most once after startup. Later calls update only the tray tooltip
    ' text.

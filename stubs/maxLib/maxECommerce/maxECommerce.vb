@@ -104,7 +104,7 @@ Namespace maxLib.maxECommerce
 
         ''' <summary>A stored text as the shop shows it.</summary>
         Public Shared Function FormataDescricao(oTexto As Object, Optional cAlias As String = "", Optional cCampo As String = "", Optional nRecno As Object = Nothing, Optional oConn As Object = Nothing) As String
-            Return If(IsDBNull(oTexto) OrElse oTexto Is Nothing, "", maxUtilitarios.Extensoes.maxStr.ChrDosToWin(oTexto.ToString).Trim)
+            Return If(IsDBNull(oTexto) OrElse oTexto Is Nothing, "", oTexto.ToString.Trim)
         End Function
 
         ''' <summary>
