@@ -268,7 +268,7 @@ Public Class csAccountCards
                 If Not aParcelas Is Nothing Then
                     For nParcela As Integer = 0 To aParcelas.Length - 1
                         ' Instalments without a reference are neither stored nor reported back.
-                        If Not aParcelas(nParcela).referencia.Empty Then
+                        If Not Empty(aParcelas(nParcela).referencia) Then
                             ' Instalments are matched on code, instalment number and store. An
                             ' instalment with no local match is reported with status 2, and
                             ' nothing is written locally.

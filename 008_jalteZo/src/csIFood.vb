@@ -211,7 +211,7 @@ Public Class csIFood
                     cFone = TiraMascara(oIF.ValorCampo(pedido.customer.taxPayerIdentificationNumber)).Replace(" ", "")
                     ' Single quotes are doubled because the value is placed inside a SQL string
                     ' literal.
-                    oDb.MXCLICFI.mxSeek("CFICPICLI LIKE '%<CGC>%'".Replace("<CGC>", cFone.Replace("'", "''")))
+                    oDb.MXCLICFI.mxSeek("CFICPICLI LIKE '%<CGC>%' AND '<CGC>' <> ''".Replace("<CGC>", cFone.Replace("'", "''")))
                     ' ifood traz informação estruturada assim -> "telefone:extensão"
                     Dim cFoneAUX As String = TiraMascara(oIF.ValorCampo(pedido.customer.phone)).Replace(" ", "").Replace("ID", "")
                     ' Without ":" both the phone and the extension stay empty.

@@ -36,7 +36,7 @@ Public Class csIntegraNotasEntrada
 
         Owner.Margin = New Padding(10, 10, 0, 0)
 
-        oNE = New maxUtilitarios.csPanelService
+        oNE = New csPanelService
 
         tmrExecute = New Timer
 
@@ -338,7 +338,7 @@ Public Class csIntegraNotasEntrada
 
                     ' Only a failed insert sets cErro. It stops the remaining notes of this day
                     ' and makes the function return False.
-                    If Not cErro.Empty Then Exit For
+                    If Not Empty(cErro) Then Exit For
 
                 End If
 
@@ -346,7 +346,7 @@ Public Class csIntegraNotasEntrada
 
         End If
 
-        Return cErro.Empty
+        Return Empty(cErro)
 
     End Function
 

@@ -55,7 +55,7 @@ Public Class csPagueMAX
 
         Owner.Margin = New Padding(10, 10, 0, 0)
 
-        oPS = New maxUtilitarios.csPanelService
+        oPS = New csPanelService
 
         With oPS
             .Dock = DockStyle.Fill
@@ -87,7 +87,7 @@ Public Class csPagueMAX
         AddHandler bwExecute.RunWorkerCompleted, AddressOf bwPagueMax_RunWorkerCompleted
         AddHandler oPS.btService.Click, AddressOf btService_Click
 
-        oCfgPGM = New maxPagueMax.maxPagueMaxConfig With {.mxConn = oConexao}
+        oCfgPGM = New maxPagueMax.maxPagueMaxConfig With {.mxConn = mxConexao}
         oCfgPGM.mxValores = oCfgPGM.GetPGM()
 
     End Sub

@@ -274,7 +274,7 @@ Public Class csPlom
                     'CNPJ
                     cCGC = TiraMascara(cCGC).Replace(" ", "")
                     '+CNPJ
-                    If .MXCLICFI.mxSeek("CFICPICLI LIKE '%" & cCGC.Replace("'", "''") & "%'") Then
+                    If cCGC <> "" AndAlso .MXCLICFI.mxSeek("CFICPICLI LIKE '%" & cCGC.Replace("'", "''") & "%'") Then
                         lInsereCliente = False
                         .MXCLECFI.mxAppend()
                         .MXCLECFI.mxReplace("CFINOMCLE", oPedWeb.ValorCampo(pedido.usuario.nome))

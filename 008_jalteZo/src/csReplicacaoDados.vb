@@ -113,7 +113,7 @@ Public Class csReplicacaoDados
 
       .Dock = DockStyle.Fill
       .mxHeader = String.Format("{0} - Parado", cHeader)
-      .mxToolBarVisible = False
+      .mxToolBarVisible = True
 
       CType(.btConfig, BaseItem).Visible = True
       CType(.btService, BaseItem).Visible = False
@@ -128,6 +128,7 @@ Public Class csReplicacaoDados
     AddHandler tmrExecute.Tick, AddressOf Tick
     AddHandler bwExecute.DoWork, AddressOf BackgroundWorker1_DoWork
     AddHandler bwExecute.RunWorkerCompleted, AddressOf BackgroundWorker1_RunWorkerCompleted
+    AddHandler oRP.mxConfig, AddressOf Config
     Owner.Controls.Add(oRP)
 
   End Sub
@@ -563,7 +564,7 @@ Public Class csReplicacaoDados
 
         ' Returns True whenever both names were found, even if no dictionary row or known type
         ' exists. In that case the caller logs nothing.
-        If Not cCampo.Empty AndAlso Not cAlias.Empty Then
+        If Not Empty(cCampo) AndAlso Not Empty(cAlias) Then
 
             cWhere = String.Format("SELECT CFITIPDIC, CFITAMDIC,CFIDECDIC FROM MXDICCFI WHERE CFISTADIC = '{0}' AND CFINOMDIC = '{1}'", "2", cCampo)
 
@@ -639,7 +640,7 @@ Public Class csReplicacaoDados
     Dim cPort As String = maxCFG.CFIRPOCTR
 
     ' If host, port or database is blank, the replica connection falls back to its defaults.
-    If cHost.Empty OrElse cPort.Empty OrElse cDbase.Empty Then
+    If Empty(cHost) OrElse Empty(cPort) OrElse Empty(cDbase) Then
       maxConexaoParametros.Values(maxConexaoParametros.Mods.Replicacao_repli).SetDefault()
 
     Else

@@ -68,7 +68,7 @@ Public Class csServerSocket
 
                 ElseIf dataBuffer.Contains("Replica") Then
                     If oMain.oRP IsNot Nothing Then
-                        If oMain.oRP.mxEnabled Then
+                        If Not oMain.oRP.mxEnabled Then
                             cRet = "Replicacao inativa"
                         Else
                             cRet = "Replicacao ativa"
@@ -77,7 +77,7 @@ Public Class csServerSocket
 
                 ElseIf dataBuffer.Contains("PagueMax") Then
                     If oMain.oPM IsNot Nothing Then
-                        If oMain.oPM.mxEnabled Then
+                        If Not oMain.oPM.mxEnabled Then
                             cRet = "PagueMax inativo"
                         Else
                             cRet = "PagueMax ativo"
@@ -86,7 +86,7 @@ Public Class csServerSocket
 
                 ElseIf dataBuffer.Contains("Account") Then
                     If oMain.oAC IsNot Nothing Then
-                        If oMain.oAC.mxEnabled Then
+                        If Not oMain.oAC.mxEnabled Then
                             cRet = "Account inativo"
                         Else
                             cRet = "Account ativo"
@@ -95,7 +95,7 @@ Public Class csServerSocket
 
                 ElseIf dataBuffer.Contains("DownloadEcommerce") Then
                     If oMain.oVE IsNot Nothing Then
-                        If oMain.oVE.mxEnabled Then
+                        If Not oMain.oVE.mxEnabled Then
                             cRet = "DownloadEcommerce inativo"
                         Else
                             cRet = "DownloadEcommerce ativo"
@@ -104,7 +104,7 @@ Public Class csServerSocket
 
                 ElseIf dataBuffer.Contains("UploadEcommerce") Then
                     If oMain.oUE IsNot Nothing Then
-                        If oMain.oUE.mxEnabled Then
+                        If Not oMain.oUE.mxEnabled Then
                             cRet = "UploadEcommerce inativo"
                         Else
                             cRet = "UploadEcommerce ativo"
@@ -113,7 +113,7 @@ Public Class csServerSocket
 
                 ElseIf dataBuffer.Contains("NotouME") Then
                     If oMain.oNE IsNot Nothing Then
-                        If oMain.oNE.mxEnabled Then
+                        If Not oMain.oNE.mxEnabled Then
                             cRet = "NotouME inativo"
                         Else
                             cRet = "NotouME ativo"

@@ -205,7 +205,7 @@ Public Class csUploadEstoqueProdutosEConnex
             If _oDS.MXLISCFI.mxGoTo(_dtUpd.AsEnumerable()(nI)("LIS_RECNO"), False) AndAlso Not _oDS.mxConn.mxGetField("PEC", "CFISINPEC", $"CFINLJPEC={Configuracoes.maxCFG.CFINLJCTR} AND CFIPROPEC='{Convert.ToString(_oDS.MXLISCFI.mxFieldValue("CFICODLIS")).Replace("'", "''")}'", "N", Nothing) <> "S" Then
                 ' -- Verifica se produto KIT
                 If maxProduto.proTipoKit(_oDS.MXLISCFI.mxFieldValue("CFICODLIS"), _oDS.MXLISCFI.mxFieldValue("CFITIPLIS"), mxConn) Then
-                    nEstoque = maxKit.kitEstoque(_oDS.MXLISCFI.mxFieldValue("CFICODLIS"), sLojEst, nTabEst, mxConn)
+                    nEstoque = maxKit.kitEstoque(_oDS.MXLISCFI.mxFieldValue("CFICODLIS"), nTabEst, sLojEst, mxConn)
                 Else
                     nEstoque = _oEst.EstCampo("EST", sLojEst, nTabEst)
                 End If

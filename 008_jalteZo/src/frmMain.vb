@@ -327,7 +327,7 @@ Public Class frmMain
       oTBL.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100 / oTBL.ColumnCount))
     Next
     For i As Integer = 0 To oTBL.RowCount - 1
-      oTBL.RowStyles.Add(New ColumnStyle(SizeType.Percent, 100 / oTBL.RowCount))
+      oTBL.RowStyles.Add(New RowStyle(SizeType.Percent, 100 / oTBL.RowCount))
     Next
 
     ' Every cell gets an empty panel, so GetControlFromPosition in GetPanel never returns Nothing

@@ -234,7 +234,7 @@ Module jalteZoFuncoes 'Utilitarios BRAVIRA
 
         ' Without cTrans the file is refreshed at most once every 10 seconds; a Date left as
         ' Nothing holds MinValue, so the first call always writes.
-        If cBRAVIRA_Control <> Nothing AndAlso cTrans Is Nothing AndAlso ElapTime(cBRAVIRA_Control, Now()) <= "00:00:10" Then Exit Sub
+        If cBRAVIRA_Control <> Nothing AndAlso cTrans Is Nothing AndAlso ElapTime(cBRAVIRA_Control, Now()) < "00:00:10" Then Exit Sub
 
         If cTrans Is Nothing Then
             mxFCreate(cControl).Close()
