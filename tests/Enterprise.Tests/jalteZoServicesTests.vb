@@ -201,8 +201,9 @@ Public Class jalteZoServicesTests
     Public Sub Replicacao_ColumnMissingOnTheRemoteIsCreatedFromTheDictionary()
         Sql("UPDATE MXCTRCFI SET CFIRENCTR = '127.0.0.1', CFIRPOCTR = 5432, CFIRBDCTR = 'cs_replica'")
         Call New maxCFG().StartCFG()
-        Sql("DELETE FROM MXDICCFI WHERE CFINOMDIC IN ('CFICODLIS', 'CFIPR1LIS')")
-        Sql("INSERT INTO MXDICCFI (CFINOMDIC, CFIDESDIC, CFITIPDIC, CFITAMDIC, CFIDECDIC, CFISTADIC) VALUES ('CFICODLIS', 'Código', 'C', 9, 0, '2'), ('CFIPR1LIS', 'Preço 2', 'N', 12, 2, '2')")
+        ' The job reads CFIESPLIS of every MXLISCFI row it sends, so the dictionary lists it too.
+        Sql("DELETE FROM MXDICCFI WHERE CFINOMDIC IN ('CFICODLIS', 'CFIPR1LIS', 'CFIESPLIS')")
+        Sql("INSERT INTO MXDICCFI (CFINOMDIC, CFIDESDIC, CFITIPDIC, CFITAMDIC, CFIDECDIC, CFISTADIC) VALUES ('CFICODLIS', 'Código', 'C', 9, 0, '2'), ('CFIPR1LIS', 'Preço 2', 'N', 12, 2, '2'), ('CFIESPLIS', 'Especificação', 'M', 10, 0, '2')")
         Remoto("DELETE FROM MXCFGCFI WHERE CFICMPCFG = 'CFIURPCFG'")
         Remoto("INSERT INTO MXCFGCFI (CFICMPCFG, CFIVALCFG) VALUES ('CFIURPCFG', 'N')")
         Remoto("ALTER TABLE MXLISCFI DROP COLUMN IF EXISTS CFIPR1LIS")
