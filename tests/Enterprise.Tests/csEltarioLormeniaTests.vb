@@ -7,22 +7,11 @@ Imports Xunit
 ' 003: the export window csEltarioLormenia and the totals dialog csRelTotais, through their own methods, on
 ' rows each test makes (a manufacturer code, product, customer and store-2 invoices of its own, March 2003).
 Public Class csEltarioLormeniaTests
-    Private Const CONN As String = "Host=127.0.0.1;Port=5432;Database=cs_cardapio;Username=erp;Password=erp"
     Private Shared ReadOnly oRnd As New Random()
     Private ReadOnly nFab As Integer = oRnd.Next(1000000, 9999999)
     Private ReadOnly nBase As Integer = 700000000 + oRnd.Next(0, 100000) * 10
     Private ReadOnly cPro As String = nFab.ToString("00\.00\.000")
     Private ReadOnly cDir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "acc003_" & nFab)).FullName
-
-    Private Shared Sub Sql(cSql As String, ParamArray aValues As Object())
-        Using cn As New NpgsqlConnection(CONN), cmd As New NpgsqlCommand(cSql, cn)
-            For i = 0 To aValues.Length - 1
-                cmd.Parameters.AddWithValue("p" & i, aValues(i))
-            Next
-            cn.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
 
     ''' <summary>Calls a (private) method of the form; reads or sets its (private) properties and fields.</summary>
     Private Shared Function Priv(oForm As Object, cName As String, ParamArray aArgs As Object()) As Object

@@ -9,27 +9,6 @@ Imports Xunit
 ' 005's Form1 binds port 4040 and takes the queue MXFILCFI: its tests run one at a time.
 <Collection("PrintServerCysania")>
 Public Class csPrintServerCysaniaTests
-    Private Const CONN As String = "Host=127.0.0.1;Port=5432;Database=cs_cardapio;Username=erp;Password=erp"
-
-    Private Shared Function Sql(cSql As String, ParamArray aPar As Object()) As Object
-        Using c As New NpgsqlConnection(CONN)
-            c.Open()
-            Using cmd As New NpgsqlCommand(cSql, c)
-                For Each x In aPar
-                    cmd.Parameters.AddWithValue(x)
-                Next
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    Private Shared Function Chama(f As Object, cMetodo As String, ParamArray aArgs As Object()) As Object
-        Return f.GetType.GetMethod(cMetodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, aArgs)
-    End Function
-
-    Private Shared Function Campo(f As Object, cNome As String) As Object
-        Return f.GetType.GetField(cNome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-    End Function
 
     ''' <summary>Form1 shown (its Load runs) with UnidadePadrao = cUnidade; oTeste runs; the port is freed.</summary>
     Private Shared Sub ComForm(cUnidade As String, oTeste As Action(Of csPrintServerCysania.Form1))
@@ -56,7 +35,7 @@ Public Class csPrintServerCysaniaTests
     ''' <summary>Lets the form's timers run until the rows are out of the queue (at most 20 s).</summary>
     Private Shared Sub EsvaziaFila(ParamArray aRecnos As Object())
         For i = 1 To 420
-            If i < 400 AndAlso CLng(Sql("select count(*) from mxfilcfi where sr_recno = any($1)", aRecnos.Select(Function(x) CInt(x)).ToArray)) = 0 Then i = 400
+            If i < 400 AndAlso CLng(Sql("select count(*) from mxfilcfi where sr_recno = any(@p0)", aRecnos.Select(Function(x) CInt(x)).ToArray)) = 0 Then i = 400
             Application.DoEvents()
             Threading.Thread.Sleep(50)
         Next
@@ -99,10 +78,10 @@ Public Class csPrintServerCysaniaTests
     <Fact>
     Public Sub Job2_PrintsTwoQueuedTicketsInOrderAndEmptiesTheQueue()
         Dim cPrn = "T" & Guid.NewGuid.ToString("N")
-        Dim n1 = Sql("insert into mxfilcfi (cfitxtfil) values ($1) returning sr_recno", "MESA 1 - PIZZA|A|" & cPrn)
-        Dim n2 = Sql("insert into mxfilcfi (cfitxtfil) values ($1) returning sr_recno", "MESA 2 - SUCO|B|" & cPrn)
+        Dim n1 = Sql("insert into mxfilcfi (cfitxtfil) values (@p0) returning sr_recno", "MESA 1 - PIZZA|A|" & cPrn)
+        Dim n2 = Sql("insert into mxfilcfi (cfitxtfil) values (@p0) returning sr_recno", "MESA 2 - SUCO|B|" & cPrn)
         ComForm("127.0.0.1", Sub(f) EsvaziaFila(n1, n2))
-        Assert.Equal(0L, CLng(Sql("select count(*) from mxfilcfi where sr_recno in ($1, $2)", n1, n2)))
+        Assert.Equal(0L, CLng(Sql("select count(*) from mxfilcfi where sr_recno in (@p0, @p1)", n1, n2)))
         Dim cTxt = Impresso(cPrn)
         Assert.InRange(cTxt.IndexOf("MESA 1 - PIZZA"), 0, cTxt.IndexOf("MESA 2 - SUCO") - 1)
     End Sub
@@ -110,7 +89,7 @@ Public Class csPrintServerCysaniaTests
     <Fact>
     Public Sub QueueText_DecodesQuotesCommasAndTime()
         Dim cPrn = "T" & Guid.NewGuid.ToString("N")
-        Dim n1 = Sql("insert into mxfilcfi (cfitxtfil) values ($1) returning sr_recno",
+        Dim n1 = Sql("insert into mxfilcfi (cfitxtfil) values (@p0) returning sr_recno",
                      "X ¨A¨//" & Chr(19) & "B" & Chr(19) & " (select to_char(now(), 'HH24:MI:SS'))|C|" & cPrn)
         ComForm("127.0.0.1", Sub(f) EsvaziaFila(n1))
         Assert.Matches("^X 'A','B' '\d{1,2}:\d{2}:\d{2}[^']*'\n", Impresso(cPrn))
@@ -120,16 +99,16 @@ Public Class csPrintServerCysaniaTests
     Public Sub Job3_PrintsTheBillOfTheNewestOpenOrderAndMarksTheRequestInterno()
         Dim nRpa = CInt(Sql("select coalesce(max(cficodrpa), 0) + 1 from mxrpacfi"))
         Dim nPed = CInt(Sql("select coalesce(max(cficodped), 0) + 10 from mxpedcfi"))
-        Sql("insert into mxrpacfi (cficodrpa, cfistarpa) values ($1, $2)", nRpa, CInt(maxCysania.eStatusRPA.Imprimir))
-        Sql("insert into mxpedcfi (cficodped, cfioriped, cfitpvped, cfistaped, cfirpaped) values ($1, 'M', '1', 'Orçam', $4), ($2, 'C', '1', 'Orçam', $4), ($3, 'M', '1', 'Orcam', $4)",
+        Sql("insert into mxrpacfi (cficodrpa, cfistarpa) values (@p0, @p1)", nRpa, CInt(maxCysania.eStatusRPA.Imprimir))
+        Sql("insert into mxpedcfi (cficodped, cfioriped, cfitpvped, cfistaped, cfirpaped) values (@p0, 'M', '1', 'Orçam', @p3), (@p1, 'C', '1', 'Orçam', @p3), (@p2, 'M', '1', 'Orcam', @p3)",
             nPed, nPed + 2, nPed - 1, nRpa)
         Dim f As New csPrintServerCysania.Form1
         For i = 1 To 20
-            If CInt(Sql("select cfistarpa from mxrpacfi where cficodrpa = $1", nRpa)) <> CInt(maxCysania.eStatusRPA.Imprimir) Then Exit For
+            If CInt(Sql("select cfistarpa from mxrpacfi where cficodrpa = @p0", nRpa)) <> CInt(maxCysania.eStatusRPA.Imprimir) Then Exit For
             Chama(f, "BackgroundWorker3_DoWork", f, Nothing)
         Next
         f.Dispose()
-        Assert.Equal(CInt(maxCysania.eStatusRPA.Interno), CInt(Sql("select cfistarpa from mxrpacfi where cficodrpa = $1", nRpa)))
+        Assert.Equal(CInt(maxCysania.eStatusRPA.Interno), CInt(Sql("select cfistarpa from mxrpacfi where cficodrpa = @p0", nRpa)))
         Assert.Contains("CONTA - Pedido " & nPed & vbLf, Impresso("conta").Replace(vbCrLf, vbLf))
     End Sub
 

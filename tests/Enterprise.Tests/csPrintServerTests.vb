@@ -9,30 +9,19 @@ Imports Xunit
 Public Class csPrintServerTests
     Private Shared ReadOnly oRnd As New Random
 
-    Private Shared Function Exec(cSql As String, ParamArray aValues As Object()) As Object
-        Using oConn As New Npgsql.NpgsqlConnection("Host=127.0.0.1;Port=5432;Database=cs_cardapio;Username=erp;Password=erp"),
-              oCmd As New Npgsql.NpgsqlCommand(cSql, oConn)
-            oConn.Open()
-            For i = 0 To aValues.Length - 1
-                oCmd.Parameters.AddWithValue("p" & i, aValues(i))
-            Next
-            Return oCmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>A store with its settings, a customer and an order with two items; gives the store code.</summary>
     Private Shared Function NovaLoja(Optional cPa4 As String = "") As Integer
         Dim nLoja = oRnd.Next(100000, 999999)
-        Exec("INSERT INTO MXLOJCFI (CFICODLOJ, CFIRAZLOJ, CFIFANLOJ, CFINOMLOJ) VALUES (@p0, 'Loja ' || @p0, 'LOJA' || @p0, 'Loja')", nLoja)
-        Exec("INSERT INTO MXCLICFI (CFICODCLI, CFINOMCLI) VALUES (@p0, 'Cliente ' || @p0)", nLoja)
+        Sql("INSERT INTO MXLOJCFI (CFICODLOJ, CFIRAZLOJ, CFIFANLOJ, CFINOMLOJ) VALUES (@p0, 'Loja ' || @p0, 'LOJA' || @p0, 'Loja')", nLoja)
+        Sql("INSERT INTO MXCLICFI (CFICODCLI, CFINOMCLI) VALUES (@p0, 'Cliente ' || @p0)", nLoja)
         maxCFG.CFIPA4CTR = cPa4 : maxCFG.CFIDCPCTR = 2 : maxCFG.CFINLJCTR = nLoja : maxCFG.CFIUCTCTR = "S" : maxCFG.CFIICFCTR = ""
         Return nLoja
     End Function
 
     Private Shared Function NovoPedido(nLoja As Integer, nCod As Integer, nItens As Integer) As Integer
-        Dim nRecno = CInt(Exec("INSERT INTO MXPEDCFI (CFICODPED, CFINLJPED, CFICLIPED, CFISTAPED, CFIOB1PED) VALUES (@p0, @p1, @p1, 'Reser', 'obs') RETURNING SR_RECNO", nCod, nLoja))
+        Dim nRecno = CInt(Sql("INSERT INTO MXPEDCFI (CFICODPED, CFINLJPED, CFICLIPED, CFISTAPED, CFIOB1PED) VALUES (@p0, @p1, @p1, 'Reser', 'obs') RETURNING SR_RECNO", nCod, nLoja))
         For i = 1 To nItens
-            Exec("INSERT INTO MXITECFI (CFIPEDITE, CFINLJITE, CFIPROITE, CFIDESITE, CFIEMBITE, CFIQTDITE, CFIPRCITE) VALUES (@p0, @p1, @p2, 'Item ' || @p2, 'UN', @p3, 2.5)", nCod, nLoja, "P" & i, CDec(i))
+            Sql("INSERT INTO MXITECFI (CFIPEDITE, CFINLJITE, CFIPROITE, CFIDESITE, CFIEMBITE, CFIQTDITE, CFIPRCITE) VALUES (@p0, @p1, @p2, 'Item ' || @p2, 'UN', @p3, 2.5)", nCod, nLoja, "P" & i, CDec(i))
         Next
         Return nRecno
     End Function
@@ -68,7 +57,7 @@ Public Class csPrintServerTests
         Assert.Contains("ItemEstoque=P2 |", cTxt)
         Assert.Contains("ValSubTotal=7.5 |", cTxt)
         Assert.Contains("[csRelImpPedParam] 1 linha(s)" & vbLf & "lClicsPantanal=False | lImpAssinatura=N | LogoEmpresa=<", cTxt.Replace(vbCrLf, vbLf))
-        Assert.Equal("S", Exec("SELECT CFIIMPPED FROM MXPEDCFI WHERE CFICODPED = 7001 AND CFINLJPED = @p0", nLoja))
+        Assert.Equal("S", Sql("SELECT CFIIMPPED FROM MXPEDCFI WHERE CFICODPED = 7001 AND CFINLJPED = @p0", nLoja))
         Assert.Null(Imprime(Of DAO.csRelImpPedDAO)(NovoPedido(nLoja, 7002, 0)))
     End Sub
 
@@ -111,9 +100,9 @@ Public Class csPrintServerTests
     Public Sub Job3_PackingListOfAnOrderWithCarrierAndDelivery()
         Dim nLoja = NovaLoja()
         Dim nRecno = NovoPedido(nLoja, 7006, 2)
-        Exec("INSERT INTO MXTRACFI (CFICODTRA, CFINOMTRA) VALUES (@p0, 'Transp ' || @p0)", nLoja)
-        Exec("UPDATE MXPEDCFI SET CFITRAPED = @p0 WHERE SR_RECNO = @p1", nLoja, nRecno)
-        Exec("INSERT INTO MXPETCFI (CFICODPET, CFINLJPET, CFITIPPET, CFIPEDPET, CFIDEPPET, CFIDENPET) VALUES (88, @p0, 'PED', 7006, @p0, '2026-12-16')", nLoja)
+        Sql("INSERT INTO MXTRACFI (CFICODTRA, CFINOMTRA) VALUES (@p0, 'Transp ' || @p0)", nLoja)
+        Sql("UPDATE MXPEDCFI SET CFITRAPED = @p0 WHERE SR_RECNO = @p1", nLoja, nRecno)
+        Sql("INSERT INTO MXPETCFI (CFICODPET, CFINLJPET, CFITIPPET, CFIPEDPET, CFIDEPPET, CFIDENPET) VALUES (88, @p0, 'PED', 7006, @p0, '2026-12-16')", nLoja)
         maxCFG.CFIIVRCTR = "S"
         Dim cTxt = Imprime(Of DAO.csRelImpRomDAO)(nRecno)
 
@@ -126,10 +115,10 @@ Public Class csPrintServerTests
     <Fact>
     Public Sub Job4_SeparationSlipOfADeliveryWithItsItemsUnderTheSourceNamesOfTheLayout()
         Dim nLoja = NovaLoja()
-        Exec("INSERT INTO MXREPCFI (CFICODREP, CFINOMREP) VALUES (@p0, 'Rep')", nLoja)
-        Dim nRecno = CInt(Exec("INSERT INTO MXPETCFI (CFICODPET, CFINLJPET, CFITIPPET, CFIPEDPET, CFINCLPET, CFISTAPET, CFIDEPPET, CFIREPPET, CFIDTEPET, CFIOB1PET) VALUES (501, @p0, 'PED', 7007, 'Maria', 'Entre', @p0, @p0, '2026-12-14', 'Ligar') RETURNING SR_RECNO", nLoja))
+        Sql("INSERT INTO MXREPCFI (CFICODREP, CFINOMREP) VALUES (@p0, 'Rep')", nLoja)
+        Dim nRecno = CInt(Sql("INSERT INTO MXPETCFI (CFICODPET, CFINLJPET, CFITIPPET, CFIPEDPET, CFINCLPET, CFISTAPET, CFIDEPPET, CFIREPPET, CFIDTEPET, CFIOB1PET) VALUES (501, @p0, 'PED', 7007, 'Maria', 'Entre', @p0, @p0, '2026-12-14', 'Ligar') RETURNING SR_RECNO", nLoja))
         For Each a In {New Object() {"P1", 3D, 0D}, New Object() {"P2", 2D, 0D}, New Object() {"P3", 1D, 1D}}
-            Exec("INSERT INTO MXIPECFI (CFIPETIPE, CFINLJIPE, CFIPROIPE, CFIDESIPE, CFIEMBIPE, CFIPRCIPE, CFIQTPIPE, CFIQTDIPE, CFIQENIPE, CFIQTRIPE) VALUES (501, @p0, @p1, 'Item', 'UN', 4, @p2, 9, @p2, @p3)", nLoja, a(0), a(1), a(2))
+            Sql("INSERT INTO MXIPECFI (CFIPETIPE, CFINLJIPE, CFIPROIPE, CFIDESIPE, CFIEMBIPE, CFIPRCIPE, CFIQTPIPE, CFIQTDIPE, CFIQENIPE, CFIQTRIPE) VALUES (501, @p0, @p1, 'Item', 'UN', 4, @p2, 9, @p2, @p3)", nLoja, a(0), a(1), a(2))
         Next
         Dim cTxt = Imprime(Of DAO.csRelImpPedEntregaDAO)(nRecno)
 
@@ -140,14 +129,14 @@ Public Class csPrintServerTests
         Assert.Contains("CFIDESTES=NAO DEFINIDO | CFIDESIPE=Item | CFIQTPIPE=3 | CFIPRCIPE=4 | CFIEMBIPE=UN | PET_COD=501 | LOCAL_ESTOQUE= | PET_QTD_ENTREGA=3 | CFIPROIPE=" & vbLf, cTxt.Replace(vbCrLf, vbLf))
         Assert.Contains($"DEPOSITO=LOJA{nLoja}({nLoja}) |", cTxt)
         Assert.Contains("OBSERVACAO=Ligar\n | PETVLR=20" & vbLf, cTxt.Replace(vbCrLf, vbLf))
-        Assert.Equal("ViaSeparacao", Exec("SELECT CFIIMPPET FROM MXPETCFI WHERE SR_RECNO = @p0", nRecno))
+        Assert.Equal("ViaSeparacao", Sql("SELECT CFIIMPPET FROM MXPETCFI WHERE SR_RECNO = @p0", nRecno))
     End Sub
 
     <Fact>
     Public Sub Job5_TransferPrintWithItemsAndTheReprintMarkAfterTheFirstPrint()
         Dim nLoja = NovaLoja()
-        Dim nRecno = CInt(Exec("INSERT INTO MXTRFCFI (CFICODTRF, CFINLJTRF, CFIDATTRF, CFISTATRF, CFILOJTRF, CFIOB1TRF, CFIOB2TRF) VALUES (125, @p0, '2026-12-14', 'SOK', @p0, 'A', 'B') RETURNING SR_RECNO", nLoja))
-        Exec("INSERT INTO MXITFCFI (CFICODITF, CFINLJITF, CFIPROITF, CFIDESITF, CFIQTDITF, CFIEMBITF, CFIPRCITF) VALUES (125, @p0, 'P1', 'Item', 4, 'UN', 2.5)", nLoja)
+        Dim nRecno = CInt(Sql("INSERT INTO MXTRFCFI (CFICODTRF, CFINLJTRF, CFIDATTRF, CFISTATRF, CFILOJTRF, CFIOB1TRF, CFIOB2TRF) VALUES (125, @p0, '2026-12-14', 'SOK', @p0, 'A', 'B') RETURNING SR_RECNO", nLoja))
+        Sql("INSERT INTO MXITFCFI (CFICODITF, CFINLJITF, CFIPROITF, CFIDESITF, CFIQTDITF, CFIEMBITF, CFIPRCITF) VALUES (125, @p0, 'P1', 'Item', 4, 'UN', 2.5)", nLoja)
         Dim cTxt = Imprime(Of DAO.csRelImpressaoTransferenciaDAO)(nRecno)
 
         Assert.Contains("Relatorio: csRelTrfImpressaoTransferenciasProc.rdlc", cTxt)

@@ -11,28 +11,12 @@ Imports Xunit
 ' 008's web-service and back-office services (issues 10-12), each job run through the service class
 ' as frmMain makes it, on rows and service files each test makes (ids of its own).
 Public Class jalteZoServicesTests
-    Private Const CONN As String = "Host=127.0.0.1;Port=5432;Database=cs_cardapio;Username=erp;Password=erp"
     Private Shared ReadOnly oRnd As New Random()
     Private ReadOnly nBase As Integer = 700000 + oRnd.Next(0, 90000) * 10
 
     Public Sub New()
         Call New maxCFG().StartCFG()
     End Sub
-
-    Private Shared Function Sql(cSql As String, ParamArray aValues As Object()) As Object
-        Using cn As New NpgsqlConnection(CONN), cmd As New NpgsqlCommand(cSql, cn)
-            For i = 0 To aValues.Length - 1
-                cmd.Parameters.AddWithValue("p" & i, aValues(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    ''' <summary>Calls a (private) member of a service as its timer or button would.</summary>
-    Private Shared Function Chama(o As Object, cMetodo As String, ParamArray aArgs As Object()) As Object
-        Return o.GetType().GetMethod(cMetodo, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(o, aArgs)
-    End Function
 
     Private Shared Sub Arquivo(cServico As String, cNome As String, cTexto As String)
         Dim c = Path.Combine(maxServicoWeb.Pasta(cServico), cNome)
@@ -144,23 +128,6 @@ Public Class jalteZoServicesTests
         Assert.Equal(CObj(1L), Sql("SELECT COUNT(*) FROM MXPEDCFI WHERE CFIORIPED = 'P' AND CFISEUPED = @p0", nPed.ToString))
         Assert.Single(Enviado("PLOM", "ack", """id"": " & (nBase + 1)))
     End Sub
-    Private Shared Function Remoto(cSql As String, ParamArray aValues As Object()) As Object
-        Using cn As New NpgsqlConnection(CONN.Replace("cs_cardapio", "cs_replica")), cmd As New NpgsqlCommand(cSql, cn)
-            For i = 0 To aValues.Length - 1
-                cmd.Parameters.AddWithValue("p" & i, aValues(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    ''' <summary>A (private) field of a service, or a control of a form.</summary>
-    Private Shared Function Campo(o As Object, cNome As String) As Object
-        Const F = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-        Dim p = o.GetType().GetProperty(cNome, F)
-        Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(cNome, F).GetValue(o))
-    End Function
-
     <Fact>
     Public Sub Replicacao_InsertUpdateDeleteReachTheRemoteDatabase_SettingsFormSavesTheAddress()
         GetType(csIFood).Assembly.GetType("jalteZo.Main").GetField("mxCFG").SetValue(Nothing, New maxCFG)
@@ -174,8 +141,8 @@ Public Class jalteZoServicesTests
 
         Sql("DELETE FROM MXDICCFI WHERE CFINOMDIC IN ('CFICODLIS', 'CFIDESLIS', 'CFIPRCLIS', 'CFIESPLIS')")
         Sql("INSERT INTO MXDICCFI (CFINOMDIC, CFIDESDIC, CFITIPDIC, CFITAMDIC, CFIDECDIC, CFISTADIC) VALUES ('CFICODLIS', 'Código', 'C', 9, 0, '2'), ('CFIDESLIS', 'Descrição', 'C', 60, 0, '2'), ('CFIPRCLIS', 'Preço', 'N', 12, 2, '2'), ('CFIESPLIS', 'Especificação', 'M', 10, 0, '2')")
-        Remoto("DELETE FROM MXCFGCFI WHERE CFICMPCFG = 'CFIURPCFG'")
-        Remoto("INSERT INTO MXCFGCFI (CFICMPCFG, CFIVALCFG) VALUES ('CFIURPCFG', 'N')")
+        SqlEm("cs_replica", "DELETE FROM MXCFGCFI WHERE CFICMPCFG = 'CFIURPCFG'")
+        SqlEm("cs_replica", "INSERT INTO MXCFGCFI (CFICMPCFG, CFIVALCFG) VALUES ('CFIURPCFG', 'N')")
         Dim o As New csReplicacaoDados(Dono())
         Chama(o, "bwAux_DoWork", Nothing, Nothing)
         o.IniciarProcesso()
@@ -185,15 +152,15 @@ Public Class jalteZoServicesTests
 
         Chama(o, "Execute", Campo(o, "oRP"))
 
-        Assert.Equal(CObj("UM|10"), Remoto("SELECT CFIDESLIS || '|' || CFIPRCLIS FROM MXLISCFI WHERE ID = @p0", nId1))
-        Assert.Equal(CObj("DOIS"), Remoto("SELECT CFIDESLIS FROM MXLISCFI WHERE ID = @p0", nId2))
+        Assert.Equal(CObj("UM|10"), SqlEm("cs_replica", "SELECT CFIDESLIS || '|' || CFIPRCLIS FROM MXLISCFI WHERE ID = @p0", nId1))
+        Assert.Equal(CObj("DOIS"), SqlEm("cs_replica", "SELECT CFIDESLIS FROM MXLISCFI WHERE ID = @p0", nId2))
 
         Sql("UPDATE MXLISCFI SET CFIDESLIS = 'UM NOVO', CFIPRCLIS = 11.5 WHERE ID = @p0", nId1)
         Sql("DELETE FROM MXLISCFI WHERE ID = @p0", nId2)
         Chama(o, "Execute", Campo(o, "oRP"))
 
-        Assert.Equal(CObj("UM NOVO|11.5"), Remoto("SELECT CFIDESLIS || '|' || CFIPRCLIS FROM MXLISCFI WHERE ID = @p0", nId1))
-        Assert.Equal(CObj(0L), Remoto("SELECT COUNT(*) FROM MXLISCFI WHERE ID = @p0", nId2))
+        Assert.Equal(CObj("UM NOVO|11.5"), SqlEm("cs_replica", "SELECT CFIDESLIS || '|' || CFIPRCLIS FROM MXLISCFI WHERE ID = @p0", nId1))
+        Assert.Equal(CObj(0L), SqlEm("cs_replica", "SELECT COUNT(*) FROM MXLISCFI WHERE ID = @p0", nId2))
         Assert.Equal(CObj("D,I,U|P"), Sql("SELECT STRING_AGG(DISTINCT CFIOPERPL, ',') || '|' || STRING_AGG(DISTINCT CFISTARPL, ',') FROM MXRPLCFI WHERE CFITABRPL = 'MXLISCFI' AND CFIKEYRPL IN (@p0, @p1)", nId1.ToString, nId2.ToString))
     End Sub
 
@@ -204,9 +171,9 @@ Public Class jalteZoServicesTests
         ' The job reads CFIESPLIS of every MXLISCFI row it sends, so the dictionary lists it too.
         Sql("DELETE FROM MXDICCFI WHERE CFINOMDIC IN ('CFICODLIS', 'CFIPR1LIS', 'CFIESPLIS')")
         Sql("INSERT INTO MXDICCFI (CFINOMDIC, CFIDESDIC, CFITIPDIC, CFITAMDIC, CFIDECDIC, CFISTADIC) VALUES ('CFICODLIS', 'Código', 'C', 9, 0, '2'), ('CFIPR1LIS', 'Preço 2', 'N', 12, 2, '2'), ('CFIESPLIS', 'Especificação', 'M', 10, 0, '2')")
-        Remoto("DELETE FROM MXCFGCFI WHERE CFICMPCFG = 'CFIURPCFG'")
-        Remoto("INSERT INTO MXCFGCFI (CFICMPCFG, CFIVALCFG) VALUES ('CFIURPCFG', 'N')")
-        Remoto("ALTER TABLE MXLISCFI DROP COLUMN IF EXISTS CFIPR1LIS")
+        SqlEm("cs_replica", "DELETE FROM MXCFGCFI WHERE CFICMPCFG = 'CFIURPCFG'")
+        SqlEm("cs_replica", "INSERT INTO MXCFGCFI (CFICMPCFG, CFIVALCFG) VALUES ('CFIURPCFG', 'N')")
+        SqlEm("cs_replica", "ALTER TABLE MXLISCFI DROP COLUMN IF EXISTS CFIPR1LIS")
         Dim o As New csReplicacaoDados(Dono())
         Chama(o, "bwAux_DoWork", Nothing, Nothing)
         o.IniciarProcesso()
@@ -218,7 +185,7 @@ Public Class jalteZoServicesTests
             Chama(o, "Execute", Campo(o, "oRP"))
         Next
 
-        Assert.Equal(CObj("numeric|7.50"), Remoto("SELECT (SELECT data_type FROM information_schema.columns WHERE table_name = 'mxliscfi' AND column_name = 'cfipr1lis') || '|' || CFIPR1LIS FROM MXLISCFI WHERE ID = @p0", nId))
+        Assert.Equal(CObj("numeric|7.50"), SqlEm("cs_replica", "SELECT (SELECT data_type FROM information_schema.columns WHERE table_name = 'mxliscfi' AND column_name = 'cfipr1lis') || '|' || CFIPR1LIS FROM MXLISCFI WHERE ID = @p0", nId))
     End Sub
 
     <Fact>

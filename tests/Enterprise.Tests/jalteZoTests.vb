@@ -12,22 +12,11 @@ Imports Xunit
 ' take the print queue MXFILCFI, so they run in 005's collection, one at a time.
 <Collection("PrintServerCysania")>
 Public Class jalteZoTests
-    Private Const CONN As String = "Host=127.0.0.1;Port=5432;Database=cs_cardapio;Username=erp;Password=erp"
     Private ReadOnly nBase As Integer = 900000 + New Random().Next(0, 9000) * 10
 
     Public Sub New()
         Call New maxCFG().StartCFG()
     End Sub
-
-    Private Shared Function Sql(cSql As String, ParamArray aValues As Object()) As Object
-        Using cn As New NpgsqlConnection(CONN), cmd As New NpgsqlCommand(cSql, cn)
-            For i = 0 To aValues.Length - 1
-                cmd.Parameters.AddWithValue("p" & i, aValues(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     ''' <summary>Keeps the window's messages (and so the services' timers) going until lDone or 20 s.</summary>
     Private Shared Function Espera(lDone As Func(Of Boolean)) As Boolean

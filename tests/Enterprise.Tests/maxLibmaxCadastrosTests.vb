@@ -5,20 +5,9 @@ Imports Xunit
 
 ' 009: AtualizaIndicante.ProcessaIndicante on rows each test makes (a CPF and customer codes of its own).
 Public Class maxLibmaxCadastrosTests
-    Private Const CONN As String = "Host=127.0.0.1;Port=5432;Database=cs_cardapio;Username=erp;Password=erp"
     Private Shared ReadOnly oRnd As New Random()
     Private ReadOnly cCpf As String = oRnd.Next(100000, 999999).ToString & oRnd.Next(10000, 99999).ToString
     Private ReadOnly nBase As Integer = 500000 + oRnd.Next(0, 40000) * 10
-
-    Private Shared Function Sql(cSql As String, ParamArray aValues As Object()) As Object
-        Using cn As New NpgsqlConnection(CONN), cmd As New NpgsqlCommand(cSql, cn)
-            For i = 0 To aValues.Length - 1
-                cmd.Parameters.AddWithValue("p" & i, aValues(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Private Function Run(nEvent As dbEvent, cCpfPin As String, nCodCli As Integer, Optional nAnterior As Integer = 0) As Boolean
         Call New maxUtilitarios.Componentes.Configuracoes.maxCFG().StartCFG()
