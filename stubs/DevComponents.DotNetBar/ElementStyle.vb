@@ -14,7 +14,7 @@ Namespace DevComponents.DotNetBar
         Public Property BackColor2 As New ColorEx
         Public Property Border As eBorderType
         Public Property BorderColor As New ColorEx
-        Public Property BorderSide As eBorderSide = eBorderSide.All
+        Public Property BorderSide As eBorderSide
         Public Property BorderDashStyle As Drawing.Drawing2D.DashStyle
         Public Property Font As Drawing.Font
         Public Property ForeColor As New ColorEx

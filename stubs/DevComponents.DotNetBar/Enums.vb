@@ -2,7 +2,6 @@
 Namespace DevComponents.DotNetBar
     Public Enum eCornerType
         Square
-        Rounded
     End Enum
 
     Public Enum eColorSchemePart
@@ -27,12 +26,7 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eBorderSide
-        None = 0
-        Left = 1
-        Right = 2
-        Top = 4
-        Bottom = 8
-        All = 15
+        None
     End Enum
 
     Public Enum eDotNetBarStyle
@@ -50,7 +44,6 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eShortcut
-        None
         F2
     End Enum
 End Namespace

@@ -1,8 +1,6 @@
 ' Stand-in for Devart.Data.PostgreSql.PgSqlDataReader: reads through an Npgsql data reader.
 Namespace Devart.Data.PostgreSql
     Public Class PgSqlDataReader
-        Implements IDisposable
-
         Private ReadOnly _reader As Npgsql.NpgsqlDataReader
 
         Public Sub New(reader As Npgsql.NpgsqlDataReader)
@@ -12,18 +10,6 @@ Namespace Devart.Data.PostgreSql
         Default Public ReadOnly Property Item(name As String) As Object
             Get
                 Return _reader(name)
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ordinal As Integer) As Object
-            Get
-                Return _reader(ordinal)
-            End Get
-        End Property
-
-        Public ReadOnly Property FieldCount As Integer
-            Get
-                Return _reader.FieldCount
             End Get
         End Property
 
@@ -39,20 +25,8 @@ Namespace Devart.Data.PostgreSql
             Return -1
         End Function
 
-        Public Function GetName(ordinal As Integer) As String
-            Return _reader.GetName(ordinal)
-        End Function
-
-        Public Function IsDBNull(ordinal As Integer) As Boolean
-            Return _reader.IsDBNull(ordinal)
-        End Function
-
         Public Sub Close()
             _reader.Close()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            _reader.Dispose()
         End Sub
     End Class
 End Namespace

@@ -6,8 +6,6 @@ Imports System.Windows.Forms
 
 Namespace Tulpep.NotificationWindow
     Public Class PopupNotifier
-        Implements IDisposable
-
         Public Property TitleText As String = ""
         Public Property ContentText As String = ""
         Public Property IsRightToLeft As Boolean
@@ -30,9 +28,6 @@ Namespace Tulpep.NotificationWindow
             Dim cDir = If(System.Configuration.ConfigurationManager.AppSettings("PastaNotificacoes"), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "notificacoes"))
             IO.Directory.CreateDirectory(cDir)
             IO.File.AppendAllText(IO.Path.Combine(cDir, "popup.txt"), $"{Now:yyyy-MM-dd HH:mm:ss} {TitleText}{vbCrLf}{ContentText}{vbCrLf}")
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 End Namespace

@@ -5,14 +5,12 @@
 ' polled again.
 Imports System.IO
 Imports System.Windows.Forms
-Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 Imports maxUtilitarios
 
 Namespace maxLib
     Partial Public Class csCysaniaIfood
         Private Const SERVICO As String = "IFOOD"
-        Private ReadOnly edLog As TextBox
 
         Public Property MerchantId As String
         Public Property UserName As String
@@ -20,7 +18,6 @@ Namespace maxLib
         Public Property AcessToken As String
 
         Public Sub New(edLog As TextBox)
-            Me.edLog = edLog
         End Sub
 
         Public Function retornaToken(Optional oArg As Object = Nothing) As Token
@@ -31,12 +28,7 @@ Namespace maxLib
         Public Function retornaEventos() As List(Of Evento)
             Dim aEventos As List(Of Evento) = maxServicoWeb.Ler(Of List(Of Evento))(SERVICO, "events.json")
             If aEventos Is Nothing Then Return Nothing
-            Dim aAck As New HashSet(Of String)
-            For Each cArq In maxServicoWeb.Enviados(SERVICO, "acknowledgment")
-                For Each o In JsonConvert.DeserializeObject(Of List(Of Confirmacao))(File.ReadAllText(cArq))
-                    aAck.Add(o.id)
-                Next
-            Next
+            Dim aAck = maxServicoWeb.IdsEnviados(SERVICO, "acknowledgment")
             Return aEventos.Where(Function(x) Not aAck.Contains(x.id)).ToList
         End Function
 

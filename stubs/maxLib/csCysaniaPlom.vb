@@ -4,14 +4,12 @@
 ' subfolder, and an acknowledged polling event is not returned again.
 Imports System.IO
 Imports System.Windows.Forms
-Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 Imports maxUtilitarios
 
 Namespace maxLib
     Partial Public Class csCysaniaPlom
         Private Const SERVICO As String = "PLOM"
-        Private ReadOnly edLog As TextBox
 
         Public Property cEmail As String
         Public Property cSenha As String
@@ -19,7 +17,6 @@ Namespace maxLib
         Public Property nPedidoId As Integer
 
         Public Sub New(edLog As TextBox)
-            Me.edLog = edLog
         End Sub
 
         Public Function retornaToken(Optional oArg As Object = Nothing) As String
@@ -31,11 +28,8 @@ Namespace maxLib
         Public Function retornaPolling(nAmbiente As Integer) As List(Of RetornoPolling)
             Dim aPolling As List(Of RetornoPolling) = maxServicoWeb.Ler(Of List(Of RetornoPolling))(SERVICO, "polling.json")
             If aPolling Is Nothing Then Return Nothing
-            Dim aAck As New HashSet(Of Long)
-            For Each cArq In maxServicoWeb.Enviados(SERVICO, "ack")
-                aAck.Add(JObject.Parse(File.ReadAllText(cArq))("id").Value(Of Long))
-            Next
-            Return aPolling.Where(Function(x) Not aAck.Contains(x.id)).ToList
+            Dim aAck = maxServicoWeb.IdsEnviados(SERVICO, "ack")
+            Return aPolling.Where(Function(x) Not aAck.Contains(x.id.ToString)).ToList
         End Function
 
         Public Function retornaPedido(nPedidoId As Integer, nAmbiente As Integer) As Pedido_Plom

@@ -23,5 +23,11 @@ Namespace maxLib
             End Using
             Return hVal
         End Function
+
+        ''' <summary>Setting cNome of hVal; cDef when it is missing or empty.</summary>
+        Function Valor(hVal As Dictionary(Of String, String), cNome As String, Optional cDef As String = "") As String
+            Dim c As String = Nothing
+            Return If(hVal IsNot Nothing AndAlso hVal.TryGetValue(cNome, c) AndAlso c <> "", c, cDef)
+        End Function
     End Module
 End Namespace

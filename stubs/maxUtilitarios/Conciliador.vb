@@ -57,9 +57,8 @@ Namespace maxUtilitarios
 
         ''' <summary>Posts new sales; the answer is a JSON array with the id given to each.</summary>
         Public Function Enviar(cData As String, aRegistros As RegistroConciliador(), cMetodo As String) As String
-            Dim cErro As String = maxServicoWeb.Erro(SERVICO, "envio")
+            Dim cErro As String = maxServicoWeb.Enviar(SERVICO, "envio", New With {.data = cData, .metodo = cMetodo, .registros = aRegistros})
             If cErro <> "" Then Return cErro
-            maxServicoWeb.Gravar(SERVICO, "envio", New With {.data = cData, .metodo = cMetodo, .registros = aRegistros})
             Directory.CreateDirectory(Path.GetDirectoryName(Registro("x")))
             Dim aRet As New JArray
             For Each oReg In aRegistros
@@ -72,18 +71,13 @@ Namespace maxUtilitarios
 
         ''' <summary>"" when the service took the change.</summary>
         Public Function Update(cReferencia As String, aRegistros As RegistroConciliador()) As String
-            Dim cErro As String = maxServicoWeb.Erro(SERVICO, "alteracao")
-            If cErro = "" Then maxServicoWeb.Gravar(SERVICO, "alteracao", New With {.referencia = cReferencia, .registros = aRegistros})
-            Return cErro
+            Return maxServicoWeb.Enviar(SERVICO, "alteracao", New With {.referencia = cReferencia, .registros = aRegistros})
         End Function
 
         ''' <summary>"" when the service took the cancellation.</summary>
         Public Function Cancel(cReferencia As String) As String
-            Dim cErro As String = maxServicoWeb.Erro(SERVICO, "cancelamento")
-            If cErro = "" Then
-                maxServicoWeb.Gravar(SERVICO, "cancelamento", New With {.referencia = cReferencia})
-                File.Delete(Registro(cReferencia))
-            End If
+            Dim cErro As String = maxServicoWeb.Enviar(SERVICO, "cancelamento", New With {.referencia = cReferencia})
+            If cErro = "" Then File.Delete(Registro(cReferencia))
             Return cErro
         End Function
 
@@ -91,19 +85,14 @@ Namespace maxUtilitarios
         Public Function getBaixaPagamentos(cDatIni As String, cDatFim As String, nLoja As Object) As RegistroBaixaPagamentos()
             Dim aBaixas As List(Of RegistroBaixaPagamentos) = maxServicoWeb.Ler(Of List(Of RegistroBaixaPagamentos))(SERVICO, "baixas.json")
             If aBaixas Is Nothing Then Return Nothing
-            Dim hInformadas As New HashSet(Of Long)
-            For Each cArq In maxServicoWeb.Enviados(SERVICO, "status_baixa")
-                hInformadas.Add(JObject.Parse(File.ReadAllText(cArq))("parcelaId").Value(Of Long))
-            Next
-            Return aBaixas.Where(Function(b) b.unidadeNegocioId = CInt(nLoja) AndAlso Not hInformadas.Contains(b.parcelaId) AndAlso
+            Dim hInformadas = maxServicoWeb.IdsEnviados(SERVICO, "status_baixa")
+            Return aBaixas.Where(Function(b) b.unidadeNegocioId = CInt(nLoja) AndAlso Not hInformadas.Contains(b.parcelaId.ToString) AndAlso
                                      b.dataRecebimento.ToString("yyyy-MM-dd") >= cDatIni AndAlso b.dataRecebimento.ToString("yyyy-MM-dd") <= cDatFim).ToArray
         End Function
 
         ''' <summary>Tells the service an instalment was settled (1) or not found (2); "" when taken.</summary>
         Public Function setStatusBaixaPagamentos(cParcelaId As String, nStatus As Integer) As String
-            Dim cErro As String = maxServicoWeb.Erro(SERVICO, "status_baixa")
-            If cErro = "" Then maxServicoWeb.Gravar(SERVICO, "status_baixa", New With {.parcelaId = CLng(cParcelaId), .status = nStatus})
-            Return cErro
+            Return maxServicoWeb.Enviar(SERVICO, "status_baixa", New With {.parcelaId = CLng(cParcelaId), .status = nStatus})
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose

@@ -4,6 +4,7 @@
 ' into its "enviados" subfolder.
 Imports System.IO
 Imports Newtonsoft.Json
+Imports Newtonsoft.Json.Linq
 
 Namespace maxUtilitarios
     Public NotInheritable Class maxServicoWeb
@@ -16,11 +17,16 @@ Namespace maxUtilitarios
             Return c
         End Function
 
+        ''' <summary>The text of the service's file, Nothing when there is none.</summary>
+        Public Shared Function Texto(cServico As String, cArquivo As String) As String
+            Dim c As String = Path.Combine(Pasta(cServico), cArquivo)
+            Return If(File.Exists(c), File.ReadAllText(c), Nothing)
+        End Function
+
         ''' <summary>The service's answer kept in the file, or Nothing when there is none.</summary>
         Public Shared Function Ler(Of T)(cServico As String, cArquivo As String) As T
-            Dim c As String = Path.Combine(Pasta(cServico), cArquivo)
-            If Not File.Exists(c) Then Return Nothing
-            Return JsonConvert.DeserializeObject(Of T)(File.ReadAllText(c))
+            Dim c As String = Texto(cServico, cArquivo)
+            Return If(c Is Nothing, Nothing, JsonConvert.DeserializeObject(Of T)(c))
         End Function
 
         ''' <summary>Writes what the code sends, one file per call; returns its path.</summary>
@@ -34,8 +40,14 @@ Namespace maxUtilitarios
 
         ''' <summary>The service's refusal of an operation: the text of erros/<operacao>.txt, "" when absent.</summary>
         Public Shared Function Erro(cServico As String, cOperacao As String) As String
-            Dim c As String = Path.Combine(Pasta(cServico), "erros", cOperacao & ".txt")
-            Return If(File.Exists(c), File.ReadAllText(c).Trim, "")
+            Return If(Texto(cServico, Path.Combine("erros", cOperacao & ".txt")), "").Trim
+        End Function
+
+        ''' <summary>Sends oDado as operation cOperacao unless the service refuses it; returns the refusal, "" when sent.</summary>
+        Public Shared Function Enviar(cServico As String, cOperacao As String, oDado As Object) As String
+            Dim cErro As String = Erro(cServico, cOperacao)
+            If cErro = "" Then Gravar(cServico, cOperacao, oDado)
+            Return cErro
         End Function
 
         ''' <summary>The names of what was sent under cNome (e.g. acknowledged ids), oldest first.</summary>
@@ -43,6 +55,18 @@ Namespace maxUtilitarios
             Dim cDir As String = Path.Combine(Pasta(cServico), "enviados")
             If Not Directory.Exists(cDir) Then Return {}
             Return Directory.GetFiles(cDir, "*_" & cNome & ".*").OrderBy(Function(x) x).ToArray
+        End Function
+
+        ''' <summary>The first value (e.g. the id) of each object sent under cNome, one object or a list of them per file.</summary>
+        Public Shared Function IdsEnviados(cServico As String, cNome As String) As HashSet(Of String)
+            Dim hIds As New HashSet(Of String)
+            For Each cArq In Enviados(cServico, cNome)
+                Dim o = JToken.Parse(File.ReadAllText(cArq))
+                For Each x As JObject In If(TypeOf o Is JArray, o, New JArray(o))
+                    hIds.Add(x.Properties.First.Value.ToString)
+                Next
+            Next
+            Return hIds
         End Function
     End Class
 End Namespace

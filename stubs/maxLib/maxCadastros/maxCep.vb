@@ -14,8 +14,8 @@ Namespace maxLib.maxCadastros
 
             ''' <summary>The address in one line: "street, number, complement - district - city/UF - CEP".</summary>
             Public Function toFormat() As String
-                Dim cRua = String.Join(", ", {Logradouro, Numero, Complemento}.Where(Function(c) Not String.IsNullOrWhiteSpace(c)).Select(Function(c) c.Trim))
-                Return String.Join(" - ", {cRua, Bairro, String.Join("/", {Cidade, UF}.Where(Function(c) Not String.IsNullOrWhiteSpace(c)).Select(Function(c) c.Trim)), CEP}.Where(Function(c) Not String.IsNullOrWhiteSpace(c)).Select(Function(c) c.Trim))
+                Dim f = Function(cSep As String, a As String()) String.Join(cSep, a.Where(Function(c) Not String.IsNullOrWhiteSpace(c)).Select(Function(c) c.Trim))
+                Return f(" - ", {f(", ", {Logradouro, Numero, Complemento}), Bairro, f("/", {Cidade, UF}), CEP})
             End Function
 
             Public Sub Dispose() Implements IDisposable.Dispose

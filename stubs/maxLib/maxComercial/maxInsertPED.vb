@@ -43,7 +43,7 @@ Namespace maxLib.maxComercial
                     nEst = Convert.ToDecimal(cmd.ExecuteScalar())
                 End Using
                 If CDec(oRow("CFIQTDITE")) > nEst Then
-                    aCheck.Add(New maxProdutos.maxEstoque.sCheck With {.cProduto = oRow("CFIPROITE").ToString.Trim, .nQuantidade = CDec(oRow("CFIQTDITE")), .nEstoque = nEst})
+                    aCheck.Add(New maxProdutos.maxEstoque.sCheck With {.cProduto = oRow("CFIPROITE").ToString.Trim})
                     oRet.mxValido = False
                     oRet.mxMensagem2 &= String.Format("Produto {0}: pedido {1}, estoque {2}", oRow("CFIPROITE").ToString.Trim, oRow("CFIQTDITE"), nEst) & vbCrLf
                 End If

@@ -16,12 +16,11 @@ Namespace maxLib.maxComercial
                 End Using
                 If dt.Rows.Count = 0 Then Continue For
                 Dim cId As String = dt.Rows(0)("CFISEUPED").ToString.Trim
-                Dim cErro As String = maxServicoWeb.Erro("MAGENTO", "status_fatura")
+                Dim cErro As String = maxServicoWeb.Enviar("MAGENTO", "status_fatura", New With {.id = cId, .status = "complete", .nota = dt.Rows(0)("CFINUMNOT")})
                 If cErro <> "" Then
                     aMsg.Add(String.Format("Falha no envio do status da venda {0} - {1}", cId, cErro))
                     Continue For
                 End If
-                maxServicoWeb.Gravar("MAGENTO", "status_fatura", New With {.id = cId, .status = "complete", .nota = dt.Rows(0)("CFINUMNOT")})
                 Using cmd = oConn.NewCommand("UPDATE MXNOTCFI SET CFIAECNOT = 'S' WHERE SR_RECNO = @r")
                     cmd.Parameters.AddWithValue("r", nRecno)
                     cmd.ExecuteNonQuery()

@@ -47,10 +47,16 @@ Namespace maxLib.maxComercial
 
         ''' <summary>Print confirmation of an order: marks CFIIMPPED 'S' for the order of the URL (CFICODPED, CFINLJPED).</summary>
         Public Shared Function pedAtuStatusImpressao(cURL As String) As Boolean
-            Using oConn As New maxConexao(eConnection.Default, NameOf(pedAtuStatusImpressao)),
-                  cmd = oConn.NewCommand("UPDATE MXPEDCFI SET CFIIMPPED = 'S' WHERE CFICODPED = @cod AND CFINLJPED = @nlj")
-                cmd.Parameters.AddWithValue("cod", CDec(maxUtilitarios.Extensoes.maxConv.GetURLValue(cURL, "CFICODPED")))
-                cmd.Parameters.AddWithValue("nlj", CDec(maxUtilitarios.Extensoes.maxConv.GetURLValue(cURL, "CFINLJPED")))
+            Return Confirma("UPDATE MXPEDCFI SET CFIIMPPED = 'S' WHERE CFICODPED = @p0 AND CFINLJPED = @p1",
+                            CDec(maxUtilitarios.Extensoes.maxConv.GetURLValue(cURL, "CFICODPED")), CDec(maxUtilitarios.Extensoes.maxConv.GetURLValue(cURL, "CFINLJPED")))
+        End Function
+
+        ''' <summary>A print confirmation: runs cSql (values @p0, @p1, ...) on its own connection; True when it marked a row.</summary>
+        Friend Shared Function Confirma(cSql As String, ParamArray aValores As Object()) As Boolean
+            Using oConn As New maxConexao(eConnection.Default, NameOf(Confirma)), cmd = oConn.NewCommand(cSql)
+                For i = 0 To aValores.Length - 1
+                    cmd.Parameters.AddWithValue("p" & i, aValores(i))
+                Next
                 Return cmd.ExecuteNonQuery() > 0
             End Using
         End Function

@@ -55,8 +55,7 @@ Namespace maxLib.maxComercial
             End Function
 
             Public Function pgmDefVars(cVar As String) As String
-                Dim c As String = Nothing
-                Return If(mxValores IsNot Nothing AndAlso mxValores.TryGetValue(cVar, c), c, "")
+                Return maxCUN.Valor(mxValores, cVar)
             End Function
         End Class
     End Class

@@ -36,12 +36,8 @@ Namespace maxLib.maxComercial
 
         ''' <summary>Print confirmation: records the printed copy (PETFLAG of the URL) in CFIIMPPET of the delivery order RECNO.</summary>
         Public Function petGravaImp(cURL As String) As Boolean
-            Using oConn As New maxUtilitarios.Componentes.BancoDados.maxConexao(maxUtilitarios.Componentes.BancoDados.eConnection.Default, NameOf(petGravaImp)),
-                  cmd = oConn.NewCommand("UPDATE MXPETCFI SET CFIIMPPET = @flag WHERE SR_RECNO = @rec")
-                cmd.Parameters.AddWithValue("flag", maxUtilitarios.Extensoes.maxConv.GetURLValue(cURL, "PETFLAG"))
-                cmd.Parameters.AddWithValue("rec", CInt(maxUtilitarios.Extensoes.maxConv.GetURLValue(cURL, "RECNO")))
-                Return cmd.ExecuteNonQuery() > 0
-            End Using
+            Return maxOperacoesComerciaisFuncoesImpressao.Confirma("UPDATE MXPETCFI SET CFIIMPPET = @p0 WHERE SR_RECNO = @p1",
+                maxUtilitarios.Extensoes.maxConv.GetURLValue(cURL, "PETFLAG"), CInt(maxUtilitarios.Extensoes.maxConv.GetURLValue(cURL, "RECNO")))
         End Function
     End Class
 End Namespace

@@ -24,9 +24,9 @@ Namespace maxLib.maxComercial.maxCompras
         End Function
 
         Public Function mxXmlNota(cChave As String) As XmlNota
-            Dim cArq As String = Path.Combine(maxServicoWeb.Pasta(SERVICO), "xml", cChave & ".xml")
-            If Not File.Exists(cArq) Then Return New XmlNota With {._error = True}
-            Return New XmlNota With {.data = New XmlNota.XmlData With {.xml = File.ReadAllText(cArq)}}
+            Dim cXml As String = maxServicoWeb.Texto(SERVICO, Path.Combine("xml", cChave & ".xml"))
+            If cXml Is Nothing Then Return New XmlNota With {._error = True}
+            Return New XmlNota With {.data = New XmlNota.XmlData With {.xml = cXml}}
         End Function
 
         Public Class Invoice
@@ -67,8 +67,7 @@ Namespace maxLib.maxComercial.maxCompras
             End Function
 
             Public Function ntmDefVars(cVar As String) As String
-                Dim c As String = Nothing
-                Return If(mxValores IsNot Nothing AndAlso mxValores.TryGetValue(cVar, c), c, "")
+                Return maxCUN.Valor(mxValores, cVar)
             End Function
         End Class
     End Class

@@ -22,11 +22,7 @@ Namespace maxLib.maxComercial
 
         ''' <summary>Print confirmation of a transfer: marks the transfer of the URL (SR_RECNO) as printed (CFIST2TRF 'S').</summary>
         Public Shared Function UpdateImpTrf(cURL As String) As Boolean
-            Using oConn As New maxConexao(eConnection.Default, NameOf(UpdateImpTrf)),
-                  cmd = oConn.NewCommand("UPDATE MXTRFCFI SET CFIST2TRF = 'S' WHERE SR_RECNO = @rec")
-                cmd.Parameters.AddWithValue("rec", CInt(maxUtilitarios.Extensoes.maxConv.GetURLValue(cURL, "SR_RECNO")))
-                Return cmd.ExecuteNonQuery() > 0
-            End Using
+            Return maxOperacoesComerciaisFuncoesImpressao.Confirma("UPDATE MXTRFCFI SET CFIST2TRF = 'S' WHERE SR_RECNO = @p0", CInt(maxUtilitarios.Extensoes.maxConv.GetURLValue(cURL, "SR_RECNO")))
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose

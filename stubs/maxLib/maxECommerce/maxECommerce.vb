@@ -2,8 +2,6 @@
 ' the ERP's module settings table MXCUNCFI (CFIMODCUN 'ECO', CFIVARCUN = the setting's name without
 ' "mx", e.g. 'EnderecoWebService', CFIVALCUN = its value), the category levels, the text format and
 ' the shops' sales lists.
-Imports System.IO
-Imports Newtonsoft.Json.Linq
 Imports maxUtilitarios
 
 Namespace maxLib.maxECommerce
@@ -27,7 +25,7 @@ Namespace maxLib.maxECommerce
             Private ReadOnly hVal As Dictionary(Of String, String) = maxCUN.Valores("ECO")
 
             Private Function Valor(cNome As String, Optional cDef As String = "") As String
-                Return If(hVal.ContainsKey(cNome) AndAlso hVal(cNome) <> "", hVal(cNome), cDef)
+                Return maxCUN.Valor(hVal, cNome, cDef)
             End Function
 
             Public ReadOnly Property mxEnderecoWebService As String
@@ -114,12 +112,7 @@ Namespace maxLib.maxECommerce
         Friend Shared Function ListaVendas(cServico As String, cOrigem As String) As DataSet
             Dim ds As DataSet = maxServicoWeb.Ler(Of DataSet)(cServico, "vendas.json")
             If ds Is Nothing OrElse Not ds.Tables.Contains("PED") Then Return Nothing
-            Dim hInformados As New HashSet(Of String)
-            For Each cArq In maxServicoWeb.Enviados(cServico, "status")
-                For Each o As JObject In JArray.Parse(File.ReadAllText(cArq))
-                    hInformados.Add(o.Properties.First.Value.ToString)
-                Next
-            Next
+            Dim hInformados = maxServicoWeb.IdsEnviados(cServico, "status")
             Dim dtPed As DataTable = ds.Tables("PED")
             If Not dtPed.Columns.Contains("CFIORIPED") Then dtPed.Columns.Add("CFIORIPED", GetType(String))
             For Each r As DataRow In dtPed.Rows

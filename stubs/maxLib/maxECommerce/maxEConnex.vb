@@ -18,11 +18,9 @@ Namespace maxLib.maxECommerce
         End Class
 
         Public ReadOnly Property mxJson As New xJson
-        Private ReadOnly oConn As maxConexao
         Private ReadOnly nLoja As Integer
 
         Public Sub New(oConn As maxConexao, nLoja As Integer)
-            Me.oConn = oConn
             Me.nLoja = nLoja
         End Sub
 
@@ -53,13 +51,8 @@ Namespace maxLib.maxECommerce
         End Function
 
         Private Function Enviar(cOperacao As String, oDado As Object) As String
-            mxJson.mxErro = maxServicoWeb.Erro(SERVICO, cOperacao)
-            If mxJson.mxErro <> "" Then
-                mxJson.mxStatusCode = HttpStatusCode.BadRequest
-            Else
-                mxJson.mxStatusCode = HttpStatusCode.OK
-                maxServicoWeb.Gravar(SERVICO, cOperacao, oDado)
-            End If
+            mxJson.mxErro = maxServicoWeb.Enviar(SERVICO, cOperacao, oDado)
+            mxJson.mxStatusCode = If(mxJson.mxErro = "", HttpStatusCode.OK, HttpStatusCode.BadRequest)
             Return mxJson.mxErro
         End Function
     End Class

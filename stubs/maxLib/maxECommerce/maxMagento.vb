@@ -94,10 +94,8 @@ Namespace maxLib.maxECommerce
         End Sub
 
         Private Function Enviar(cOperacao As String, oDado As Object) As Boolean
-            mxErroMsg = maxServicoWeb.Erro(SERVICO, cOperacao)
-            If mxErroMsg <> "" Then Return False
-            maxServicoWeb.Gravar(SERVICO, cOperacao, oDado)
-            Return True
+            mxErroMsg = maxServicoWeb.Enviar(SERVICO, cOperacao, oDado)
+            Return mxErroMsg = ""
         End Function
 
         ''' <summary>SQL meant for the shop's database is written to the folder; no rows come back.</summary>

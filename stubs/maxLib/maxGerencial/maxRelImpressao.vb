@@ -12,11 +12,9 @@ Imports maxUtilitarios.Componentes.Configuracoes
 Namespace maxLib.maxGerencial
     Public Class maxRelImpressao
         Public ReadOnly Property mxImpresso As New objImpresso
-        Public ReadOnly Property Viewer As Microsoft.Reporting.WinForms.ReportViewer
         Public ReadOnly Property AssemblyRelatorios As Assembly
 
         Public Sub New(oViewer As Microsoft.Reporting.WinForms.ReportViewer, oAssembly As Assembly)
-            Viewer = oViewer
             AssemblyRelatorios = oAssembly
         End Sub
 

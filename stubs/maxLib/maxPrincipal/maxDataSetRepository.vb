@@ -7,13 +7,13 @@ Namespace maxLib.maxPrincipal
         Implements IDisposable
 
         Public ReadOnly mxConn As maxConexao
-        Public ReadOnly MXCLECFI, MXCLICFI, MXCPGCFI, MXLISCFI, MXMPICFI, MXNFECFI, MXNOTCFI, MXPEDCFI, MXPETCFI, MXPINCFI, MXPRCCFI, MXTRFCFI, MXITECFI, MXDEPCFI, MXCTGCFI, MXFABCFI As maxDataSet
+        Public ReadOnly MXCLECFI, MXCLICFI, MXCPGCFI, MXLISCFI, MXMPICFI, MXNFECFI, MXNOTCFI, MXPEDCFI, MXPETCFI, MXPINCFI, MXPRCCFI, MXITECFI, MXDEPCFI, MXCTGCFI, MXFABCFI As maxDataSet
 
         Public Sub New(oConn As maxConexao, Optional oX As Object = Nothing, Optional oY As Object = Nothing)
             mxConn = oConn
             MXCLECFI = DS("CLE") : MXCLICFI = DS("CLI") : MXCPGCFI = DS("CPG") : MXLISCFI = DS("LIS")
             MXMPICFI = DS("MPI") : MXNFECFI = DS("NFE") : MXNOTCFI = DS("NOT") : MXPEDCFI = DS("PED")
-            MXPETCFI = DS("PET") : MXPINCFI = DS("PIN") : MXPRCCFI = DS("PRC") : MXTRFCFI = DS("TRF")
+            MXPETCFI = DS("PET") : MXPINCFI = DS("PIN") : MXPRCCFI = DS("PRC")
             MXITECFI = DS("ITE") : MXDEPCFI = DS("DEP") : MXCTGCFI = DS("CTG") : MXFABCFI = DS("FAB")
         End Sub
 

@@ -10,8 +10,6 @@ Namespace maxLib.maxProdutos
         ''' <summary>A product short of stock (maxInsertPED.V_Estoq_Geral_Cpl).</summary>
         Public Structure sCheck
             Public cProduto As String
-            Public nQuantidade As Decimal
-            Public nEstoque As Decimal
         End Structure
 
         ''' <summary>Field CFI&lt;cCampo&gt;EST of the current product in store nLoja (e.g. "EST": the quantity); 0 when none.</summary>

@@ -16,8 +16,7 @@ Namespace maxLib.maxRestaurante
         ''' </summary>
         Public Function RetQrCodePIX(cCodPed As String, oConn As maxConexao) As String
             maxServicoWeb.Gravar("PIX", "qrcode_" & cCodPed, cCodPed, "txt")
-            Dim cArq As String = IO.Path.Combine(maxServicoWeb.Pasta("PIX"), cCodPed & ".txt")
-            Return If(IO.File.Exists(cArq), IO.File.ReadAllText(cArq).Trim, "")
+            Return If(maxServicoWeb.Texto("PIX", cCodPed & ".txt"), "").Trim
         End Function
     End Module
 End Namespace

@@ -63,13 +63,11 @@ Namespace maxLib.maxRestaurante
 
         ''' <summary>A table's bill, printed on printer "conta".</summary>
         Public Class ImprimeConta
-            Public Property mxConn As maxConexao
             Public Property mxNomeSistema As String = ""
             Public Property mxVersaoSistema As String = ""
             Public Property mxQrCodePIX As String = ""
 
             Public Sub New(oConn As maxConexao)
-                mxConn = oConn
             End Sub
 
             ''' <summary>Writes the bill of order cCodPed with the day's fees row (drThf) as given.</summary>

@@ -4,16 +4,7 @@ Imports System.Runtime.CompilerServices
 Namespace maxUtilitarios.Extensoes
     Public Module maxArray
 
-        ''' <summary>Adds xValue at the end of the array when lAdd is set.</summary>
-        <Extension>
-        Public Sub aAdd(ByRef aArray As Object(), xValue As Object, Optional lAdd As Boolean = True)
-            If Not lAdd Then Return
-            If aArray Is Nothing Then aArray = {}
-            ReDim Preserve aArray(aArray.Length)
-            aArray(aArray.Length - 1) = xValue
-        End Sub
-
-        ''' <summary>aAdd for a typed array (e.g. String()): the array keeps its type.</summary>
+        ''' <summary>Adds xValue at the end of the array (of any type, e.g. Object() or String()) when lAdd is set.</summary>
         <Extension>
         Public Sub aAdd(Of T)(ByRef aArray As T(), xValue As Object, Optional lAdd As Boolean = True)
             If Not lAdd Then Return

@@ -10,7 +10,7 @@ Namespace maxUtilitarios.Extensoes
             Return If(maxValid.Empty(xValue), xDefault, xValue)
         End Function
 
-        ''' <summary>A number as SQL text: invariant, no group separators.</summary>
+        ''' <summary>The number made negative: -|nValue|.</summary>
         Public Function Negativa(nValue As Object) As Decimal
             Return -Math.Abs(Convert.ToDecimal(nValue))
         End Function

@@ -71,8 +71,11 @@ Namespace maxUtilitarios.Extensoes
         ''' <summary>A field of a row; DBNull gives the column's empty value ("", 0, the empty date, False).</summary>
         Public Function mxFieldValue(oRow As DataRow, cField As String) As Object
             Dim xValue = oRow(cField)
-            If Not IsDBNull(xValue) Then Return xValue
-            Dim t = oRow.Table.Columns(cField).DataType
+            Return If(IsDBNull(xValue), EmptyValue(oRow.Table.Columns(cField).DataType), xValue)
+        End Function
+
+        ''' <summary>The empty value of a column type: "", the empty date, False or 0.</summary>
+        Friend Function EmptyValue(t As Type) As Object
             If t Is GetType(String) Then Return ""
             If t Is GetType(Date) OrElse t Is GetType(Boolean) Then Return Activator.CreateInstance(t)
             Return 0

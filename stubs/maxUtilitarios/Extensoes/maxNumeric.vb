@@ -2,12 +2,12 @@
 Namespace maxUtilitarios.Extensoes
     Public Module maxNumeric
 
-        ''' <summary>Rounds half away from zero.</summary>
         ''' <summary>nValue changed by nPercent per cent (a negative percentage lowers it): 200, -10 gives 180.</summary>
         Public Function Percent(nValue As Object, nPercent As Object) As Decimal
             Return Convert.ToDecimal(nValue) * (1D + Convert.ToDecimal(nPercent) / 100D)
         End Function
 
+        ''' <summary>Rounds half away from zero.</summary>
         <Runtime.CompilerServices.Extension>
         Public Function mxRound(nValue As Decimal, Optional nDec As Integer = 2) As Decimal
             Return Math.Round(nValue, nDec, MidpointRounding.AwayFromZero)

@@ -21,7 +21,6 @@ Namespace maxUtilitarios.Extensoes
                 Select(Function(a) CObj(a.ToString)).ToArray()
         End Function
 
-        ''' <summary>The program's version.</summary>
         ''' <summary>The time of day as "HH:mm:ss".</summary>
         Public Function Time() As String
             Return Now.ToString("HH:mm:ss")
@@ -36,6 +35,7 @@ Namespace maxUtilitarios.Extensoes
             End Try
         End Function
 
+        ''' <summary>The program's version.</summary>
         Public Function mxDadosVersao() As String
             Dim asm = If(Reflection.Assembly.GetEntryAssembly(), Reflection.Assembly.GetExecutingAssembly())
             Return asm.GetName().Version.ToString()

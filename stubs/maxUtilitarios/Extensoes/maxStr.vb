@@ -28,7 +28,6 @@ Namespace maxUtilitarios.Extensoes
             Return cList.Split("|"c).Contains(If(xValue, "").ToString.Trim, cmp)
         End Function
 
-        ''' <summary>Text stored with DOS (code page 850) characters, read back as they were meant.</summary>
         ''' <summary>Text for an HTML page: special characters encoded, line breaks as &lt;br/&gt;.</summary>
         Public Function FormataHtml(cText As String, Optional lX As Boolean = False) As String
             Return Net.WebUtility.HtmlEncode(If(cText, "")).Replace(vbCrLf, "<br/>").Replace(vbLf, "<br/>")
@@ -36,7 +35,7 @@ Namespace maxUtilitarios.Extensoes
 
         ''' <summary>The text without the mask characters . - / ( ).</summary>
         Public Function TiraMascara(xText As Object) As String
-            Return New String(If(xText, "").ToString.Where(Function(c) Not ".-/()".Contains(c)).ToArray)
+            Return ClearMasc(xText, ".-/()")
         End Function
 
         <Extension>
@@ -48,6 +47,7 @@ Namespace maxUtilitarios.Extensoes
             Return cText.PadLeft(nLen, cFill(0))
         End Function
 
+        ''' <summary>Text stored with DOS (code page 850) characters, read back as they were meant.</summary>
         Public Function ChrDosToWin(cText As String) As String
             If cText Is Nothing Then Return cText
             Return Text.Encoding.GetEncoding(850).GetString(Text.Encoding.GetEncoding(1252).GetBytes(cText))

@@ -24,11 +24,6 @@ Namespace maxUtilitarios.Extensoes
             Return aValues Is Nothing OrElse aValues.Count = 0
         End Function
 
-        <Extension>
-        Public Function Empty(cValue As String) As Boolean
-            Return cValue Is Nothing OrElse cValue.Trim = ""
-        End Function
-
         ''' <summary>A picker with a check box left unchecked.</summary>
         <Extension>
         Public Function Empty(oPicker As Windows.Forms.DateTimePicker) As Boolean

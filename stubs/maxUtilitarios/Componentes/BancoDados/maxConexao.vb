@@ -19,13 +19,11 @@ Namespace maxUtilitarios.Componentes.BancoDados
         Public Property mxErroMsg As String = ""
         Public Property mxTransMode As Boolean = True
         Public Property mxSqlConn As Devart.Data.PostgreSql.PgSqlConnection
-        Public ReadOnly Property mxNome As String
 
         Private _trans As NpgsqlTransaction
         Private _transDepth As Integer
 
         Public Sub New(Optional eConn As eConnection = eConnection.Default, Optional cNome As String = "", Optional oOwner As Object = Nothing, Optional lOpen As Boolean = False)
-            mxNome = cNome
             mxSqlConn = New Devart.Data.PostgreSql.PgSqlConnection(maxConexaoParametros.ForConnection(eConn).ConnectionString())
             If lOpen Then mxOpen()
         End Sub

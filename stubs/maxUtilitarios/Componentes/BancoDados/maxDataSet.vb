@@ -74,11 +74,7 @@ Namespace maxUtilitarios.Componentes.BancoDados
                 mxConn.mxSetErro(ex)
                 Throw
             End Try
-            _mxRetTable = dt
-            _pos = 0
-            _changed.Clear()
-            _appending = False
-            _curRow = Nothing
+            LoadTable(dt)
             Return dt.Rows.Count > 0
         End Function
 
@@ -101,8 +97,8 @@ Namespace maxUtilitarios.Componentes.BancoDados
             Return _pos >= mxRetTable.Rows.Count
         End Function
 
-        Public Sub mxSkip()
-            _pos += 1
+        Public Sub mxSkip(Optional nSkip As Integer = 1)
+            _pos += nSkip
         End Sub
 
         Public Sub mxTop()
@@ -131,10 +127,7 @@ Namespace maxUtilitarios.Componentes.BancoDados
             Dim row = mxRetRow()
             If row IsNot Nothing Then Return row(cField)
             EnsureColumns()
-            Dim t = mxRetTable.Columns(cField).DataType
-            If t Is GetType(String) Then Return ""
-            If t Is GetType(Date) OrElse t Is GetType(Boolean) Then Return Activator.CreateInstance(t)
-            Return 0
+            Return Extensoes.maxDataBase.EmptyValue(mxRetTable.Columns(cField).DataType)
         End Function
 
         Default Public ReadOnly Property Item(cField As String) As Object
@@ -155,7 +148,7 @@ Namespace maxUtilitarios.Componentes.BancoDados
 
         ''' <summary>Appends a row whose cField is the next code (highest plus one, between nMin and nMax).</summary>
         Public Sub AddCodigo(nX As Integer, cField As String, nMax As Decimal, nMin As Decimal, lX As Boolean, lY As Boolean, lZ As Boolean)
-            Dim nCod = CDec(mxConn.ExecScalar($"SELECT COALESCE(MAX({cField}), 0) + 1 FROM {mxTableName}"))
+            Dim nCod As Decimal = codSequencia(cField)
             If nCod < nMin Then nCod = Math.Max(nMin, 1)
             If nCod > nMax Then Throw New InvalidOperationException($"{cField}: no code left below {nMax}")
             mxAppend()
@@ -257,10 +250,6 @@ Namespace maxUtilitarios.Componentes.BancoDados
                 If aSkip IsNot Nothing AndAlso aSkip.Contains(oCol.ColumnName, StringComparer.OrdinalIgnoreCase) Then Continue For
                 mxReplace(oCol.ColumnName.ToUpper, oRow(oCol))
             Next
-        End Sub
-
-        Public Sub mxSkip(nSkip As Integer)
-            _pos += nSkip
         End Sub
 
         ''' <summary>The next code of field cField: the highest plus one.</summary>

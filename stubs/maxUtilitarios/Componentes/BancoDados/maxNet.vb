@@ -43,10 +43,8 @@ Namespace maxUtilitarios.Componentes.BancoDados
 
         ''' <summary>The next code of table MX&lt;alias&gt;CFI: highest CFICOD&lt;alias&gt; plus one.</summary>
         Public Function mxGetSeqCodigo(cAlias As String, Optional cField As String = Nothing, Optional lX As Boolean = True, Optional lY As Boolean = False, Optional oConn As maxConexao = Nothing) As Long
-            Dim cSql = $"SELECT COALESCE(MAX({If(cField, "CFICOD" & cAlias)}), 0) + 1 FROM MX{cAlias}CFI"
-            If oConn IsNot Nothing Then Return CLng(oConn.ExecScalar(cSql))
-            Using oOwn As New maxConexao(eConnection.Default, NameOf(mxGetSeqCodigo), Nothing, True)
-                Return CLng(oOwn.ExecScalar(cSql))
+            Using ds As New maxDataSet(oConn, eConnection.Default, cAlias)
+                Return ds.codSequencia(If(cField, "CFICOD" & cAlias))
             End Using
         End Function
 

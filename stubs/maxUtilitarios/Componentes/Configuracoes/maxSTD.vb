@@ -9,19 +9,19 @@ Namespace maxUtilitarios.Componentes.Configuracoes
 
         Public Shared ReadOnly Property lModoTeste As Boolean
             Get
-                Return maxLojAux.maxCFGINI.HB_IniGetVar("ModoSistema", "ModoTeste", "N") = "S"
+                Return Flag("ModoTeste")
             End Get
         End Property
 
         Public Shared ReadOnly Property lRestaurante As Boolean
             Get
-                Return maxLojAux.maxCFGINI.HB_IniGetVar("ModoSistema", "Restaurante", "N") = "S"
+                Return Flag("Restaurante")
             End Get
         End Property
 
         Public Shared ReadOnly Property lAutoPecas As Boolean
             Get
-                Return maxLojAux.maxCFGINI.HB_IniGetVar("ModoSistema", "AutoPecas", "N") = "S"
+                Return Flag("AutoPecas")
             End Get
         End Property
 

@@ -14,12 +14,7 @@ Namespace maxUtilitarios.Componentes.Utilitarios
             maxServicoWeb.Gravar("EMAIL", "alerta", String.Format("De: {0}{3}Assunto: {1}{3}{3}{2}", cOrigem, cAssunto, cMensagem, vbCrLf), "txt")
         End Sub
 
-        ''' <summary>A definition of the utility: INI [cSecao] cChave, xDefault when not set.</summary>
-        Public Function csUtiDefinir(cSecao As String, cChave As String, cTipo As String, nTam As Integer, nX As Short, xDefault As Object) As Object
-            Return Configuracoes.maxLojAux.maxCFGINI.HB_IniGetVar(cSecao, cChave, CStr(xDefault))
-        End Function
-
-        ''' <summary>The same, typed as its default (a "D" definition with a Date default gives a Date).</summary>
+        ''' <summary>A definition of the utility: INI [cSecao] cChave, xDefault when not set, typed as its default (a "D" definition with a Date default gives a Date).</summary>
         Public Function csUtiDefinir(Of T)(cSecao As String, cChave As String, cTipo As String, nTam As Integer, nX As Short, xDefault As T) As T
             Dim c As String = Configuracoes.maxLojAux.maxCFGINI.HB_IniGetVar(cSecao, cChave, "")
             Return If(c.Trim = "", xDefault, CType(Convert.ChangeType(c, GetType(T), Globalization.CultureInfo.InvariantCulture), T))
