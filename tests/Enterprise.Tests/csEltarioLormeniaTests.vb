@@ -1,7 +1,5 @@
-Imports System.Reflection
 Imports csEltarioLormenia
 Imports maxUtilitarios.Componentes.Configuracoes
-Imports Npgsql
 Imports Xunit
 
 ' 003: the export window csEltarioLormenia and the totals dialog csRelTotais, through their own methods, on
@@ -13,20 +11,9 @@ Public Class csEltarioLormeniaTests
     Private ReadOnly cPro As String = nFab.ToString("00\.00\.000")
     Private ReadOnly cDir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "acc003_" & nFab)).FullName
 
-    ''' <summary>Calls a (private) method of the form; reads or sets its (private) properties and fields.</summary>
-    Private Shared Function Priv(oForm As Object, cName As String, ParamArray aArgs As Object()) As Object
-        Return oForm.GetType().GetMethod(cName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oForm, aArgs)
-    End Function
-
     Private Shared Sub SetProp(oForm As Object, cName As String, xValue As Object)
-        oForm.GetType().GetProperty(cName, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(oForm, xValue)
+        oForm.GetType().GetProperty(cName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(oForm, xValue)
     End Sub
-
-    Private Shared Function Member(oForm As Object, cName As String) As Object
-        Dim f = BindingFlags.NonPublic Or BindingFlags.Instance
-        Dim p = oForm.GetType().GetProperty(cName, f)
-        Return If(p IsNot Nothing, p.GetValue(oForm), oForm.GetType().GetField(cName, f).GetValue(oForm))
-    End Function
 
     Private Function NewForm() As csEltarioLormenia.csEltarioLormenia
         maxWinReg.csSetValue("EltarioLormeniaFabr", nFab.ToString)
@@ -76,9 +63,9 @@ Public Class csEltarioLormeniaTests
             Assert.False(frm.Controls.Find("btRelTotais", True)(0).Enabled)
             edCod.Text = "12 ,34"
             Assert.True(frm.Controls.Find("btRelTotais", True)(0).Enabled)
-            Priv(frm, "edCodFabr_Leave", frm, EventArgs.Empty)
+            Chama(frm, "edCodFabr_Leave", frm, EventArgs.Empty)
             edPath.Text = IO.Path.GetTempPath()
-            Priv(frm, "edPathArq_Leave", frm, EventArgs.Empty)
+            Chama(frm, "edPathArq_Leave", frm, EventArgs.Empty)
         End Using
         Assert.Equal("12, 34", maxWinReg.csGetValue("EltarioLormeniaFabr"))
         Assert.Equal(IO.Path.GetTempPath(), maxWinReg.csGetValue("EltarioLormeniaPath"))
@@ -88,7 +75,7 @@ Public Class csEltarioLormeniaTests
     Public Sub ExportWritesTheFiveFilesForThePeriod()
         Rows()
         Using frm = NewForm()
-            Priv(frm, "ExportaTodos")
+            Chama(frm, "ExportaTodos")
         End Using
         Dim aSell = FileLines("SELLOUT")
         Dim cTail = $";{nBase} - VENDEDOR TESTE;CPF DO VENDEDOR;12345678909"
@@ -108,14 +95,14 @@ Public Class csEltarioLormeniaTests
     Public Sub TrayTimerExportsThePastPeriodOnceAndItsTrayTextFits()
         Rows()
         Using frm = NewForm()
-            Priv(frm, "tmrExporta_Tick", frm, EventArgs.Empty)
-            Dim cText = DirectCast(Member(frm, "niExporta"), Windows.Forms.NotifyIcon).Text
+            Chama(frm, "tmrExporta_Tick", frm, EventArgs.Empty)
+            Dim cText = DirectCast(Campo(frm, "niExporta"), Windows.Forms.NotifyIcon).Text
             Assert.Equal("Aguardando movimentos de " & Today.ToString("dd/MM/yyyy"), cText)
             Assert.True(cText.Length <= 63)
             Assert.Equal(7, FileLines("SELLOUT").Length)
-            Assert.Equal(Today, Member(frm, "dDataFim"))
+            Assert.Equal(Today, Campo(frm, "dDataFim"))
             IO.File.Delete(IO.Path.Combine(cDir, "ACC_SELLOUT_20030331.TXT"))
-            Priv(frm, "tmrExporta_Tick", frm, EventArgs.Empty)
+            Chama(frm, "tmrExporta_Tick", frm, EventArgs.Empty)
             Assert.Empty(IO.Directory.GetFiles(cDir, "ACC_SELLOUT_*"))
         End Using
     End Sub
@@ -125,7 +112,7 @@ Public Class csEltarioLormeniaTests
         Rows()
         Using dlg As New csRelTotais With {.mxCodFabr = nFab.ToString}
             Dim e As New ComponentModel.DoWorkEventArgs(New Date() {#3/1/2003#, #3/31/2003#})
-            Priv(dlg, "bwProcessar_DoWork", dlg, e)
+            Chama(dlg, "bwProcessar_DoWork", dlg, e)
             Assert.Equal({$"Vendas|{49.02D:N2}|{6D:N4}", $"Cancelamentos|{10D:N2}|{1D:N4}", $"Devoluções ao cliente|{5D:N2}|{1D:N4}", $"TOTAL GERAL|{34.02D:N2}|{4D:N4}"},
                          DirectCast(e.Result, DataTable).AsEnumerable().Select(Function(r) $"{r("STA")}|{r("TOT")}|{r("QTD")}"))
         End Using
@@ -134,19 +121,19 @@ Public Class csEltarioLormeniaTests
     <Fact>
     Public Sub DefDataIniStartsAtTheFirstOnAMonthEndElseThirtyDaysBefore()
         Using frm = NewForm()
-            Assert.Equal(#2/1/2003#, Priv(frm, "DefDataIni", #2/28/2003#))
-            Assert.Equal(#2/13/2003#, Priv(frm, "DefDataIni", #3/15/2003#))
+            Assert.Equal(#2/1/2003#, Chama(frm, "DefDataIni", #2/28/2003#))
+            Assert.Equal(#2/13/2003#, Chama(frm, "DefDataIni", #3/15/2003#))
         End Using
     End Sub
 
     <Fact>
     Public Sub FieldsDropSemicolonsAreCutUppercasedAndAnEmptyMandatoryOneIsNI()
         Using frm = NewForm()
-            Priv(frm, "fSay", "ab;cd", CUShort(3), True, False)
-            Priv(frm, "fSay", "", CUShort(5), True, False)
-            Priv(frm, "fSay", "", CUShort(5), False, False)
-            Priv(frm, "fSay", " x ", CUShort(5), True, True)
-            Assert.Equal({"ABC;NI;;X"}, DirectCast(Member(frm, "aLinha"), List(Of String)))
+            Chama(frm, "fSay", "ab;cd", CUShort(3), True, False)
+            Chama(frm, "fSay", "", CUShort(5), True, False)
+            Chama(frm, "fSay", "", CUShort(5), False, False)
+            Chama(frm, "fSay", " x ", CUShort(5), True, True)
+            Assert.Equal({"ABC;NI;;X"}, DirectCast(Campo(frm, "aLinha"), List(Of String)))
         End Using
     End Sub
 

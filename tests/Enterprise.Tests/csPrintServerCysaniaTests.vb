@@ -1,9 +1,7 @@
 Imports System.IO
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports maxLib.maxRestaurante
 Imports maxUtilitarios.Componentes.Configuracoes
-Imports Npgsql
 Imports Xunit
 
 ' 005's Form1 binds port 4040 and takes the queue MXFILCFI: its tests run one at a time.
@@ -125,11 +123,12 @@ Public Class csPrintServerCysaniaTests
     <Fact>
     Public Sub Job5_CloseIsRefusedWithAMessageAndCtrlQCloses()
         ComForm("127.0.0.1", Sub(f)
-                                 ' The refusal's message box is closed by a timer that ticks in its modal loop.
-                                 Dim aMsgs As New List(Of Form)
+                                 ' The refusal's message box (a window opened after this point; those of earlier
+                                 ' tests stay) is closed by a timer that ticks in its modal loop.
+                                 Dim aAntes = Application.OpenForms.Cast(Of Form).ToList, aMsgs As New List(Of Form)
                                  Using tm As New Timer With {.Interval = 300}
                                      AddHandler tm.Tick, Sub()
-                                                             For Each o In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot f).ToList
+                                                             For Each o In Application.OpenForms.Cast(Of Form).Except(aAntes).ToList
                                                                  aMsgs.Add(o)
                                                                  o.Close()
                                                              Next

@@ -26,14 +26,14 @@ Public Class csPrintServerTests
         Return nRecno
     End Function
 
-    ''' <summary>Prints record nRecno through DAO T; the export file's text, or Nothing when GetDados finds nothing.</summary>
+    ''' <summary>Prints record nRecno through DAO T; the export file's text (lines ending in vbLf), or Nothing when GetDados finds nothing.</summary>
     Private Shared Function Imprime(Of T As DAO.csRelImpDAO)(nRecno As Long) As String
         Using oViewer As New Microsoft.Reporting.WinForms.ReportViewer
             Dim oDAO = DirectCast(Activator.CreateInstance(GetType(T), oViewer), DAO.csRelImpDAO)
             oDAO.mxParametros = New Model.csParamPrinter(nRecno, "PR1", 1, GetType(T))
             If Not oDAO.GetDados() Then Return Nothing
             oDAO.GenerateRDLC()
-            Return File.ReadAllText(oDAO.Imprimir())
+            Return File.ReadAllText(oDAO.Imprimir()).Replace(vbCrLf, vbLf)
         End Using
     End Function
 
@@ -56,7 +56,7 @@ Public Class csPrintServerTests
         Assert.Contains("[csRelImpPed] 2 linha(s)", cTxt)
         Assert.Contains("ItemEstoque=P2 |", cTxt)
         Assert.Contains("ValSubTotal=7.5 |", cTxt)
-        Assert.Contains("[csRelImpPedParam] 1 linha(s)" & vbLf & "lClicsPantanal=False | lImpAssinatura=N | LogoEmpresa=<", cTxt.Replace(vbCrLf, vbLf))
+        Assert.Contains("[csRelImpPedParam] 1 linha(s)" & vbLf & "lClicsPantanal=False | lImpAssinatura=N | LogoEmpresa=<", cTxt)
         Assert.Equal("S", Sql("SELECT CFIIMPPED FROM MXPEDCFI WHERE CFICODPED = 7001 AND CFINLJPED = @p0", nLoja))
         Assert.Null(Imprime(Of DAO.csRelImpPedDAO)(NovoPedido(nLoja, 7002, 0)))
     End Sub
@@ -107,8 +107,8 @@ Public Class csPrintServerTests
         Dim cTxt = Imprime(Of DAO.csRelImpRomDAO)(nRecno)
 
         Assert.Contains($"Relatorio: csRelVenImpressaoRomaneioProc.rdlc", cTxt)
-        Assert.Contains("[csRelImpRom] 2 linha(s)" & vbLf & $"ItemPrecoTotalTitulo=Total | TransportadoraCodigo={nLoja} | TransportadoraNome=Transp {nLoja} | TransportadoraEndereco= | DepositoRetirada=LOJA{nLoja} | EntregaCodigo=88 |", cTxt.Replace(vbCrLf, vbLf))
-        Assert.Contains("[csRelImpRomParam] 1 linha(s)" & vbLf & "lImprimeValores=True |", cTxt.Replace(vbCrLf, vbLf))
+        Assert.Contains("[csRelImpRom] 2 linha(s)" & vbLf & $"ItemPrecoTotalTitulo=Total | TransportadoraCodigo={nLoja} | TransportadoraNome=Transp {nLoja} | TransportadoraEndereco= | DepositoRetirada=LOJA{nLoja} | EntregaCodigo=88 |", cTxt)
+        Assert.Contains("[csRelImpRomParam] 1 linha(s)" & vbLf & "lImprimeValores=True |", cTxt)
         Assert.DoesNotContain("[csRelImpPed]", cTxt)
     End Sub
 
@@ -126,9 +126,9 @@ Public Class csPrintServerTests
         For Each cSource In {"[csRelExpSepitens] 2 linha(s)", "[csRelExpPedidoEntregaParam] 1 linha(s)", "[csRelCadInfoLoja] 1 linha(s)", "[csRelExpSepItensInfo] 1 linha(s)"}
             Assert.Contains(cSource, cTxt)
         Next
-        Assert.Contains("CFIDESTES=NAO DEFINIDO | CFIDESIPE=Item | CFIQTPIPE=3 | CFIPRCIPE=4 | CFIEMBIPE=UN | PET_COD=501 | LOCAL_ESTOQUE= | PET_QTD_ENTREGA=3 | CFIPROIPE=" & vbLf, cTxt.Replace(vbCrLf, vbLf))
+        Assert.Contains("CFIDESTES=NAO DEFINIDO | CFIDESIPE=Item | CFIQTPIPE=3 | CFIPRCIPE=4 | CFIEMBIPE=UN | PET_COD=501 | LOCAL_ESTOQUE= | PET_QTD_ENTREGA=3 | CFIPROIPE=" & vbLf, cTxt)
         Assert.Contains($"DEPOSITO=LOJA{nLoja}({nLoja}) |", cTxt)
-        Assert.Contains("OBSERVACAO=Ligar\n | PETVLR=20" & vbLf, cTxt.Replace(vbCrLf, vbLf))
+        Assert.Contains("OBSERVACAO=Ligar\n | PETVLR=20" & vbLf, cTxt)
         Assert.Equal("ViaSeparacao", Sql("SELECT CFIIMPPET FROM MXPETCFI WHERE SR_RECNO = @p0", nRecno))
     End Sub
 
@@ -140,11 +140,11 @@ Public Class csPrintServerTests
         Dim cTxt = Imprime(Of DAO.csRelImpressaoTransferenciaDAO)(nRecno)
 
         Assert.Contains("Relatorio: csRelTrfImpressaoTransferenciasProc.rdlc", cTxt)
-        Assert.Contains("[csRelImpressaoTransferenciaItens] 1 linha(s)" & vbLf & "CFIPROITF=P1 | CFIDESITF=Item | CFIQTDITF=4 | CFIEMBITF=UN | CFIPRCITF=2.5 | CFINDQEMB=3 | CFITOTITF=10.0", cTxt.Replace(vbCrLf, vbLf))
-        Assert.Contains($"[csRelCadInfoLoja] 1 linha(s)" & vbLf & $"CFIRAZLOJ=Loja {nLoja} |", cTxt.Replace(vbCrLf, vbLf))
+        Assert.Contains("[csRelImpressaoTransferenciaItens] 1 linha(s)" & vbLf & "CFIPROITF=P1 | CFIDESITF=Item | CFIQTDITF=4 | CFIEMBITF=UN | CFIPRCITF=2.5 | CFINDQEMB=3 | CFITOTITF=10.0", cTxt)
+        Assert.Contains($"[csRelCadInfoLoja] 1 linha(s)" & vbLf & $"CFIRAZLOJ=Loja {nLoja} |", cTxt)
         Assert.Contains("CFIOBSTRF=A\nB | CodigoConf=Código de confirmação nº ", cTxt)
         Assert.Contains("StatusImpresso= | StatusTransferencia=Processada | Origem=Loja solicitante |", cTxt)
-        Assert.Contains("[csRelImpressaoTransferenciasParam] 1 linha(s)" & vbLf & "CFIDCPCTR=2 | CFIUCTCTR=False |", cTxt.Replace(vbCrLf, vbLf))
+        Assert.Contains("[csRelImpressaoTransferenciasParam] 1 linha(s)" & vbLf & "CFIDCPCTR=2 | CFIUCTCTR=False |", cTxt)
         Assert.Contains("StatusImpresso=Reimpressão |", Imprime(Of DAO.csRelImpressaoTransferenciaDAO)(nRecno))
     End Sub
 End Class

@@ -1,11 +1,8 @@
 Imports System.ComponentModel
 Imports System.IO
-Imports System.Reflection
-Imports System.Windows.Forms
 Imports jalteZo
 Imports maxUtilitarios
 Imports maxUtilitarios.Componentes.Configuracoes
-Imports Npgsql
 Imports Xunit
 
 ' 008's web-service and back-office services (issues 10-12), each job run through the service class
@@ -29,19 +26,10 @@ Public Class jalteZoServicesTests
         Return maxServicoWeb.Enviados(cServico, cNome).Select(Function(f) File.ReadAllText(f)).Where(Function(t) t.Contains(cTexto)).ToArray
     End Function
 
-    ''' <summary>The cell of frmMain a service is made in: a panel on a window that is shown.</summary>
-    Private Shared Function Dono() As Panel
-        Dim f As New Form With {.ShowInTaskbar = False}
-        Dim p As New Panel
-        f.Controls.Add(p)
-        f.Show()
-        Return p
-    End Function
-
     Private Function NovoIFood() As csIFood
         maxCFG.CFIIFUCTR = "cli" : maxCFG.CFIIFSCTR = "sec" : maxCFG.CFIMIDCTR = "m1"
         Arquivo("IFOOD", "token.json", "{'access_token': 'tk'}")
-        Dim o As New csIFood(Dono())
+        Dim o As New csIFood(Celula())
         o.IniciaProcesso()
         Return o
     End Function
@@ -80,11 +68,7 @@ Public Class jalteZoServicesTests
 
         Dim nAntes = maxServicoWeb.Enviados("IFOOD", "status").Length
         Chama(o, "btIfood_Click", Nothing, EventArgs.Empty)
-        For i = 1 To 100
-            If maxServicoWeb.Enviados("IFOOD", "status").Length > nAntes Then Exit For
-            Application.DoEvents()
-            Threading.Thread.Sleep(100)
-        Next
+        Espera(Function() maxServicoWeb.Enviados("IFOOD", "status").Length > nAntes)
         Assert.Contains("UNAVAILABLE", File.ReadAllText(maxServicoWeb.Enviados("IFOOD", "status").Last))
     End Sub
 
@@ -113,7 +97,7 @@ Public Class jalteZoServicesTests
                 "'formaPagamento': {'nome': 'Dinheiro', 'tipo': {'nome': 'Na entrega'}}, 'etapa': {'entrada': '2026-12-14 19:30:00'}," &
                 "'produtos': [{'referencia': '', 'nome': 'LANCHE', 'preco': 30, 'quantidade': 1, 'observacao': ''}, {'referencia': '', 'nome': 'BATATA', 'preco': 10, 'quantidade': 2, 'observacao': ''}]}")
         Arquivo("PLOM", "polling.json", "[{'id': " & nBase & ", 'pedidosId': " & nPed & ", 'etapasId': 2}]")
-        Dim o As New csPlom(Dono())
+        Dim o As New csPlom(Celula())
         o.IniciaProcesso()
 
         Chama(o, "bw_Plom_DoWork", Nothing, New DoWorkEventArgs(Nothing))
@@ -128,6 +112,17 @@ Public Class jalteZoServicesTests
         Assert.Equal(CObj(1L), Sql("SELECT COUNT(*) FROM MXPEDCFI WHERE CFIORIPED = 'P' AND CFISEUPED = @p0", nPed.ToString))
         Assert.Single(Enviado("PLOM", "ack", """id"": " & (nBase + 1)))
     End Sub
+
+    ''' <summary>The replication service as the host starts it, towards cs_replica (its CFIURPCFG off).</summary>
+    Private Shared Function NovaReplicacao() As csReplicacaoDados
+        SqlEm("cs_replica", "DELETE FROM MXCFGCFI WHERE CFICMPCFG = 'CFIURPCFG'")
+        SqlEm("cs_replica", "INSERT INTO MXCFGCFI (CFICMPCFG, CFIVALCFG) VALUES ('CFIURPCFG', 'N')")
+        Dim o As New csReplicacaoDados(Celula())
+        Chama(o, "bwAux_DoWork", Nothing, Nothing)
+        o.IniciarProcesso()
+        Return o
+    End Function
+
     <Fact>
     Public Sub Replicacao_InsertUpdateDeleteReachTheRemoteDatabase_SettingsFormSavesTheAddress()
         GetType(csIFood).Assembly.GetType("jalteZo.Main").GetField("mxCFG").SetValue(Nothing, New maxCFG)
@@ -141,11 +136,7 @@ Public Class jalteZoServicesTests
 
         Sql("DELETE FROM MXDICCFI WHERE CFINOMDIC IN ('CFICODLIS', 'CFIDESLIS', 'CFIPRCLIS', 'CFIESPLIS')")
         Sql("INSERT INTO MXDICCFI (CFINOMDIC, CFIDESDIC, CFITIPDIC, CFITAMDIC, CFIDECDIC, CFISTADIC) VALUES ('CFICODLIS', 'Código', 'C', 9, 0, '2'), ('CFIDESLIS', 'Descrição', 'C', 60, 0, '2'), ('CFIPRCLIS', 'Preço', 'N', 12, 2, '2'), ('CFIESPLIS', 'Especificação', 'M', 10, 0, '2')")
-        SqlEm("cs_replica", "DELETE FROM MXCFGCFI WHERE CFICMPCFG = 'CFIURPCFG'")
-        SqlEm("cs_replica", "INSERT INTO MXCFGCFI (CFICMPCFG, CFIVALCFG) VALUES ('CFIURPCFG', 'N')")
-        Dim o As New csReplicacaoDados(Dono())
-        Chama(o, "bwAux_DoWork", Nothing, Nothing)
-        o.IniciarProcesso()
+        Dim o = NovaReplicacao()
         Dim c1 = "R" & nBase, c2 = "R" & (nBase + 1)
         Dim nId1 = Sql("INSERT INTO MXLISCFI (CFICODLIS, CFIDESLIS, CFIPRCLIS) VALUES (@p0, 'UM', 10) RETURNING ID", c1)
         Dim nId2 = Sql("INSERT INTO MXLISCFI (CFICODLIS, CFIDESLIS, CFIPRCLIS) VALUES (@p0, 'DOIS', 20) RETURNING ID", c2)
@@ -171,12 +162,8 @@ Public Class jalteZoServicesTests
         ' The job reads CFIESPLIS of every MXLISCFI row it sends, so the dictionary lists it too.
         Sql("DELETE FROM MXDICCFI WHERE CFINOMDIC IN ('CFICODLIS', 'CFIPR1LIS', 'CFIESPLIS')")
         Sql("INSERT INTO MXDICCFI (CFINOMDIC, CFIDESDIC, CFITIPDIC, CFITAMDIC, CFIDECDIC, CFISTADIC) VALUES ('CFICODLIS', 'Código', 'C', 9, 0, '2'), ('CFIPR1LIS', 'Preço 2', 'N', 12, 2, '2'), ('CFIESPLIS', 'Especificação', 'M', 10, 0, '2')")
-        SqlEm("cs_replica", "DELETE FROM MXCFGCFI WHERE CFICMPCFG = 'CFIURPCFG'")
-        SqlEm("cs_replica", "INSERT INTO MXCFGCFI (CFICMPCFG, CFIVALCFG) VALUES ('CFIURPCFG', 'N')")
         SqlEm("cs_replica", "ALTER TABLE MXLISCFI DROP COLUMN IF EXISTS CFIPR1LIS")
-        Dim o As New csReplicacaoDados(Dono())
-        Chama(o, "bwAux_DoWork", Nothing, Nothing)
-        o.IniciarProcesso()
+        Dim o = NovaReplicacao()
         Dim nId = Sql("INSERT INTO MXLISCFI (CFICODLIS, CFIPR1LIS) VALUES (@p0, 7.5) RETURNING ID", "Q" & nBase)
 
         ' The first run meets the missing column and creates it, the next one sends a single row, the
@@ -196,7 +183,7 @@ Public Class jalteZoServicesTests
         maxLojAux.maxCFGINI.HB_IniSetVar("PagueMax", "DatProc", Today.AddDays(-10).ToString("yyyy-MM-dd"))
         Arquivo("PAGUEMAX", "transacoes.json", "[{'id': '" & cId1 & "', 'referencia': 'A', 'data': '" & Today.AddDays(-11).ToString("yyyy-MM-dd") & "', 'valor': 99.9, 'status': 'PAGO'}," &
                                                " {'id': '" & cId2 & "', 'referencia': 'B', 'data': '" & Today.AddDays(-13).ToString("yyyy-MM-dd") & "', 'valor': 5, 'status': 'PAGO'}]")
-        Dim o As New csPagueMAX(Dono())
+        Dim o As New csPagueMAX(Celula())
 
         Chama(o, "Execute", Campo(o, "oPS"))
 
@@ -214,7 +201,7 @@ Public Class jalteZoServicesTests
         Dim cNota = "[{'id': '" & cId & "', 'key': '" & cKey & "', 'number': " & nBase & ", 'serie': '1', 'cnpj_emitter': '12345678000199', 'razao_social': 'Fornecedor', 'date_emission': '" & Today.ToString("yyyy-MM-dd") & "', 'value': 150.5, 'situation': '<SIT>'}]"
         Arquivo("NOTOUME", "notas.json", cNota.Replace("<SIT>", "AUTORIZADA"))
         Arquivo("NOTOUME", "xml/" & cKey & ".xml", "<nfeProc><NFe><infNFe Id='NFe" & cKey & "'/></NFe></nfeProc>")
-        Dim o As New csIntegraNotasEntrada(Dono())
+        Dim o As New csIntegraNotasEntrada(Celula())
         o.IniciarProcesso()
 
         Chama(o, "bwExecute_DoWork", Nothing, New DoWorkEventArgs(Nothing))
@@ -241,7 +228,7 @@ Public Class jalteZoServicesTests
         Sql("INSERT INTO MXDICCFI (CFINOMDIC, CFIDESDIC, CFITIPDIC, CFITAMDIC, CFIDECDIC, CFISTADIC) VALUES ('CFIDTCCCD', 'Recebimento', 'D', 8, 0, '2'), ('CFITXCCCD', 'Taxa', 'N', 6, 2, '2'), ('CFIVLCCCD', 'Líquido', 'N', 12, 2, '2')")
         Arquivo("CONCILIADOR", "token.json", "{'token': 'tk'}")
         Arquivo("CONCILIADOR", "baixas.json", "[{'parcelaId': " & nBase & ", 'referencia': '" & nBase & "', 'parcela': 1, 'unidadeNegocioId': " & nLoja & ", 'dataRecebimento': '" & Today.ToString("yyyy-MM-dd") & "', 'taxa': 8.75, 'valorLiquido': 241.25}]")
-        Dim o As New csAccountCards(Dono())
+        Dim o As New csAccountCards(Celula())
 
         Chama(o, "ExecuteEnvio", Campo(o, "oAC"))
 
@@ -256,6 +243,7 @@ Public Class jalteZoServicesTests
         Assert.Equal(CObj(3L), Sql("SELECT COUNT(*) FROM MXMCDCFI WHERE CFICCDMCD = @p0 AND CFINLJMCD = @p1", nBase, nLoja))
         Assert.Single(Enviado("CONCILIADOR", "status_baixa", """parcelaId"": " & nBase & ","))
     End Sub
+
     Private Sub ConfiguraLoja()
         Sql("DELETE FROM MXCUNCFI WHERE CFIMODCUN = 'ECO'")
         Sql("INSERT INTO MXCUNCFI (CFIMODCUN, CFINLJCUN, CFIVARCUN, CFIVALCUN) VALUES ('ECO', 1, 'EnderecoWebService', 'https://loja.example'), ('ECO', 1, 'Nivel1', 'DEPARTAMENTO'), ('ECO', 1, 'UploadNiveis', 'S'), ('ECO', 1, 'LojaEstoque', '1'), ('ECO', 1, 'TabelaEstoque', '1')")
@@ -284,7 +272,7 @@ Public Class jalteZoServicesTests
         Dim cId = "M" & nBase
         ConfiguraLoja()
         Arquivo("MAGENTO", "vendas.json", Venda(cId))
-        Dim o As New csDownloadVendasECommerce(Dono())
+        Dim o As New csDownloadVendasECommerce(Celula())
 
         Chama(o, "Execute", Campo(o, "oVE"))
 
@@ -303,7 +291,7 @@ Public Class jalteZoServicesTests
         Sql("INSERT INTO MXNOTCFI (CFICODNOT, CFINLJNOT, CFINUMNOT, CFIPEDNOT, CFIFLGNOT, CFISTANOT) VALUES (@p0, 1, @p0, @p0, 'NNS', 'Norma')", nBase)
         Arquivo("MAGENTO", "categorias.json", "[{'Id': 1, 'Codigo': 'RAIZ', 'Level': 1, 'Parent': 0, 'Name1': 'Loja', 'Name2': '', 'Name3': '', 'Name4': '', 'Name5': '', 'Ativa': 1}]")
         Arquivo("MAGENTO", "produtos.json", "[{'Id': " & nBase & ", 'Codigo': 'SO-NA-LOJA-" & nBase & "'}]")
-        Dim o As New csUploadProdutosECommerce(Dono())
+        Dim o As New csUploadProdutosECommerce(Celula())
         o.IniciarProcesso()
 
         Chama(o, "Execute", Campo(o, "oUE"))
@@ -327,7 +315,7 @@ Public Class jalteZoServicesTests
         Sequencia("ECO", "EST", nBase - 1)
         Sequencia("EST", "UPE", nBase - 3)
         Dim p As New csPanelService
-        Dono().Controls.Add(p)
+        Celula().Controls.Add(p)
         Dim o As New csUploadEstoqueProdutosECommerce(Nothing, p)
         o.IniciaProcesso()
 
@@ -342,7 +330,7 @@ Public Class jalteZoServicesTests
     Public Sub EConnex_SaleBecomesAnOrderAndTheShopIsTold()
         Dim cId = "X" & nBase
         Arquivo("ECONNEX", "vendas.json", Venda(cId))
-        Dim o As New csDownloadVendasEConnex(Dono())
+        Dim o As New csDownloadVendasEConnex(Celula())
 
         Chama(o, "Execute", Campo(o, "oVX"))
 
@@ -355,7 +343,7 @@ Public Class jalteZoServicesTests
         Sql("INSERT INTO MXPEDCFI (CFICODPED, CFINLJPED, CFIORIPED, CFISEUPED) VALUES (@p0, 1, 'X', @p1)", nBase, "N" & nBase)
         Sql("INSERT INTO MXNOTCFI (CFICODNOT, CFINLJNOT, CFINUMNOT, CFIPEDNOT, CFIFLGNOT, CFISTANOT) VALUES (@p0, 1, @p0, @p0, 'NNS', 'Norma')", nBase)
         Sql("INSERT INTO MXNFECFI (CFINUMNFE, CFINLJNFE, CFISERNFE, CFICHVNFE, CFIXMLNFE) VALUES (@p0, 1, '1', @p1, '<nfeProc/>')", nBase, "CHAVE" & nBase)
-        Dim o As New csUploadNotaFiscalEConnex(Dono())
+        Dim o As New csUploadNotaFiscalEConnex(Celula())
 
         Chama(o, "Execute", Campo(o, "oNX"))
 
@@ -371,7 +359,7 @@ Public Class jalteZoServicesTests
         Sql("INSERT INTO MXPECCFI (CFIPROPEC, CFINLJPEC, CFISINPEC) VALUES (@p0, 1, 'S')", cCod)
         Sequencia("OEC", "EST", nBase - 1)
         Sequencia("EST", "UPE", nBase - 3)
-        Dim o As New csUploadProdutosEConnex(Dono())
+        Dim o As New csUploadProdutosEConnex(Celula())
         o.IniciarProcesso()
 
         Chama(Campo(o, "oEstoque"), "Execute", Campo(o, "oUX"))

@@ -4,7 +4,6 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports jalteZo
 Imports maxUtilitarios.Componentes.Configuracoes
-Imports Npgsql
 Imports Xunit
 
 ' 008's host (issue 9): the window and its services as frmMain makes and starts them, run by their
@@ -17,25 +16,6 @@ Public Class jalteZoTests
     Public Sub New()
         Call New maxCFG().StartCFG()
     End Sub
-
-    ''' <summary>Keeps the window's messages (and so the services' timers) going until lDone or 20 s.</summary>
-    Private Shared Function Espera(lDone As Func(Of Boolean)) As Boolean
-        Dim dFim = Now.AddSeconds(20)
-        Do Until lDone() OrElse Now > dFim
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
-        Return lDone()
-    End Function
-
-    ''' <summary>A cell of frmMain's grid: a panel on a window that is shown.</summary>
-    Private Shared Function Celula() As Panel
-        Dim f As New Form With {.ShowInTaskbar = False}
-        Dim p As New Panel
-        f.Controls.Add(p)
-        f.Show()
-        Return p
-    End Function
 
     ''' <summary>Stops a service's timers once its workers are idle, so it takes no rows of later tests.</summary>
     Private Shared Sub Para(o As Object)
@@ -67,7 +47,7 @@ Public Class jalteZoTests
         Assert.True(File.Exists(cControl))
         f.Close()
         Assert.False(File.Exists(cControl))
-        Para(f.oPO) : Para(f.oWA) : Para(GetType(frmMain).GetField("oSS", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+        Para(f.oPO) : Para(f.oWA) : Para(Campo(f, "oSS"))
     End Sub
 
     <Fact>
@@ -123,7 +103,7 @@ Public Class jalteZoTests
         Assert.Contains("<body>Desativado</body>", Pergunta("PagueMax"))
         Assert.Contains("<body>IFoodRouter Inativo</body>", Pergunta("IFoodRouter"))
         Assert.Contains("<body>Chave invalida.</body>", Pergunta("Outra"))
-        CType(GetType(csServerSocket).GetField("serverSocket", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(oSS), Net.Sockets.Socket).Close()
+        CType(Campo(oSS, "serverSocket"), Net.Sockets.Socket).Close()
         Para(oSS)
     End Sub
 

@@ -13,10 +13,8 @@ Public Class maxDataBaseTests
             Assert.Equal(Tuple.Create(2, 2), Tuple.Create(oFunc.Item3, oFunc.Item4))
             ' A procedure with its script: its text and the order [Get] leaves; one without: empty, 0.
             Dim oProc = lCreate.Find(Function(t) t.Item1 = "cs_imp_Reserva")
-            If oProc.Item2.Length > 0 Then
-                Assert.Contains("cs_imp_Reserva", oProc.Item2.ToString, StringComparison.OrdinalIgnoreCase)
-                Assert.Equal(3, oProc.Item3)
-            End If
+            Assert.Contains("cs_imp_Reserva", oProc.Item2.ToString, StringComparison.OrdinalIgnoreCase)
+            Assert.Equal(3, oProc.Item3)
             Dim oNone = lCreate.Find(Function(t) t.Item1 = "cs_bi_MetaVendas_LOJ")
             Assert.Equal(Tuple.Create(0, 0, 2), Tuple.Create(oNone.Item2.Length, oNone.Item3, oNone.Item4))
             Dim lDrop = oRes.ToDrop()

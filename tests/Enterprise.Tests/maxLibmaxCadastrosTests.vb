@@ -1,6 +1,5 @@
 Imports maxLib.maxCadastros
 Imports maxUtilitarios.Componentes.BancoDados
-Imports Npgsql
 Imports Xunit
 
 ' 009: AtualizaIndicante.ProcessaIndicante on rows each test makes (a CPF and customer codes of its own).
