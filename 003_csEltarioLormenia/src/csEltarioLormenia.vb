@@ -129,8 +129,9 @@ End Sub
 
 Private Sub csIntegraEltario_Resize(sender As Object, e As EventArgs) Handles Me.Resize
 
-   ' A hidden form (in the tray) takes no Resize: under Mono the MinimizeBox changes of an export raise one.
-   If Not Me.Visible Then Exit Sub
+   ' In the tray (icon shown) the form is already minimized: under Mono the export's MinimizeBox changes and the
+   ' restore's Show() raise a Resize that says Minimized, which is skipped.
+   If niExporta.Visible AndAlso Me.WindowState = FormWindowState.Minimized Then Exit Sub
    ' Before hiding, the pickers are reset to the backing dates and made invisible. From then on
    ' the date properties read the fields that the timer and ExportaTodos update.
    If Me.WindowState = FormWindowState.Minimized Then

@@ -107,6 +107,22 @@ Public Class csEltarioLormeniaTests
         End Using
     End Sub
 
+    ''' <summary>Minimized to the tray, then the icon's double-click. Under Xvfb alone (no window manager) the handler is
+    ''' called where the minimize and the restore would raise Resize; those that Show() raises come as they do.</summary>
+    <Fact>
+    Public Sub TrayIconDoubleClickRestoresTheWindowWithBothPickersAndTheTimerStopped()
+        Using frm = NewForm()
+            Dim ni = DirectCast(Campo(frm, "niExporta"), Windows.Forms.NotifyIcon), tmr = DirectCast(Campo(frm, "tmrExporta"), Windows.Forms.Timer)
+            frm.WindowState = Windows.Forms.FormWindowState.Minimized
+            Chama(frm, "csIntegraEltario_Resize", frm, EventArgs.Empty)
+            Assert.True(ni.Visible And tmr.Enabled)
+            Chama(frm, "niExporta_DoubleClick", ni, EventArgs.Empty)
+            Chama(frm, "csIntegraEltario_Resize", frm, EventArgs.Empty)
+            Assert.True(frm.Visible And frm.Controls.Find("edDataIni", True)(0).Visible And frm.Controls.Find("edDataFim", True)(0).Visible)
+            Assert.False(tmr.Enabled Or ni.Visible)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub TotalsDialogSumsByStatusAndSubtractsCancellationsAndReturns()
         Rows()
