@@ -1,8 +1,8 @@
 ' Stand-in for maxLib.csCysaniaIfood, the iFood web-service wrapper. Answers come from the folder of
 ' INI setting [Servicos] IFOOD: token.json (Token), events.json (list of Evento) and
 ' orders/<correlationId>.json (Pedido_V2). What the code sends (acknowledgements, confirmations,
-' rejections, store status) is written to its "enviados" subfolder; acknowledged events are not
-' polled again.
+' rejections, store status) is written to its "enviados" subfolder unless erros/<operation>.txt
+' refuses it; acknowledged events are not polled again.
 Imports System.IO
 Imports System.Windows.Forms
 Imports Newtonsoft.Json.Linq
@@ -37,19 +37,19 @@ Namespace maxLib
         End Function
 
         Public Sub enviaConfirmacao(aConfirmacoes As List(Of Confirmacao))
-            maxServicoWeb.Gravar(SERVICO, "acknowledgment", aConfirmacoes)
+            maxServicoWeb.Enviar(SERVICO, "acknowledgment", aConfirmacoes)
         End Sub
 
         Public Sub ifoodConfirmaIntegracao(cReference As String)
-            maxServicoWeb.Gravar(SERVICO, "confirmation", New With {.reference = cReference})
+            maxServicoWeb.Enviar(SERVICO, "confirmation", New With {.reference = cReference})
         End Sub
 
         Public Sub ifoodPedidoRejeitado(cReference As String, cMotivo As String)
-            maxServicoWeb.Gravar(SERVICO, "rejection", New With {.reference = cReference, .details = cMotivo})
+            maxServicoWeb.Enviar(SERVICO, "rejection", New With {.reference = cReference, .details = cMotivo})
         End Sub
 
         Public Sub ifoodFechaLoja(cUrl As String, cJson As String)
-            maxServicoWeb.Gravar(SERVICO, "status", New With {.url = cUrl, .body = JToken.Parse(cJson)})
+            maxServicoWeb.Enviar(SERVICO, "status", New With {.url = cUrl, .body = JToken.Parse(cJson)})
         End Sub
 
         ''' <summary>A field of the platform's answer, "" when it is missing.</summary>

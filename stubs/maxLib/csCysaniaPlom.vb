@@ -1,7 +1,7 @@
 ' Stand-in for maxLib.csCysaniaPlom, the Plom web-service wrapper. Answers come from the folder of
 ' INI setting [Servicos] PLOM: token.json ({"token": "..."}), polling.json (list of RetornoPolling)
 ' and orders/<pedidosId>.json (Pedido_Plom). Acknowledgements are written to its "enviados"
-' subfolder, and an acknowledged polling event is not returned again.
+' subfolder unless erros/ack.txt refuses them, and an acknowledged polling event is not returned again.
 Imports System.IO
 Imports System.Windows.Forms
 Imports Newtonsoft.Json.Linq
@@ -37,7 +37,7 @@ Namespace maxLib
         End Function
 
         Public Sub plomReconhecimento(nId As Long)
-            maxServicoWeb.Gravar(SERVICO, "ack", New With {.id = nId})
+            maxServicoWeb.Enviar(SERVICO, "ack", New With {.id = nId})
         End Sub
 
         Public Class RetornoPolling

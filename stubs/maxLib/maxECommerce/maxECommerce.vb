@@ -3,6 +3,7 @@
 ' "mx", e.g. 'EnderecoWebService', CFIVALCUN = its value), the category levels, the text format and
 ' the shops' sales lists.
 Imports maxUtilitarios
+Imports Newtonsoft.Json.Linq
 
 Namespace maxLib.maxECommerce
     Public Class maxECommerce
@@ -108,14 +109,20 @@ Namespace maxLib.maxECommerce
         ''' <summary>
         ''' The shop's sales of vendas.json not yet reported back (ids sent in a "status" file),
         ''' each sale marked with the ERP's origin code; Nothing when the shop gave no answer.
+        ''' Numbers are read as decimals, so a column's type is not that of its first row's value.
         ''' </summary>
         Friend Shared Function ListaVendas(cServico As String, cOrigem As String) As DataSet
-            Dim ds As DataSet = maxServicoWeb.Ler(Of DataSet)(cServico, "vendas.json")
-            If ds Is Nothing OrElse Not ds.Tables.Contains("PED") Then Return Nothing
+            Dim oVendas As JObject = maxServicoWeb.Ler(Of JObject)(cServico, "vendas.json")
+            If oVendas Is Nothing Then Return Nothing
+            For Each v In oVendas.Descendants.OfType(Of JValue).Where(Function(x) x.Type = JTokenType.Integer OrElse x.Type = JTokenType.Float).ToList
+                v.Value = CDec(v.Value)
+            Next
+            Dim ds As DataSet = oVendas.ToObject(Of DataSet)
+            If Not ds.Tables.Contains("PED") Then Return Nothing
             Dim hInformados = maxServicoWeb.IdsEnviados(cServico, "status")
             Dim dtPed As DataTable = ds.Tables("PED")
             If Not dtPed.Columns.Contains("CFIORIPED") Then dtPed.Columns.Add("CFIORIPED", GetType(String))
-            For Each r As DataRow In dtPed.Rows
+            For Each r As DataRow In dtPed.Select()
                 If hInformados.Contains(r("CFICODPED").ToString) Then
                     If ds.Tables.Contains("ITE") Then
                         For Each rIte In ds.Tables("ITE").Select().Where(Function(x) x("CFIPEDITE").ToString = r("CFICODPED").ToString)

@@ -38,7 +38,7 @@ Namespace maxLib.maxECommerce
         End Function
 
         Public Sub mxMagentoUpdStatus(xVendas As DataSet)
-            If xVendas.Tables("PED").Rows.Count > 0 Then maxServicoWeb.Gravar(SERVICO, "status", xVendas.Tables("PED").Rows.Cast(Of DataRow).Select(Function(r) New With {.id = r("CFICODPED").ToString, .status = "processing"}).ToList)
+            If xVendas.Tables("PED").Rows.Count > 0 Then Enviar("status", xVendas.Tables("PED").Rows.Cast(Of DataRow).Select(Function(r) New With {.id = r("CFICODPED").ToString, .status = "processing"}).ToList)
         End Sub
 
         Public Function ProdutoCarregar(Optional cCodigo As String = Nothing) As DataTable
