@@ -395,13 +395,11 @@ Public Class csIFood
                     Dim reader As DataRow = Nothing
                     oItens = pedido.items(i)
                     Dim cExt As String = oIF.ValorCampo(oItens.externalCode)
-                    ' Both branches end with the same code. Only an item without an external code
-                    ' sets cDesOBS, which is declared outside the loop and so carries over to
-                    ' later items.
+                    ' Both branches end with the same code. Each item is stored under its own name.
+                    cDesOBS = oIF.ValorCampo(oItens.name).Trim
                     If cExt = "" Then
 
                         cExt = "99.99.999"
-                        cDesOBS = oIF.ValorCampo(oItens.name).Trim
 
                     Else
 
