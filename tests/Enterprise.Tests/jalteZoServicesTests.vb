@@ -5,7 +5,7 @@ Imports maxUtilitarios
 Imports maxUtilitarios.Componentes.Configuracoes
 Imports Xunit
 
-' 008's web-service and back-office services (issues 10-12), each job run through the service class
+' 008's web-service and back-office services (issues 10-12, 16), each job run through the service class
 ' as frmMain makes it, on rows and service files each test makes (ids of its own).
 Public Class jalteZoServicesTests
     Private Shared ReadOnly oRnd As New Random()
@@ -83,6 +83,17 @@ Public Class jalteZoServicesTests
 
         Assert.Equal(CObj("CLIENTE " & cRef), Sql("SELECT C.CFINOMCLI FROM MXCLICFI C JOIN MXPEDCFI P ON P.CFICLIPED = C.CFICODCLI WHERE P.CFISEUPED = @p0", cRef))
         Assert.Equal(CObj("OUTRO"), Sql("SELECT CFINOMCLI FROM MXCLICFI WHERE CFICODCLI = @p0", nBase))
+    End Sub
+
+    <Fact>
+    Public Sub IFood_ItemWithAnExternalCodeAfterOneWithoutIsStoredUnderItsOwnName()
+        Dim cRef = "IE" & nBase
+        Arquivo("IFOOD", "orders/" & cRef & ".json", PedidoIFood(cRef, (nBase * 10L + 4).ToString))
+        Arquivo("IFOOD", "events.json", "[{'id': 'P" & cRef & "', 'code': 'PLACED', 'correlationId': '" & cRef & "'}]")
+
+        Chama(NovoIFood(), "bw_IFood_DoWork", Nothing, New DoWorkEventArgs(Nothing))
+
+        Assert.Equal(CObj("PIZZA|SUCO"), Sql("SELECT STRING_AGG(I.CFIDESITE, '|' ORDER BY I.CFISEQITE) FROM MXITECFI I JOIN MXPEDCFI P ON P.CFICODPED = I.CFIPEDITE AND P.CFINLJPED = I.CFINLJITE WHERE P.CFISEUPED = @p0", cRef))
     End Sub
 
     <Fact>
@@ -262,9 +273,10 @@ Public Class jalteZoServicesTests
         Sql("INSERT INTO MXSQCCFI (CFIARQSQC, CFIREFSQC, CFICODSQC) VALUES (@p0, @p1, @p2)", cArq, cRef, nValor)
     End Sub
 
-    Private Function Venda(cId As String) As String
-        Return "{'PED': [{'CFICODPED': '" & cId & "', 'CFINCLPED': 'ANA', 'CFIVALPED': 99.9, 'CFIFREPED': 10, 'CFIDTEPED': '2026-12-14', 'CFISTAPED': 'Pedid'}]," &
-               " 'ITE': [{'CFIPEDITE': '" & cId & "', 'CFIPROITE': '01.02.003', 'CFIDESITE': 'CAMISA', 'CFIQTDITE': 1, 'CFIPRCITE': 89.9}]}"
+    ''' <summary>The shop's answer with one sale of one item per id.</summary>
+    Private Function Venda(ParamArray aIds As String()) As String
+        Return "{'PED': [" & String.Join(",", aIds.Select(Function(c) "{'CFICODPED': '" & c & "', 'CFINCLPED': 'ANA', 'CFIVALPED': 99.9, 'CFIFREPED': 10, 'CFIDTEPED': '2026-12-14', 'CFISTAPED': 'Pedid'}")) & "]," &
+               " 'ITE': [" & String.Join(",", aIds.Select(Function(c) "{'CFIPEDITE': '" & c & "', 'CFIPROITE': '01.02.003', 'CFIDESITE': 'CAMISA', 'CFIQTDITE': 1, 'CFIPRCITE': 89.9}")) & "]}"
     End Function
 
     <Fact>
@@ -278,6 +290,21 @@ Public Class jalteZoServicesTests
 
         Assert.Equal(CObj("E|ANA|1"), Sql("SELECT P.CFIORIPED || '|' || P.CFINCLPED || '|' || COUNT(I.*) FROM MXPEDCFI P JOIN MXITECFI I ON I.CFIPEDITE = P.CFICODPED AND I.CFINLJITE = P.CFINLJPED WHERE P.CFISEUPED = @p0 GROUP BY P.CFIORIPED, P.CFINCLPED", cId))
         Assert.Single(Enviado("MAGENTO", "status", """" & cId & """"))
+    End Sub
+
+    <Fact>
+    Public Sub Magento_SaleAddedAfterAnEarlierPassIsDownloadedAndItsStatusSent()
+        Dim cId = "M" & nBase, cNova = "M" & nBase & "B"
+        ConfiguraLoja()
+        Arquivo("MAGENTO", "vendas.json", Venda(cId))
+        Dim o As New csDownloadVendasECommerce(Celula())
+        Chama(o, "Execute", Campo(o, "oVE"))
+        Arquivo("MAGENTO", "vendas.json", Venda(cId, cNova))
+
+        Chama(o, "Execute", Campo(o, "oVE"))
+
+        Assert.Equal(CObj(1L), Sql("SELECT COUNT(*) FROM MXPEDCFI WHERE CFIORIPED = 'E' AND CFISEUPED = @p0", cNova))
+        Assert.Single(Enviado("MAGENTO", "status", """" & cNova & """"))
     End Sub
 
     <Fact>
@@ -336,6 +363,18 @@ Public Class jalteZoServicesTests
 
         Assert.Equal(CObj("X|1"), Sql("SELECT P.CFIORIPED || '|' || COUNT(I.*) FROM MXPEDCFI P JOIN MXITECFI I ON I.CFIPEDITE = P.CFICODPED AND I.CFINLJITE = P.CFINLJPED WHERE P.CFISEUPED = @p0 GROUP BY P.CFIORIPED", cId))
         Assert.Single(Enviado("ECONNEX", "status", """idEnvio"": """ & cId & """"))
+    End Sub
+
+    <Fact>
+    Public Sub EConnex_FractionalQuantityAfterAnIntegerOneIsStoredAsGiven()
+        Dim cId = "Q" & nBase
+        Arquivo("ECONNEX", "vendas.json", "{'PED': [{'CFICODPED': '" & cId & "', 'CFINCLPED': 'ANA'}], 'ITE': [{'CFIPEDITE': '" & cId & "', 'CFIPROITE': '01.02.003', 'CFIQTDITE': 2}," &
+                                          " {'CFIPEDITE': '" & cId & "', 'CFIPROITE': '01.02.004', 'CFIQTDITE': 0.5}]}")
+        Dim o As New csDownloadVendasEConnex(Celula())
+
+        Chama(o, "Execute", Campo(o, "oVX"))
+
+        Assert.Equal(CObj("2|0.5"), Sql("SELECT STRING_AGG(I.CFIQTDITE::text, '|' ORDER BY I.SR_RECNO) FROM MXITECFI I JOIN MXPEDCFI P ON P.CFICODPED = I.CFIPEDITE AND P.CFINLJPED = I.CFINLJITE WHERE P.CFISEUPED = @p0", cId))
     End Sub
 
     <Fact>
