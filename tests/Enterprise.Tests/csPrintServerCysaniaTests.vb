@@ -94,12 +94,13 @@ Public Class csPrintServerCysaniaTests
     End Sub
 
     <Fact>
-    Public Sub Job3_PrintsTheBillOfTheNewestOpenOrderAndMarksTheRequestInterno()
+    Public Sub Job3_PrintsTheBillOfTheNewestOpenOrderWithItsItemsAndTotalAndMarksTheRequestInterno()
         Dim nRpa = CInt(Sql("select coalesce(max(cficodrpa), 0) + 1 from mxrpacfi"))
         Dim nPed = CInt(Sql("select coalesce(max(cficodped), 0) + 10 from mxpedcfi"))
         Sql("insert into mxrpacfi (cficodrpa, cfistarpa) values (@p0, @p1)", nRpa, CInt(maxCysania.eStatusRPA.Imprimir))
-        Sql("insert into mxpedcfi (cficodped, cfioriped, cfitpvped, cfistaped, cfirpaped) values (@p0, 'M', '1', 'Orçam', @p3), (@p1, 'C', '1', 'Orçam', @p3), (@p2, 'M', '1', 'Orcam', @p3)",
+        Sql("insert into mxpedcfi (cficodped, cfioriped, cfitpvped, cfistaped, cfirpaped, cfivalped) values (@p0, 'M', '1', 'Orçam', @p3, 67.5), (@p1, 'C', '1', 'Orçam', @p3, 0), (@p2, 'M', '1', 'Orcam', @p3, 0)",
             nPed, nPed + 2, nPed - 1, nRpa)
+        Sql("insert into mxitecfi (cfipedite, cfiproite, cfidesite, cfiqtdite, cfiprcite) values (@p0, 'P1', 'PIZZA', 1, 60), (@p0, 'S2', 'SUCO', 1.5, 5)", nPed)
         Dim f As New csPrintServerCysania.Form1
         For i = 1 To 20
             If CInt(Sql("select cfistarpa from mxrpacfi where cficodrpa = @p0", nRpa)) <> CInt(maxCysania.eStatusRPA.Imprimir) Then Exit For
@@ -107,7 +108,8 @@ Public Class csPrintServerCysaniaTests
         Next
         f.Dispose()
         Assert.Equal(CInt(maxCysania.eStatusRPA.Interno), CInt(Sql("select cfistarpa from mxrpacfi where cficodrpa = @p0", nRpa)))
-        Assert.Contains("CONTA - Pedido " & nPed & vbLf, Impresso("conta").Replace(vbCrLf, vbLf))
+        Assert.Contains($"CONTA - Pedido {nPed}{vbLf}P1 PIZZA: 1 x {60D:N2} = {60D:N2}{vbLf}S2 SUCO: {1.5D:0.###} x {5D:N2} = {7.5D:N2}{vbLf}TOTAL {67.5D:N2}{vbLf}-",
+                        Impresso("conta").Replace(vbCrLf, vbLf))
     End Sub
 
     <Fact>

@@ -113,7 +113,8 @@ Public Class jalteZoTests
         Dim nRpa = nBase
         Sql("INSERT INTO MXFILCFI (CFITXTFIL) VALUES (@p0)", cTicket & "|x|cozinha" & nBase)
         Sql("INSERT INTO MXRPACFI (CFICODRPA, CFISTARPA) VALUES (@p0, 4)", nRpa)
-        Sql("INSERT INTO MXPEDCFI (CFICODPED, CFINLJPED, CFIORIPED, CFITPVPED, CFISTAPED, CFIRPAPED) VALUES (@p0, 1, 'M', '1', 'Orçam', @p0)", nRpa)
+        Sql("INSERT INTO MXPEDCFI (CFICODPED, CFINLJPED, CFIORIPED, CFITPVPED, CFISTAPED, CFIRPAPED, CFIVALPED) VALUES (@p0, 1, 'M', '1', 'Orçam', @p0, 13)", nRpa)
+        Sql("INSERT INTO MXITECFI (CFIPEDITE, CFIPROITE, CFIDESITE, CFIQTDITE, CFIPRCITE) VALUES (@p0, 'C1', 'CAFE', 2, 4), (@p0, 'B2', 'BOLO', 1, 5)", nRpa)
         Ini("ModoSistema|ImprimeContaAuto", "S")
         Dim oPS As New jalteZo.csPrintServerCysania(Celula())
         oPS.IniciaProcesso()
@@ -124,7 +125,8 @@ Public Class jalteZoTests
         oPS.EncerrarProcesso()
         Assert.Equal(cTicket, File.ReadAllLines(cCozinha)(0))
         Assert.Equal(0L, Sql("SELECT COUNT(*) FROM MXFILCFI WHERE CFITXTFIL LIKE @p0", cTicket & "%"))
-        Assert.Contains("CONTA - Pedido " & nRpa, File.ReadAllText(cConta))
+        Assert.Contains($"CONTA - Pedido {nRpa}{vbLf}C1 CAFE: 2 x {4D:N2} = {8D:N2}{vbLf}B2 BOLO: 1 x {5D:N2} = {5D:N2}{vbLf}TOTAL {13D:N2}{vbLf}-",
+                        File.ReadAllText(cConta).Replace(vbCrLf, vbLf))
     End Sub
 
     <Fact>

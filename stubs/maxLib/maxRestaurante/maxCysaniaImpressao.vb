@@ -67,19 +67,33 @@ Namespace maxLib.maxRestaurante
             Public Property mxVersaoSistema As String = ""
             Public Property mxQrCodePIX As String = ""
 
+            Private ReadOnly oConn As maxConexao
+
             Public Sub New(oConn As maxConexao)
+                Me.oConn = oConn
             End Sub
 
-            ''' <summary>Writes the bill of order cCodPed with the day's fees row (drThf) as given.</summary>
+            ''' <summary>
+            ''' Writes the bill of order cCodPed, read through the connection: its items (MXITECFI: product,
+            ''' description, quantity x unit price = line total), the order's total (MXPEDCFI.CFIVALPED) and
+            ''' the PIX QR code when given. The day's hours row (drThf) is not printed.
+            ''' </summary>
             Public Sub ImprimeConta(drThf As DataRow, cCodPed As String, Optional lX As Boolean = True)
                 Dim sb As New Text.StringBuilder
                 sb.AppendLine($"{mxNomeSistema} {mxVersaoSistema}")
                 sb.AppendLine($"CONTA - Pedido {cCodPed}")
-                If drThf IsNot Nothing Then
-                    For Each oCol As DataColumn In drThf.Table.Columns
-                        sb.AppendLine($"{oCol.ColumnName}={drThf(oCol)}")
-                    Next
-                End If
+                Using cmd = oConn.NewCommand("SELECT CFIPROITE, CFIDESITE, CFIQTDITE, CFIPRCITE, CFIQTDITE * CFIPRCITE FROM MXITECFI WHERE CFIPEDITE = @ped ORDER BY SR_RECNO")
+                    cmd.Parameters.AddWithValue("ped", CLng(cCodPed))
+                    Using r = cmd.ExecuteReader()
+                        Do While r.Read()
+                            sb.AppendLine($"{r(0)} {r(1)}: {r(2):0.###} x {r(3):N2} = {r(4):N2}")
+                        Loop
+                    End Using
+                End Using
+                Using cmd = oConn.NewCommand("SELECT CFIVALPED FROM MXPEDCFI WHERE CFICODPED = @ped LIMIT 1")
+                    cmd.Parameters.AddWithValue("ped", CLng(cCodPed))
+                    sb.AppendLine($"TOTAL {cmd.ExecuteScalar():N2}")
+                End Using
                 If mxQrCodePIX <> "" Then sb.AppendLine("PIX: " & mxQrCodePIX)
                 Imprimir("conta", sb.ToString.TrimEnd)
             End Sub
