@@ -107,18 +107,23 @@ Public Class csEltarioLormeniaTests
         End Using
     End Sub
 
-    ''' <summary>Minimized to the tray, then the icon's double-click. Under Xvfb alone (no window manager) the handler is
-    ''' called where the minimize and the restore would raise Resize; those that Show() raises come as they do.</summary>
+    ''' <summary>Minimized to the tray, the midnight export, then the icon's double-click with the handlers the start
+    ''' (Program) adds. Under Xvfb alone (no window manager) the minimize's Resize is raised by the test, and Mono raises
+    ''' none for the restore, as under icewm after an export.</summary>
     <Fact>
-    Public Sub TrayIconDoubleClickRestoresTheWindowWithBothPickersAndTheTimerStopped()
+    Public Sub TrayIconDoubleClickAfterATimerExportRestoresTheWindowWithBothPickersAndTheTimerStopped()
         Using frm = NewForm()
             Dim ni = DirectCast(Campo(frm, "niExporta"), Windows.Forms.NotifyIcon), tmr = DirectCast(Campo(frm, "tmrExporta"), Windows.Forms.Timer)
+            frm.GetType().Assembly.GetType("csEltarioLormenia.Program").GetMethod("LigaRestauracao").Invoke(Nothing, {frm})
             frm.WindowState = Windows.Forms.FormWindowState.Minimized
             Chama(frm, "csIntegraEltario_Resize", frm, EventArgs.Empty)
+            Chama(frm, "tmrExporta_Tick", frm, EventArgs.Empty)
             Assert.True(ni.Visible And tmr.Enabled)
-            Chama(frm, "niExporta_DoubleClick", ni, EventArgs.Empty)
-            Chama(frm, "csIntegraEltario_Resize", frm, EventArgs.Empty)
-            Assert.True(frm.Visible And frm.Controls.Find("edDataIni", True)(0).Visible And frm.Controls.Find("edDataFim", True)(0).Visible)
+            Assert.NotEmpty(FileLines("SELLOUT"))
+            Chama(ni, "OnDoubleClick", EventArgs.Empty)
+            Dim edIni = DirectCast(frm.Controls.Find("edDataIni", True)(0), Windows.Forms.DateTimePicker), edFim = DirectCast(frm.Controls.Find("edDataFim", True)(0), Windows.Forms.DateTimePicker)
+            Assert.True(frm.Visible And edIni.Visible And edFim.Visible)
+            Assert.Equal(New Date() {CDate(Chama(frm, "DefDataIni", Today)), Today}, {edIni.Value, edFim.Value})
             Assert.False(tmr.Enabled Or ni.Visible)
         End Using
     End Sub
