@@ -224,7 +224,7 @@ Namespace DAO
                     If sLinhaTexto.Length > 0 Then sObservacoes &= $"{sLinhaTexto}{vbCrLf}"
                 Next
 
-                sRangeForPrinter = $"Modulo=ImpressaoReservas?cNameRel=ImpressaoReservas&CFICODPED={CFICODPED}&CFINLJPED={CFINLJPED}&LJTERM={1}&CFICLIPED={pedido.mxFieldValue("CFICLIPED")}&mxContato=&mxEmail=&mxPrazoEntrega=&mxDataValidade=&mxObservacao={sObservacoes}&mxTituloRelacao=&IMPIMG=False&IMPSRV=False"
+                sRangeForPrinter = $"Modulo=ImpressaoReservas?cNameRel=ImpressaoReservas&CFICODPED={CFICODPED}&CFINLJPED={CFINLJPED}&LJTERM={1}&CFICLIPED={pedido.mxFieldValue("CFICLIPED")}&mxContato=&mxEmail=&mxPrazoEntrega=&mxDataValidade=&mxObservacao={sObservacoes.Replace("&", "%26")}&mxTituloRelacao=&IMPIMG=False&IMPSRV=False"
             End Using
 
             dsRel = New maxGerencial.wsRelVendas().csRel_ImpressaoReserva(sRangeForPrinter)
