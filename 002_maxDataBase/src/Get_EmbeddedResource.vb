@@ -65,7 +65,6 @@ Public Class Get_EmbeddedResource
         "cs_rel_CysaniaDescontoMatriculas_Sintetico",
         "cs_rel_DocumentosGerados", "cs_rel_MovimentoFinanceiro",
         "cs_rel_DescontosConcedidos", "cs_rel_ReceberPagar",
-        "cs_rel_VenDevolucao_Analitico",
         "cs_rel_ApuracaoComissaoRecebida",
         "cs_rel_ApuracaoComissaoRecebidaCliente",
         "cs_rel_ApuracaoComissaoRecebidaProduto",
