@@ -153,10 +153,13 @@ Private Sub csIntegraEltario_Resize(sender As Object, e As EventArgs) Handles Me
    Else
       ' On restore, an empty backing date falls back to today, and the start date to DefDataIni of
       ' the end date.
-      edDataFim.Value       = GetNoEmpty(dDataFim, Now.Date)
-      edDataFim.Visible     = True
-      edDataIni.Value       = GetNoEmpty(dDataIni, DefDataIni(edDataFim.Value))
-      edDataIni.Visible     = True
+      If Not edDataFim.Visible Then
+         edDataFim.Value       = GetNoEmpty(dDataFim, Now.Date)
+         edDataFim.Visible     = True
+         edDataIni.Value       = GetNoEmpty(dDataIni, DefDataIni(edDataFim.Value))
+         edDataIni.Visible     = True
+
+      End If
 
       tmrExporta.Stop()
 
@@ -595,11 +598,11 @@ Private Sub ExportaCli()
          fSay("BRA", 3, , False)                                                          ' Código do país 105
          fSay(cDesRegiao, 60, False, False)                                               ' REGIÃO COMERCIAL
          fSay(oEndereco.UF, 2, , False)                                                   ' Estado cliente
-         fSay(($"{ oEndereco.Cidade.Trim() }" & _
-               $"{ NoEmpty(oEndereco.Numero.Trim(), ", ", "" , False) }" & _
-               $"{ NoEmpty(oEndereco.Complemento, " - ", "", False) }"), 60, , False)     ' Município cliente
+         fSay(oEndereco.Cidade, 60, , False)                                              ' Município cliente
          fSay(oEndereco.Bairro, 60, , False)                                              ' Bairro cliente
-         fSay(oEndereco.Logradouro, 120, , False)                                         ' Endereço do cliente
+         fSay(($"{ oEndereco.Logradouro.Trim() }" & _
+               $"{ NoEmpty(oEndereco.Numero.Trim(), ", ", "" , False) }" & _
+               $"{ NoEmpty(oEndereco.Complemento, " - ", "", False) }"), 120, , False)    ' Endereço do cliente
          fSay(""                      , 60, False, False)                                 ' COMPLEMENTO DO ENDEREÇO DO CLIENTE
          fSay(""                       , 14, False, False)                                ' CNPJ DA LOJA
          fSay(cDesVende, 60, , False)                                                     ' CODIGO DO VENDEDOR RESPONSAVEL
@@ -662,7 +665,7 @@ Private Sub ExportaNot()
 
       End Select
       ' For transfers the counterpart is the receiving store, not a customer.
-      If cTipo="T" Then
+      If cTipo="T" OrElse (cTipo="C" AndAlso mxFieldValue(aRow, "CFISTONOT")="Trans") Then
          cCodPro     = mxFieldValue(aRow, "CFICGCLJT")
          cCepPro     = mxFieldValue(aRow, "CFICEPLJT")
 
@@ -735,19 +738,23 @@ Private Sub ExportaTodos()
       edCodFabr.ReadOnly   = True
       edPathArq.ReadOnly   = True
 
-      ExportaLoj()
-      ExportaLis()
-      ExportaEst()
-      ExportaCli()
-      ExportaNot()
+      Try
+         ExportaLoj()
+         ExportaLis()
+         ExportaEst()
+         ExportaCli()
+         ExportaNot()
 
-      btExpTodos.Enabled   = True
-      btRelTotais.Enabled  = True
-      edDataIni.Enabled    = True
-      edDataFim.Enabled    = True
-      edCodFabr.ReadOnly   = False
-      edPathArq.ReadOnly   = False
-      MinimizeBox          = True
+      Finally
+         btExpTodos.Enabled   = True
+         btRelTotais.Enabled  = True
+         edDataIni.Enabled    = True
+         edDataFim.Enabled    = True
+         edCodFabr.ReadOnly   = False
+         edPathArq.ReadOnly   = False
+         MinimizeBox          = True
+
+      End Try
       ' Setting the end date to today makes the timer wait until the next day before the following
       ' automatic export.
       dDataFim             = Now.Date()
@@ -811,7 +818,8 @@ End Function
 Private Shared Function ListaCodigos(ByVal cCodFabr As String) As String
 
    ' Mantém apenas dígitos e vírgulas da lista de fabricantes.
-   Return New String(If(cCodFabr, "").Where(Function(c) Char.IsDigit(c) OrElse c = ","c).ToArray())
+   Return String.Join(",", New String(If(cCodFabr, "").Where(Function(c) Char.IsDigit(c) OrElse c = ","c).ToArray()) _
+                              .Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries))
 
 End Function
 #End Region

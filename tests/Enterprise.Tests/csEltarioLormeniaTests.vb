@@ -72,9 +72,13 @@ Public Class csEltarioLormeniaTests
     End Sub
 
     <Fact>
-    Public Sub ExportWritesTheFiveFilesForThePeriod()
+    Public Sub ExportWritesTheFiveFilesForThePeriodAndAFailedExportLeavesTheButtonsUsable()
         Rows()
         Using frm = NewForm()
+            Dim edPath = frm.Controls.Find("edPathArq", True)(0)
+            edPath.Text = IO.Path.Combine(cDir, "missing")
+            Assert.ThrowsAny(Of Exception)(Sub() Chama(frm, "ExportaTodos"))
+            edPath.Text = cDir
             Chama(frm, "ExportaTodos")
         End Using
         Dim aSell = FileLines("SELLOUT")
@@ -87,7 +91,7 @@ Public Class csEltarioLormeniaTests
         Assert.Equal("E", aSell(6))
         Assert.Contains($"V;55666777000188;LORMENIA TESTE;{cPro};SABONETE 90G;NI;NI;;;;;E;7891234567895;CX 12;UN;1000;A;20030110", FileLines("CADPROD"))
         Assert.Contains($"55666777000188;7891234567895;;;2500;H;20030331", FileLines("POSESTQ").Select(Function(l) String.Join(";", l.Split(";"c).Skip(2))))
-        Assert.Contains($"V;22333444000155;MERCADO TESTE;;BRA;;MT;CUIABA, 12;CENTRO;RUA A;;;{nBase} - VENDEDOR TESTE;20060101;78010100;NI;A", FileLines("PDVS"))
+        Assert.Contains($"V;22333444000155;MERCADO TESTE;;BRA;;MT;CUIABA;CENTRO;RUA A, 12;;;{nBase} - VENDEDOR TESTE;20060101;78010100;NI;A", FileLines("PDVS"))
         Assert.Equal("E", FileLines("CADSITE").Last())
     End Sub
 
