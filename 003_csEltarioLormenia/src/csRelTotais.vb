@@ -63,6 +63,7 @@ Public Class csRelTotais
         dtTotais.Columns.Add("TOT", GetType(String))
         dtTotais.Columns.Add("QTD", GetType(String))
         dtTotais.Columns.Add("ORD", GetType(Byte))
+        Try
 
         ' Closed notes are relabelled as sales first, so they fall into the same group and appear
         ' as one "Vendas" row.
@@ -123,7 +124,9 @@ Public Class csRelTotais
         oRowGer.mxRow("QTD") = nQtdGer.FormataValor("V", 4, True)
         oRowGer.Commit(Nothing)
 
-        dsNot.Dispose()
+        Finally
+            dsNot.Dispose()
+        End Try
 
         ' Sorting by ORD puts the grand total (6) last, which the completed handler relies on when
         ' styling the last row. The total row always exists, so the copy never works on an empty
@@ -133,6 +136,12 @@ Public Class csRelTotais
 
 
     Private Sub bwProcessar_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwProcessar.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            lbStatus.Visible = False
+            btConfirma.Enabled = True
+            edDatIni.Enabled = True
+            edDatFim.Enabled = True
+        End If
         Dim dtResult As DataTable = CType(e.Result, DataTable)
         gvTotais.DataSource = dtResult
 
