@@ -146,10 +146,10 @@ Public Class Form1
             End If
 
             For index = 0 To aIPs.Length - 1
-                ' This is a substring match against every local IP. In test mode the loopback
+                ' This is an exact match against every local IP. In test mode the loopback
                 ' names are added so a local database also counts as the server.
-                If .Host.Contains(aIPs(index)) Then
-                    cThisIP = aIPs(index)
+                If .Host = aIPs(index).ToString Then
+                    cThisIP = If(aIPs(index).ToString = "localhost", "127.0.0.1", aIPs(index).ToString)
                     lEhServer = True
                     Exit For
                 End If
@@ -238,9 +238,14 @@ Public Class Form1
             clientSocket = serverSocket.Accept()
             clientSocket.Send(headerByte, headerByte.Length, SocketFlags.None)
             clientSocket.Send(htmlByte, 0, htmlByte.Length, SocketFlags.None)
+            clientSocket.Shutdown(SocketShutdown.Both)
 
         Catch ex As Exception
 
+        Finally
+            If clientSocket IsNot Nothing Then
+                clientSocket.Close()
+            End If
         End Try
     End Sub
 
@@ -269,8 +274,17 @@ Public Class Form1
                 ' A recno is recorded before its row is deleted, so if the delete fails or a later
                 ' tick reads the same row again, it goes to the else branch and is deleted without
                 ' being printed a second time.
-                If lDados.ContemDados AndAlso Not Me.aImpressos.Contains(lDados.Rows(0).Item("sr_recno")) Then
-                    Me.aImpressos.Add(lDados.Rows(0).Item("sr_recno"))
+                Dim lNovo As Boolean = False
+                If lDados.ContemDados Then
+                    SyncLock Me.aImpressos
+                        If Not Me.aImpressos.Contains(lDados.Rows(0).Item("sr_recno")) Then
+                            Me.aImpressos.Add(lDados.Rows(0).Item("sr_recno"))
+                            lNovo = True
+                        End If
+                    End SyncLock
+                End If
+
+                If lNovo Then
 
                     Dim cTexto As String = lDados.Rows(0).Item("cfitxtfil").ToString
                     Dim lRecnoDado As Int64
