@@ -145,6 +145,7 @@ Public Class csFuncoes
                     csFuncoes.WriteINI(cAnotherWorkSpace, csFuncoes.GetAnotherWorkSpace(cAnotherWorkSpace), False)
                 Next
             End If
+            If oShortCut IsNot Nothing Then oShortCut.Close()
 
             csMain.mxIni.Save(csFuncoes.FILE_INI)
         End If
@@ -190,7 +191,9 @@ Public Class csFuncoes
     ''' <returns>VERDADEIRO(True) se pasta existe ou foi configurada</returns>
     Friend Shared Function ConfigureWorkSpace(ByVal cPath As String, Optional ByVal cAnotherWorkSpace As String = Nothing) As Boolean
         ' The default workspace is saved only when cPath has text and no alternate name is
-        ' given. Every other combination takes the alternate branch and returns True.
+        ' given. An empty cPath with no alternate name saves nothing. Every other combination
+        ' takes the alternate branch and returns True.
+        If String.IsNullOrEmpty(cPath) AndAlso String.IsNullOrEmpty(cAnotherWorkSpace) Then Return csFuncoes.IsConfiguredWorkSpace()
         If Not (String.IsNullOrEmpty(cPath) OrElse Not String.IsNullOrEmpty(cAnotherWorkSpace)) Then
             My.MySettings.Default.PathWorkSpace = cPath
             My.MySettings.Default.Save()
@@ -312,6 +315,7 @@ Public Class csFuncoes
 
                 End If
             End If
+            If oShortCut IsNot Nothing Then oShortCut.Close()
 
         Catch ex As Exception
 
@@ -537,7 +541,7 @@ Public Class csFuncoes
         ' A name that already ends in the extension is trimmed first. "Logo.ico" and "Logo"
         ' both ask for "<assembly name>.Logo.ico".
         If cName.ToLower.EndsWith("." & cExtension.ToLower) Then
-            cName = cName.Remove(cName.ToLower.IndexOf("." & cExtension.ToLower), ("." & cExtension).Length)
+            cName = cName.Remove(cName.ToLower.LastIndexOf("." & cExtension.ToLower), ("." & cExtension).Length)
         End If
 
         ' GetManifestResourceStream returns Nothing when no resource has that name.
