@@ -51,8 +51,8 @@ Public Class csMain
         ' No message loop runs until Application.Run, so DoEvents is what lets the splash repaint.
         Application.DoEvents()
 
-        ' Every ArgumentException in this block means "abort quietly": it is caught without a
-        ' message and the main form is never run.
+        ' Every ArgumentException with an empty message in this block means "abort quietly": it is
+        ' caught without a message and the main form is never run.
         Try
 
             Application.DoEvents()
@@ -128,7 +128,7 @@ Public Class csMain
 
             lInitialized = True
 
-        Catch ex As ArgumentException
+        Catch ex As ArgumentException When String.IsNullOrEmpty(ex.Message)
 
             lInitialized = False
 
