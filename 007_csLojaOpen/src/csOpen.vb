@@ -9,7 +9,7 @@ Public Class csOpen
         oProcessStartInfo.Arguments = csFuncoes.ARG_WORKSPACE & "=""" & csFuncoes.GetPathWorkSpace() & """"
         oProcessStartInfo.WindowStyle = ProcessWindowStyle.Maximized
         oProcessStartInfo.WorkingDirectory = Application.StartupPath
-        oProcessStartInfo.UseShellExecute = False
+        oProcessStartInfo.UseShellExecute = True
 
         Try
             Call Process.Start(oProcessStartInfo)
