@@ -51,7 +51,7 @@ Module Main
     With oLoja
       .Host = If(cUnidPadrao.Contains("="), cUnidPadrao.Split("=")(1), cUnidPadrao)
       .Database = If(cBDPadrao.Contains("="), cBDPadrao.Split("=")(1), cBDPadrao)
-      If .Host.Substring(0, 2) = "\\" Then
+      If .Host.StartsWith("\\") Then
         ' Nome do servidor manda com duas barras na frente, isso deve ser removido
         .Host = .Host.Substring(2)
         ' Pode ter uma instancia do banco de dados, se sim, retira
@@ -59,9 +59,9 @@ Module Main
       End If
       ' Verifica se a unidade eh um dos IP configurados
       For i As Integer = 0 To aIP.Length - 1
-        ' This is a substring match and the first hit wins. cMyIp stays empty when nothing
+        ' This is an exact match and the first hit wins. cMyIp stays empty when nothing
         ' matches.
-        If .Host.Contains(CStr(aIP(i))) Then
+        If String.Equals(.Host, CStr(aIP(i)), StringComparison.OrdinalIgnoreCase) Then
           cMyIp = CStr(aIP(i))
           Exit For
         End If
