@@ -85,6 +85,7 @@ Public Class csAccountCards
     Private oConciliadorBaixa As Conciliador
     Private oAC As csPanelService
     Private lProcessoAtivo As Boolean
+    Private lParado As Boolean
 
     Sub New(Owner As Control)
         Owner.Margin = New System.Windows.Forms.Padding(10, 10, 0, 0)
@@ -126,8 +127,9 @@ Public Class csAccountCards
     End Sub
 
     Private Sub bwEnvio_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then GravaLOG(e.Error.ToString)
         oAC.ToolStripStatusLabel1.Text = ""
-        tmEnvio.Start()
+        If Not lParado Then tmEnvio.Start()
     End Sub
 
     Private Sub Tick_Envio(ByVal source As Object, ByVal e As EventArgs)
@@ -166,7 +168,7 @@ Public Class csAccountCards
 
     Private Sub bwBaixa_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
         oAC.ToolStripStatusLabel1.Text = ""
-        tmBaixa.Start()
+        If Not lParado Then tmBaixa.Start()
     End Sub
 
     Private Sub Tick_Baixa(ByVal source As Object, ByVal e As EventArgs)
@@ -189,6 +191,9 @@ Public Class csAccountCards
     Private Sub btService_Click(sender As Object, e As EventArgs)
         If oAC.btService.Text.Equals("Parar") Then
             oAC.btService.Text = "Ativar"
+            lParado = True
+            tmEnvio.Stop()
+            tmBaixa.Stop()
             EncerrarProcesso(Me, False)
         Else
             oAC.btService.Text = "Parar"
@@ -248,7 +253,10 @@ Public Class csAccountCards
 
             mxConnBaixa.ExecuteSQL("SELECT CFICODLOJ,CFICTKLOJ FROM MXLOJCFI WHERE CFICTKLOJ <> '' AND CFICODLOJ > 0 ORDER BY CFICODLOJ", dtLOJ)
 
-            If dtLOJ Is Nothing OrElse dtLOJ.Rows.Count <= 0 Then Return
+            If dtLOJ Is Nothing OrElse dtLOJ.Rows.Count <= 0 Then
+                oConciliadorBaixa.Dispose()
+                Return
+            End If
 
             Dim cDataLancInicial As String = cDataBase
             Dim cDataLancFinal As String = Now.Date.ToShortDateString()
@@ -275,8 +283,8 @@ Public Class csAccountCards
                             If dsCCD.mxSeek({"CFICODCCD", "CFINPCCCD", "CFINLJCCD"}, {aParcelas(nParcela).referencia, aParcelas(nParcela).parcela, aParcelas(nParcela).unidadeNegocioId}, False, Nothing, False, Nothing) Then
                                 lRet = False
                                 Try
-                                    mxConnBaixa.mxBeginTrans(cRotina, {"CCD", "MCD"}, Nothing, False, True, 120)
-                                    mxConnBaixa.sndFOnly("CCD", {"DTC", "VLC", "TXC"}, True)
+                                    oConnBaixa.mxBeginTrans(cRotina, {"CCD", "MCD"}, Nothing, False, True, 120)
+                                    oConnBaixa.sndFOnly("CCD", {"DTC", "VLC", "TXC"}, True)
 
                                     dsCCD.mxRecLock()
                                     dsCCD.mxReplace("CFIDTCCCD", aParcelas(nParcela).dataRecebimento, True, Nothing)
@@ -292,14 +300,14 @@ Public Class csAccountCards
                                     ' together.
                                     lRet = (oConciliadorBaixa.setStatusBaixaPagamentos(aParcelas(nParcela).parcelaId.ToString, 1) = "")
                                 Catch ex As Exception
-                                    mxConnBaixa.mxSetErro(ex)
+                                    oConnBaixa.mxSetErro(ex)
                                     lRet = False
                                 Finally
                                     If lRet Then
-                                        mxConnBaixa.mxEndTrans(cRotina, False, 0)
+                                        oConnBaixa.mxEndTrans(cRotina, False, 0)
                                     Else
-                                        mxConnBaixa.mxErro = True
-                                        mxConnBaixa.mxEndTrans(cRotina, True, 0)
+                                        oConnBaixa.mxErro = True
+                                        oConnBaixa.mxEndTrans(cRotina, True, 0)
                                     End If
                                 End Try
 
@@ -344,7 +352,7 @@ Public Class csAccountCards
                 dsMCD.mxReplace("CFICCDMCD", dsCCD.mxFieldValue("CFICODCCD"), True, Nothing)
                 dsMCD.mxReplace("CFINLJMCD", dsCCD.mxFieldValue("CFINLJCCD"), True, Nothing)
                 ' The sequence is MAX + 1 within the same code and store, starting at 1.
-                dsMCD.mxReplace("CFISEQMCD", mxConnBaixa.ExecScalar($"SELECT COALESCE(MAX(CFISEQMCD),0) +1 AS CFISEQMCD FROM MXMCDCFI WHERE CFICCDMCD={dsCCD.mxFieldValue("CFICODCCD")} AND CFINLJMCD={dsCCD.mxFieldValue("CFINLJCCD")}"), True, Nothing)
+                dsMCD.mxReplace("CFISEQMCD", oConnBaixa.ExecScalar($"SELECT COALESCE(MAX(CFISEQMCD),0) +1 AS CFISEQMCD FROM MXMCDCFI WHERE CFICCDMCD={dsCCD.mxFieldValue("CFICODCCD")} AND CFINLJMCD={dsCCD.mxFieldValue("CFINLJCCD")}"), True, Nothing)
                 dsMCD.mxReplace("CFIHISMCD", CByte(3), True, Nothing) 'Outros
                 dsMCD.mxReplace("CFICPLMCD", cDESC, True, Nothing)
                 dsMCD.mxReplace("CFIDATMCD", Now.Date, True, Nothing)
@@ -355,6 +363,7 @@ Public Class csAccountCards
     End Sub
 
     Private Sub ExecuteEnvio(ByVal oAux As csPanelService)
+        Dim dtLOJ As DataTable = Nothing
         mxConnEnvio.ExecuteSQL("SELECT CFICODLOJ,CFIFANLOJ,CFICTKLOJ FROM MXLOJCFI WHERE CFICTKLOJ <> '' AND CFICODLOJ > 0 ORDER BY CFICODLOJ", dtLOJ)
         If Not dtLOJ Is Nothing AndAlso dtLOJ.Rows.Count > 0 Then
             For i As Integer = 0 To dtLOJ.Rows.Count - 1
@@ -547,8 +556,9 @@ Public Class csAccountCards
         oAC.TextBox1.Text = ""
 
         ' The first send pass runs after 10 seconds and the first settlement pass after 60.
-        tmEnvio.Start()
-        tmBaixa.Start()
+        lParado = False
+        If Not bwEnvio.IsBusy Then tmEnvio.Start()
+        If Not bwBaixa.IsBusy Then tmBaixa.Start()
     End Sub
 
     Public Sub EncerrarProcesso(sender As Object, Optional lGrava As Boolean = False)
@@ -566,8 +576,8 @@ Public Class csAccountCards
         oAC.mxHeader = cHeader & " - Parado"
         oAC.pnService.TitleStyle.ForeColor.Color = Color.DarkRed
 
-        If Not mxConnEnvio Is Nothing Then mxConnEnvio.mxClose()
-        If Not mxConnBaixa Is Nothing Then mxConnBaixa.mxClose()
+        If Not bwEnvio.IsBusy AndAlso Not mxConnEnvio Is Nothing Then mxConnEnvio.mxClose()
+        If Not bwBaixa.IsBusy AndAlso Not mxConnBaixa Is Nothing Then mxConnBaixa.mxClose()
 
         ' Notifies only when the process was active.
         If lProcessoAtivo Then Componentes.Utilitarios.maxUtility.EnviarNotificacao(cMsgAlerta, oAC.mxHeader)
