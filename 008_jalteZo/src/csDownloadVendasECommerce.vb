@@ -48,6 +48,9 @@ Public Class csDownloadVendasECommerce
 
     Private Sub bwExecute_RunWorkerCompleted(sender As Object, e As ComponentModel.RunWorkerCompletedEventArgs)
         oVE.ToolStripStatusLabel1.Text = ""
+        If e.Error IsNot Nothing Then
+            maxUtilitarios.Extensoes.maxSist.SetWinLog("csVendasECommerce", e.Error.ToString, EventLogEntryType.Error)
+        End If
         If oVE.mxHeader.ToUpper.Contains("PARADO") Then
         Else
             'método que executam o processo
@@ -84,6 +87,7 @@ Public Class csDownloadVendasECommerce
         If oVE.btService.Text.Equals("Parar") Then
             EncerrarProcesso(Me, True)
         Else
+            maxUtilitarios.Componentes.Configuracoes.maxSTD.mxIntegraDownLoadECommerce_Ativo = True
             IniciarProcesso()
         End If
     End Sub
@@ -104,6 +108,7 @@ Public Class csDownloadVendasECommerce
 
         bwExecute = New System.ComponentModel.BackgroundWorker
         'tmrExecute
+        RemoveHandler tmrExecute.Tick, AddressOf tmrExecuta_Elapsed
         AddHandler tmrExecute.Tick, AddressOf tmrExecuta_Elapsed
 
         'bwExecute                
@@ -130,7 +135,7 @@ Public Class csDownloadVendasECommerce
         oVE.btService.Text = "Ativar"
         oVE.pnService.TitleStyle.ForeColor.Color = Color.DarkRed
 
-        If Not wsMagento Is Nothing Then
+        If Not wsMagento Is Nothing AndAlso (bwExecute Is Nothing OrElse Not bwExecute.IsBusy) Then
             wsMagento.mxCloseMagento()
         End If
 
@@ -179,6 +184,7 @@ Public Class csDownloadVendasECommerce
                     Exit Do
                 Else
                     maxUtilitarios.Extensoes.maxSist.SetWinLog("csVendasECommerce", "ERRO conexão magento" & vbNewLine & maxLib.maxECommerce.maxECommerce.Parametros.mxEnderecoWebService & vbNewLine & cVersao, EventLogEntryType.Error)
+                    Exit Sub
                 End If
             End If
         Loop
@@ -216,12 +222,14 @@ Public Class csDownloadVendasECommerce
             Else
                 oCtrl.AddMsg("Falha na inclusão das operações.")
                 maxUtilitarios.Extensoes.maxSist.SetWinLog("csVendasECommerce", "ERRO inclusão operações" & vbNewLine & maxLib.maxECommerce.maxECommerce.Parametros.mxEnderecoWebService & vbNewLine & cErro, EventLogEntryType.Error)
+                wsMagento.mxCloseMagento()
             End If
             Exit Sub
         End If
 
         If Not maxUtilitarios.Extensoes.maxValid.Empty(cErro) Then
             maxUtilitarios.Extensoes.maxSist.SetWinLog("csVendasECommerce", "ERRO leitura operações magento" & vbNewLine & maxLib.maxECommerce.maxECommerce.Parametros.mxEnderecoWebService & vbNewLine & cErro, EventLogEntryType.Error)
+            wsMagento.mxCloseMagento()
             Exit Sub
         End If
 
