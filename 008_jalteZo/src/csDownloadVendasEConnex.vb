@@ -46,6 +46,7 @@ Public Class csDownloadVendasEConnex
 
         Catch ex As Exception
             tmrExecute.Stop()
+            oCtrl.AddMsg(ex.Message)
             Exit Sub
 
         End Try
@@ -157,6 +158,7 @@ Public Class csDownloadVendasEConnex
         If oVX.btService.Text.Equals("Parar") Then
             EncerrarProcesso(Me, True)
         Else
+            maxUtilitarios.Componentes.Configuracoes.maxSTD.mxIntegraDownLoadEConnex_Ativo = True
             IniciarProcesso()
         End If
     End Sub
@@ -175,12 +177,15 @@ Public Class csDownloadVendasEConnex
 
         oVX.btService.Text = "Parar"
 
-        bwExecute = New System.ComponentModel.BackgroundWorker
+        If bwExecute Is Nothing Then bwExecute = New System.ComponentModel.BackgroundWorker
         'tmrExecute
+        RemoveHandler tmrExecute.Tick, AddressOf tmrExecuta_Elapsed
         AddHandler tmrExecute.Tick, AddressOf tmrExecuta_Elapsed
 
         'bwExecute                
+        RemoveHandler bwExecute.DoWork, AddressOf bwExecute_DoWork
         AddHandler bwExecute.DoWork, AddressOf bwExecute_DoWork
+        RemoveHandler bwExecute.RunWorkerCompleted, AddressOf bwExecute_RunWorkerCompleted
         AddHandler bwExecute.RunWorkerCompleted, AddressOf bwExecute_RunWorkerCompleted
 
         tmrExecute.Interval = 10000
@@ -194,6 +199,7 @@ Public Class csDownloadVendasEConnex
 
     Private Sub bwExecute_RunWorkerCompleted(sender As Object, e As ComponentModel.RunWorkerCompletedEventArgs)
         oVX.ToolStripStatusLabel1.Text = ""
+        If e.Error IsNot Nothing Then oVX.AddMsg(e.Error.ToString)
         If oVX.mxHeader.ToUpper.Contains("PARADO") Then
         Else
             'método que executam o processo
