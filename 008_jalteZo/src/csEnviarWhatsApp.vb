@@ -103,6 +103,10 @@ Public Class csEnviarWhatsApp
 
     Private Sub bw_MWH_RunWorkerCompleted(sender As Object, e As ComponentModel.RunWorkerCompletedEventArgs)
         cErro = ""
+        If e.Error IsNot Nothing Then
+            cErro = e.Error.Message
+            oMWH.AddMsg(cErro)
+        End If
         sbMain.Text = ""
         tmMWH.Start()
     End Sub
