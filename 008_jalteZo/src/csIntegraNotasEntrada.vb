@@ -82,15 +82,19 @@ Public Class csIntegraNotasEntrada
             oNE.pnService.TitleStyle.ForeColor.Color = Color.DarkRed
         End If
 
-        mxConn = New Componentes.BancoDados.maxConexao(, NameOf(csIntegraNotasEntrada))
-        dsINE = New maxUtilitarios.Componentes.BancoDados.maxDataSet(mxConn, , "INE")
+        If mxConn Is Nothing Then
+            mxConn = New Componentes.BancoDados.maxConexao(, NameOf(csIntegraNotasEntrada))
+            dsINE = New maxUtilitarios.Componentes.BancoDados.maxDataSet(mxConn, , "INE")
+        End If
 
         oNE.TextBox1.Text = ""
         oNE.btService.Text = "Parar"
-        bwExecute = New ComponentModel.BackgroundWorker
-        AddHandler tmrExecute.Tick, AddressOf tmrExecuta_Elapsed
-        AddHandler bwExecute.DoWork, AddressOf bwExecute_DoWork
-        AddHandler bwExecute.RunWorkerCompleted, AddressOf bwExecute_RunWorkerCompleted
+        If bwExecute Is Nothing Then
+            bwExecute = New ComponentModel.BackgroundWorker
+            AddHandler tmrExecute.Tick, AddressOf tmrExecuta_Elapsed
+            AddHandler bwExecute.DoWork, AddressOf bwExecute_DoWork
+            AddHandler bwExecute.RunWorkerCompleted, AddressOf bwExecute_RunWorkerCompleted
+        End If
 
         ' Ten seconds between the end of one pass and the start of the next.
         tmrExecute.Interval = 10000
@@ -116,11 +120,23 @@ Public Class csIntegraNotasEntrada
         oNE.btService.Text = "Ativar"
         oNE.pnService.TitleStyle.ForeColor.Color = Color.DarkRed
 
-        dsINE.mxClose()
-        dsINE.Dispose()
+        Do While bwExecute IsNot Nothing AndAlso bwExecute.IsBusy
+            Application.DoEvents()
+            Extensoes.mxSleep(1)
+        Loop
+        tmrExecute.Stop()
 
-        mxConn.mxClose()
-        mxConn.Dispose()
+        If dsINE IsNot Nothing Then
+            dsINE.mxClose()
+            dsINE.Dispose()
+            dsINE = Nothing
+        End If
+
+        If mxConn IsNot Nothing Then
+            mxConn.mxClose()
+            mxConn.Dispose()
+            mxConn = Nothing
+        End If
 
         ' Sends the stop notice only if the service was running.
         If lProcessoAtivo Then
@@ -148,6 +164,11 @@ Public Class csIntegraNotasEntrada
                 Application.DoEvents()
                 Extensoes.mxSleep(1)
             Loop
+
+            If mxConn Is Nothing Then
+                mxConn = New Componentes.BancoDados.maxConexao(, NameOf(csIntegraNotasEntrada))
+                dsINE = New maxUtilitarios.Componentes.BancoDados.maxDataSet(mxConn, , "INE")
+            End If
 
             bwExecute.RunWorkerAsync(oNE)
 
@@ -351,7 +372,12 @@ Public Class csIntegraNotasEntrada
     End Function
 
     Private Sub bwExecute_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
-        oNE.ToolStripStatusLabel1.Text = ""
+        If e.Error IsNot Nothing Then
+            oNE.AddMsg(e.Error.Message)
+            oNE.ToolStripStatusLabel1.Text = e.Error.Message
+        Else
+            oNE.ToolStripStatusLabel1.Text = ""
+        End If
         tmrExecute.Start()
     End Sub
 
