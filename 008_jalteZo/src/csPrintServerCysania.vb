@@ -87,6 +87,7 @@ Public Class csPrintServerCysania
     End Sub
     Private Sub bwPS1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs)
         oPS.ToolStripStatusLabel1.Text = ""
+        If e.Error IsNot Nothing Then oPS.AddMsg(String.Format("Erro ao imprimir comanda: {0}", e.Error.Message))
 
         tmPS1.Enabled = True
     End Sub
@@ -199,6 +200,24 @@ Public Class csPrintServerCysania
         ' The active flag is cleared only when lGrava is set. The connections are always
         ' disposed.
         If lGrava Then maxUtilitarios.Componentes.Configuracoes.maxSTD.mxPrintServer_Ativo = False
+
+        If tmPS1 IsNot Nothing Then
+            RemoveHandler tmPS1.Tick, AddressOf tmPS1_Tick
+            RemoveHandler tmPS3.Tick, AddressOf tmPS3_Tick
+            RemoveHandler tmPS4.Tick, AddressOf tmPS4_Tick
+            tmPS1.Stop()
+            tmPS3.Stop()
+            tmPS4.Stop()
+
+            Do While bwPS1.IsBusy OrElse bwPS3.IsBusy OrElse bwPS4.IsBusy
+                Application.DoEvents()
+                System.Threading.Thread.Sleep(50)
+            Loop
+
+            tmPS1.Stop()
+            tmPS3.Stop()
+            tmPS4.Stop()
+        End If
 
         If Not mxConn Is Nothing Then mxConn.Dispose()
         If Not mxConn2 Is Nothing Then mxConn2.Dispose()
