@@ -205,6 +205,7 @@ Public Class csProcessaOrcamento
                                                                                   CDec(.oDS.MXCPGCFI.mxFieldValue("CFIINDCPG")))
           .mxNotVars.OPCPED = oOpcPED
           .mxNotVars.CODPED = CType(.tempPED.mxFieldValue("CFICODPED"), Long)
+          .oDS.MXCLICFI.mxSeek({"CFICODCLI"}, {.tempPED.mxFieldValue("CFICLIPED")})
           .mxNotVars.CODCLI = CType(.oDS.MXCLICFI.mxFieldValue("CFICODCLI"), Integer)
           .mxNotVars.NOMCLI = CStr(maxConv.GetNoEmpty(.tempPED.mxFieldValue("CFINCLPED"), .oDS.MXCLICFI.mxFieldValue("CFINOMCLI")))
           ' The short name is padded to a fixed width of 15.
