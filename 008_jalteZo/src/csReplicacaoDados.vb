@@ -55,6 +55,11 @@ Public Class csReplicacaoDados
   Private Sub BackgroundWorker1_RunWorkerCompleted(
    ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
 
+    If e.Error IsNot Nothing Then
+      oRP.AddMsg(e.Error.Message)
+      SetWinLog("csReplicaService", String.Format("csReplicação - {0}", e.Error.ToString), EventLogEntryType.Error)
+    End If
+
     oRP.ToolStripStatusLabel1.Text = ""
 
     tmrExecute.Start()
@@ -260,6 +265,7 @@ Public Class csReplicacaoDados
 
     ' A remote flag of 'S' means rebuild the triggers. The flag is reset first, and no data is
     ' sent on this run.
+    Try
     If cSQL = "S" Then
 
       oConnRepli.ExecuteSQL("UPDATE MXCFGCFI SET CFIVALCFG = 'N' WHERE CFICMPCFG = 'CFIURPCFG'")
@@ -273,9 +279,9 @@ Public Class csReplicacaoDados
       oConnRepli.mxSqlConn.ConnectionString = oConnRepli.mxSqlConn.ConnectionString.Replace(" Id=postgres;", " Id=maxrpl;") & "Password=" & maxSTD.CS_SENHA
       oConnRepli.mxOpen()
 
-      ' Takes rows not yet processed, failed ones included, in SR_RECNO order, so changes reach
-      ' the remote in the order they were captured.
-      oDsLocal.mxOpenQuery("RPL", String.Format("SELECT * FROM MXRPLCFI WHERE CFISTARPL <> '{0}' ORDER BY SR_RECNO LIMIT {1}", STARPL.Processado, nQtdProc))
+      ' Takes rows not yet processed in SR_RECNO order, so changes reach the remote in the order
+      ' they were captured. Rows marked as failed are read after the others.
+      oDsLocal.mxOpenQuery("RPL", String.Format("SELECT * FROM MXRPLCFI WHERE CFISTARPL <> '{0}' ORDER BY (CFISTARPL = '{2}'), SR_RECNO LIMIT {1}", STARPL.Processado, nQtdProc, STARPL.Falha))
 
       Dim hKeysDim As New List(Of String), lRaise As Boolean = False
             Dim cKeyLlsCons As String = ""
@@ -330,6 +336,7 @@ Public Class csReplicacaoDados
                                                         ' change.
                                                         If nQtdProc = 1 Then
                                                             oAux.AddMsg(String.Format("Falha na replicação de dados. {0}", cErr))
+                                                            oConnLocal.ExecuteSQL(String.Format("UPDATE MXRPLCFI SET CFISTARPL = '{0}' WHERE SR_RECNO IN ({1})", STARPL.Falha, String.Join(",", hKeysDim)))
                                                         End If
 
                                                         Dim cMsg As String = String.Format("Falha na replicação de dados. {0}{1}{2}", vbNewLine, vbNewLine, cErr)
@@ -419,7 +426,7 @@ Public Class csReplicacaoDados
                                 ' Keeps the SET part of the generated UPDATE and replaces its
                                 ' condition with the ID key. If the script has no "WHERE",
                                 ' Substring throws and the outer Catch ends the run.
-                                cScript = cScript.Substring(0, cScript.IndexOf("WHERE")) & " WHERE " & cKeyLlsCons
+                                cScript = cScript.Substring(0, cScript.LastIndexOf("WHERE")) & " WHERE " & cKeyLlsCons
                                 If cIMA = "MXLISCFI" Then aUpdateLls()
 
                                 If nLnCount > 0 Then
@@ -518,6 +525,10 @@ Public Class csReplicacaoDados
       End If
 
     End If
+
+    Catch ex As Exception
+      oRP.AddMsg(ex.Message)
+    End Try
 
     Exiting:
 
@@ -681,9 +692,17 @@ Public Class csReplicacaoDados
 
   Private Sub bwAux_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
 
-    oConnTrigger.mxClose()
-    oConnTrigger.Dispose()
+    If oConnTrigger IsNot Nothing Then
+      oConnTrigger.mxClose()
+      oConnTrigger.Dispose()
+      oConnTrigger = Nothing
+    End If
     oRP.ToolStripStatusLabel1.Text = ""
+
+    If e.Error IsNot Nothing Then
+      oRP.AddMsg(e.Error.Message)
+      Exit Sub
+    End If
 
     ShowMsg("Configuração do processo de replicação concluído." & vbNewLine &
              "Agora faça o backup da sua base de dados e a restaure" & vbNewLine &
