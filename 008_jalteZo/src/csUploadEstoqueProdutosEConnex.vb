@@ -181,6 +181,7 @@ Public Class csUploadEstoqueProdutosEConnex
         Dim nEstoque As Decimal = 0
         Dim dWebInicio As Date = Now()
         Dim cResultado As String = ""
+        Dim lFalha As Boolean = False
 
         ' ------------------------------------------------------------------------------------------------------------------------------------------
         ' -- Estoque
@@ -191,6 +192,8 @@ Public Class csUploadEstoqueProdutosEConnex
         cSql = cSql.Replace("<SEQ_UPEEST>", maxConv.NumToStr(_nUpeEst))
 
         mxConn.ExecuteSQL(cSql, _dtUpd)
+        _dtUpd.DefaultView.Sort = "CFIUPEEST"
+        _dtUpd = _dtUpd.DefaultView.ToTable()
         ' Read the counter once per pass, before any upload; if no counter row is found, the
         ' current sequence is used as the cap.
         _nUpdMAX = CLng(mxConn.mxGetField("SQC", "CFICODSQC", "CFIARQSQC='EST' AND CFIREFSQC='UPE'", _nUpeEst, Nothing))
@@ -202,7 +205,7 @@ Public Class csUploadEstoqueProdutosEConnex
             _lErro = False
 
             ' -- Verifica se cadastro não bloqueado
-            If _oDS.MXLISCFI.mxGoTo(_dtUpd.AsEnumerable()(nI)("LIS_RECNO"), False) AndAlso Not _oDS.mxConn.mxGetField("PEC", "CFISINPEC", $"CFINLJPEC={Configuracoes.maxCFG.CFINLJCTR} AND CFIPROPEC='{Convert.ToString(_oDS.MXLISCFI.mxFieldValue("CFICODLIS")).Replace("'", "''")}'", "N", Nothing) <> "S" Then
+            If _oDS.MXLISCFI.mxGoTo(_dtUpd.AsEnumerable()(nI)("LIS_RECNO"), False) AndAlso _oDS.mxConn.mxGetField("PEC", "CFISINPEC", $"CFINLJPEC={Configuracoes.maxCFG.CFINLJCTR} AND CFIPROPEC='{Convert.ToString(_oDS.MXLISCFI.mxFieldValue("CFICODLIS")).Replace("'", "''")}'", "N", Nothing) <> "S" Then
                 ' -- Verifica se produto KIT
                 If maxProduto.proTipoKit(_oDS.MXLISCFI.mxFieldValue("CFICODLIS"), _oDS.MXLISCFI.mxFieldValue("CFITIPLIS"), mxConn) Then
                     nEstoque = maxKit.kitEstoque(_oDS.MXLISCFI.mxFieldValue("CFICODLIS"), nTabEst, sLojEst, mxConn)
@@ -223,16 +226,19 @@ Public Class csUploadEstoqueProdutosEConnex
 
                 If _lErro Then
                     oAux.AddMsg(cResultado, Nothing)
+                    lFalha = True
                     maxLog.mxErrorLog("csEConnexUploadProdutos:Estoque", cResultado, False, False, True)
 
                     _mxErroMsg = ""
                     _mxErro = Nothing
                 Else
-                    ' Advance the recorded sequence to this row's value, but never past the
-                    ' counter read before the loop; for example, a row at 120 with a counter of
-                    ' 100 records 100.
-                    _nUpeEst = Math.Min(_dtUpd.Rows(nI)("CFIUPEEST"), _nUpdMAX)
-                    maxDataBase.SequenciaUpload("OEC", "EST", _nUpeEst, Nothing)
+                    ' Advance the recorded sequence to this row's value while no earlier row of
+                    ' this pass has failed, but never past the counter read before the loop; for
+                    ' example, a row at 120 with a counter of 100 records 100.
+                    If Not lFalha Then
+                        _nUpeEst = Math.Min(_dtUpd.Rows(nI)("CFIUPEEST"), _nUpdMAX)
+                        maxDataBase.SequenciaUpload("OEC", "EST", _nUpeEst, Nothing)
+                    End If
 
                     ' The row gets the same value that was just recorded, so the strict ">" filter
                     ' leaves it out on the next pass unless its stock changes again.

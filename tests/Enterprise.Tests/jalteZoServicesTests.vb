@@ -395,7 +395,7 @@ Public Class jalteZoServicesTests
         Dim cCod = "C" & nBase
         ConfiguraLoja()
         Produto(cCod, nBase)
-        Sql("INSERT INTO MXPECCFI (CFIPROPEC, CFINLJPEC, CFISINPEC) VALUES (@p0, 1, 'S')", cCod)
+        Sql("INSERT INTO MXPECCFI (CFIPROPEC, CFINLJPEC, CFISINPEC) VALUES (@p0, 1, 'N')", cCod)
         Sequencia("OEC", "EST", nBase - 1)
         Sequencia("EST", "UPE", nBase - 3)
         Dim o As New csUploadProdutosEConnex(Celula())
