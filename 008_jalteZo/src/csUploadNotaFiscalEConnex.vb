@@ -274,19 +274,19 @@ Public Class csUploadNotaFiscalEConnex
                                         .MXNOTCFI.mxReplace("CFIRRMNOT", nCodUsu)
                                         .MXNOTCFI.mxReplace("CFIAECNOT", "S")
                                         .MXNOTCFI.mxUnlock()
+                                        cObs &= If(Empty(cObs), "", vbCrLf) & String.Format("Nota da operação {0} enviada.", cId)
                                     Catch ex As Exception
                                         oConn.mxSetErro(ex)
+                                        cObs &= If(Empty(cObs), "", vbCrLf) & String.Format("Envio id {0} - {1}", cId, ex.Message)
                                     Finally
-                                        ' The transaction is closed and the success line appended
-                                        ' whether or not the update raised.
+                                        ' The transaction is closed whether or not the update raised.
                                         oConn.mxEndTrans("UploadNotaEConnex")
-                                        cObs &= If(Empty(cObs), "", vbCrLf) & String.Format("Nota da operação {0} enviada.", cId)
                                     End Try
 
                                 Else
-                                    ' This is an assignment, not an append, so a failure replaces
-                                    ' every message gathered so far in this batch.
-                                    cObs = String.Format("Envio id {0} - {1}", cId, wsEConnex.mxJson.mxErro)
+                                    ' The failure is appended to the messages gathered so far in
+                                    ' this batch.
+                                    cObs &= If(Empty(cObs), "", vbCrLf) & String.Format("Envio id {0} - {1}", cId, wsEConnex.mxJson.mxErro)
                                 End If
 
                             End If
