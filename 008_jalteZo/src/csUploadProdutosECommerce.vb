@@ -522,6 +522,9 @@ Public Class csUploadProdutosECommerce
         Dim cMsg As String = ""
 
         'Abre contexto do magento...
+        If wsMagento IsNot Nothing Then
+            wsMagento.mxCloseMagento()
+        End If
         wsMagento = New maxLib.maxECommerce.maxMagento()
 
         bwUploadPro_DoWork("Open")
@@ -752,6 +755,7 @@ Public Class csUploadProdutosECommerce
                                     End If
 
                                     nId = CategoriaInclusao(xID, mxNiveis(nI), aSub.Count, nRow)
+                                    If (nId < 0) Then Exit For
                                     aIdAux.Add(nId)
 
                                     cID = ""
@@ -868,10 +872,10 @@ Public Class csUploadProdutosECommerce
                             End While
 
                             ' The base price becomes the top entry of the descending sort of
-                            ' the price texts plus 0.01. Val only reads a dot as the decimal
+                            ' the numeric price values plus 0.01. Val only reads a dot as the decimal
                             ' separator, hence the comma replacement. For example, "12,00"
                             ' becomes 12.01.
-                            wsMagento.mxDadosProduto.nPreco = Val(wsMagento.mxDadosProduto.aPrecos.OrderByDescending(Function(x) x(1)).ToList()(0)(1).ToString.Replace(",", ".")) + 0.01
+                            wsMagento.mxDadosProduto.nPreco = Val(wsMagento.mxDadosProduto.aPrecos.OrderByDescending(Function(x) Val(x(1).ToString.Replace(",", "."))).ToList()(0)(1).ToString.Replace(",", ".")) + 0.01
                         End If
                     End If
 
@@ -1019,6 +1023,12 @@ FimProcesso:
                 bwUploadPro_DoWork("InsertCTG")
                 If (Not lErro) Then
                     nID = wsMagento.mxDadosCategoria.nId
+
+                Else
+                    oUE.AddMsg(String.Format("Falha ao incluir a categoria {0} para detalhes verifique o arquivo de log.", wsMagento.mxDadosCategoria.cCodigo))
+                    Componentes.maxLog.mxErrorLog("csECommerceUploadProdutos:Upload_Product", mxErroMsg, False, False, True)
+                    mxErroMsg = ""
+                    mxErro = Nothing
 
                 End If
             End If
