@@ -63,14 +63,17 @@ Public Class csUploadProdutosEConnex
             End If
             If lNewConn Then
                 oConn = New maxConexao(eConnection.Fb, "csUploadProdutosEConnex", Nothing, True)
+                If _oImage IsNot Nothing Then
+                    _oImage.SetConn(oConn)
+                End If
             End If
             Return oConn
         End Get
     End Property
 
     ''' <summary>
-    ''' Created once, bound to whatever oConn holds at that moment, so mxConn must be read first, as
-    ''' Execute does.
+    ''' Created once, bound to whatever oConn holds at that moment and rebound when mxConn replaces
+    ''' it, so mxConn must be read first, as Execute does.
     ''' </summary>
     Private ReadOnly Property mxImage As maxImage
         Get
@@ -147,6 +150,9 @@ Public Class csUploadProdutosEConnex
 
     Private Sub bwExecute_RunWorkerCompleted(sender As Object, e As ComponentModel.RunWorkerCompletedEventArgs)
         oUX.ToolStripStatusLabel1.Text = ""
+        If e.Error IsNot Nothing Then
+            oUX.AddMsg(e.Error.Message)
+        End If
         ' EncerrarProcesso sets the header to "- Parado", which ends polling after the current
         ' run.
         If Not oUX.mxHeader.ToUpper.Contains("PARADO") Then
@@ -228,8 +234,8 @@ Public Class csUploadProdutosEConnex
                 ' The placeholder is replaced on a copy in each run, so cSqlLIS stays a template.
                 .AddWhere("CFIUPDLIS > <SEQ_UPDLIS>")
 
-                .OrderBy = "CFICODLIS"
-                ' One product per run, the lowest pending code first.
+                .OrderBy = "CFIUPDLIS, CFICODLIS"
+                ' One product per run, the lowest pending sequence first.
                 .Limit = 1
 
                 cSqlLIS = .Result
