@@ -112,11 +112,11 @@ Public Class AtualizaIndicante
             End If
 
         Catch ex As Exception
-            maxLog.mxErrorLog(ex)
+            mxConn.mxSetErro(ex)
         Finally
             ' The transaction is ended in Finally so it is closed even after an exception. The
-            ' exception is only logged and not rethrown, so callers learn about a failure
-            ' through the return value alone.
+            ' exception is recorded on the connection (logged, and the transaction rolled back)
+            ' and not rethrown, so callers learn about a failure through the return value alone.
             mxConn.mxEndTrans(cTransName)
             ' Despite its name, lError ends up True when the connection reports no error, so
             ' the function returns True on success.
