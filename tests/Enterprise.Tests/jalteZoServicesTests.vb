@@ -5,7 +5,7 @@ Imports maxUtilitarios
 Imports maxUtilitarios.Componentes.Configuracoes
 Imports Xunit
 
-' 008's web-service and back-office services (issues 10-12, 16), each job run through the service class
+' 008's web-service and back-office services, each job run through the service class
 ' as frmMain makes it, on rows and service files each test makes (ids of its own).
 Public Class jalteZoServicesTests
     Private Shared ReadOnly oRnd As New Random()

@@ -6,7 +6,7 @@ Imports jalteZo
 Imports maxUtilitarios.Componentes.Configuracoes
 Imports Xunit
 
-' 008's host (issue 9): the window and its services as frmMain makes and starts them, run by their
+' 008's host: the window and its services as frmMain makes and starts them, run by their
 ' own timers on rows each test makes (codes of its own). Like 005's tests, they bind port 4040 and
 ' take the print queue MXFILCFI, so they run in 005's collection, one at a time.
 <Collection("PrintServerCysania")>
