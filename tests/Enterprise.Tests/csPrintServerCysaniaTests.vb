@@ -40,7 +40,7 @@ Public Class csPrintServerCysaniaTests
     End Sub
 
     <Fact>
-    Public Sub Job1_StartsOnThisMachineAndBindsItsAddress()
+    Public Sub StartsOnThisMachineAndBindsItsAddress()
         ComForm("127.0.0.1", Sub(f) Assert.Equal("Web Server Started ...[127.0.0.1:4040]", f.Text))
     End Sub
 
@@ -74,7 +74,7 @@ Public Class csPrintServerCysaniaTests
     End Sub
 
     <Fact>
-    Public Sub Job2_PrintsTwoQueuedTicketsInOrderAndEmptiesTheQueue()
+    Public Sub PrintsTwoQueuedTicketsInOrderAndEmptiesTheQueue()
         Dim cPrn = "T" & Guid.NewGuid.ToString("N")
         Dim n1 = Sql("insert into mxfilcfi (cfitxtfil) values (@p0) returning sr_recno", "MESA 1 - PIZZA|A|" & cPrn)
         Dim n2 = Sql("insert into mxfilcfi (cfitxtfil) values (@p0) returning sr_recno", "MESA 2 - SUCO|B|" & cPrn)
@@ -94,7 +94,7 @@ Public Class csPrintServerCysaniaTests
     End Sub
 
     <Fact>
-    Public Sub Job3_PrintsTheBillOfTheNewestOpenOrderWithItsItemsAndTotalAndMarksTheRequestInterno()
+    Public Sub PrintsTheBillOfTheNewestOpenOrderWithItsItemsAndTotalAndMarksTheRequestInterno()
         Dim nRpa = CInt(Sql("select coalesce(max(cficodrpa), 0) + 1 from mxrpacfi"))
         Dim nPed = CInt(Sql("select coalesce(max(cficodped), 0) + 10 from mxpedcfi"))
         Sql("insert into mxrpacfi (cficodrpa, cfistarpa) values (@p0, @p1)", nRpa, CInt(maxCysania.eStatusRPA.Imprimir))
@@ -113,7 +113,7 @@ Public Class csPrintServerCysaniaTests
     End Sub
 
     <Fact>
-    Public Sub Job4_Port4040AnswersTheAlivePage()
+    Public Sub Port4040AnswersTheAlivePage()
         ComForm("127.0.0.1", Sub(f)
                                  Chama(f, "Timer2_Tick", f, EventArgs.Empty)
                                  Using oCli As New Net.WebClient
@@ -123,7 +123,7 @@ Public Class csPrintServerCysaniaTests
     End Sub
 
     <Fact>
-    Public Sub Job5_CloseIsRefusedWithAMessageAndCtrlQCloses()
+    Public Sub CloseIsRefusedWithAMessageAndCtrlQCloses()
         ComForm("127.0.0.1", Sub(f)
                                  ' The refusal's message box (a window opened after this point; those of earlier
                                  ' tests stay) is closed by a timer that ticks in its modal loop.

@@ -48,7 +48,7 @@ Public Class csPrintServerTests
     End Sub
 
     <Fact>
-    Public Sub Job1_OrderPrintHoldsItsRowsAndParametersAndAnEmptyOrderPrintsNothing()
+    Public Sub OrderPrintHoldsItsRowsAndParametersAndAnEmptyOrderPrintsNothing()
         Dim nLoja = NovaLoja()
         Dim cTxt = Imprime(Of DAO.csRelImpPedDAO)(NovoPedido(nLoja, 7001, 2))
 
@@ -73,7 +73,7 @@ Public Class csPrintServerTests
     End Sub
 
     <Fact>
-    Public Sub Job2_ServiceTablesAreTheSourcesAndManyPagesTakeTheManyPageLayout()
+    Public Sub ServiceTablesAreTheSourcesAndManyPagesTakeTheManyPageLayout()
         Dim nLoja = NovaLoja("3")
         Payload(1, 2)
         Dim cTxt = Imprime(Of DAO.csRelImpPedDAO)(NovoPedido(nLoja, 7004, 1))
@@ -97,7 +97,7 @@ Public Class csPrintServerTests
     End Sub
 
     <Fact>
-    Public Sub Job3_PackingListOfAnOrderWithCarrierAndDelivery()
+    Public Sub PackingListOfAnOrderWithCarrierAndDelivery()
         Dim nLoja = NovaLoja()
         Dim nRecno = NovoPedido(nLoja, 7006, 2)
         Sql("INSERT INTO MXTRACFI (CFICODTRA, CFINOMTRA) VALUES (@p0, 'Transp ' || @p0)", nLoja)
@@ -113,7 +113,7 @@ Public Class csPrintServerTests
     End Sub
 
     <Fact>
-    Public Sub Job4_SeparationSlipOfADeliveryWithItsItemsUnderTheSourceNamesOfTheLayout()
+    Public Sub SeparationSlipOfADeliveryWithItsItemsUnderTheSourceNamesOfTheLayout()
         Dim nLoja = NovaLoja()
         Sql("INSERT INTO MXREPCFI (CFICODREP, CFINOMREP) VALUES (@p0, 'Rep')", nLoja)
         Dim nRecno = CInt(Sql("INSERT INTO MXPETCFI (CFICODPET, CFINLJPET, CFITIPPET, CFIPEDPET, CFINCLPET, CFISTAPET, CFIDEPPET, CFIREPPET, CFIDTEPET, CFIOB1PET) VALUES (501, @p0, 'PED', 7007, 'Maria', 'Entre', @p0, @p0, '2026-12-14', 'Ligar') RETURNING SR_RECNO", nLoja))
@@ -133,7 +133,7 @@ Public Class csPrintServerTests
     End Sub
 
     <Fact>
-    Public Sub Job5_TransferPrintWithItemsAndTheReprintMarkAfterTheFirstPrint()
+    Public Sub TransferPrintWithItemsAndTheReprintMarkAfterTheFirstPrint()
         Dim nLoja = NovaLoja()
         Dim nRecno = CInt(Sql("INSERT INTO MXTRFCFI (CFICODTRF, CFINLJTRF, CFIDATTRF, CFISTATRF, CFILOJTRF, CFIOB1TRF, CFIOB2TRF) VALUES (125, @p0, '2026-12-14', 'SOK', @p0, 'A', 'B') RETURNING SR_RECNO", nLoja))
         Sql("INSERT INTO MXITFCFI (CFICODITF, CFINLJITF, CFIPROITF, CFIDESITF, CFIQTDITF, CFIEMBITF, CFIPRCITF) VALUES (125, @p0, 'P1', 'Item', 4, 'UN', 2.5)", nLoja)
