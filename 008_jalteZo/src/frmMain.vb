@@ -267,7 +267,7 @@ Public Class frmMain
   ''' </summary>
   Private Sub FormataPainel2()
 
-    Dim lQntdServicos As Integer
+    Dim nQtdServicos As Integer
 
     oTBL = New TableLayoutPanel With
            {
@@ -277,26 +277,26 @@ Public Class frmMain
     With oTBL
       .Margin = New Padding(0)
       If lRestaurante Then
-        lQntdServicos = 1
-        If USA_IFOOD Then lQntdServicos += 1
+        nQtdServicos = 1
+        If USA_IFOOD Then nQtdServicos += 1
       ElseIf USA_ECOMMERCE Then
-        lQntdServicos = 3
+        nQtdServicos = 3
       Else
-        lQntdServicos = 1
+        nQtdServicos = 1
       End If
       ' One slot each for the two services that are always created, the WhatsApp sender and the
       ' quote processor.
-      lQntdServicos += 1
-      lQntdServicos += 1
-      If USA_ECONNEX Then lQntdServicos += 3
-      If USA_PLOM Then lQntdServicos += 2
-      If USA_NOTOUME Then lQntdServicos += 1
-      If USA_PAGUEMAX Then lQntdServicos += 1
-      If USA_ACCOUNT Then lQntdServicos += 1
-      If USA_REPLICACAO Then lQntdServicos += 1
+      nQtdServicos += 1
+      nQtdServicos += 1
+      If USA_ECONNEX Then nQtdServicos += 3
+      If USA_PLOM Then nQtdServicos += 2
+      If USA_NOTOUME Then nQtdServicos += 1
+      If USA_PAGUEMAX Then nQtdServicos += 1
+      If USA_ACCOUNT Then nQtdServicos += 1
+      If USA_REPLICACAO Then nQtdServicos += 1
 
       ' Cases are tested in order, so "Is <= 2" only ever matches exactly 2.
-      Select Case lQntdServicos
+      Select Case nQtdServicos
         Case Is < 2
           .ColumnCount = 1
           .RowCount = 1
