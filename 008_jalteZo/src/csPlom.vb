@@ -377,7 +377,7 @@ Public Class csPlom
                     Dim oInsertITE As New maxOperacoesComerciais.TInsertITE
                     '
                     For i As Integer = 0 To pedido.produtos.Count - 1
-                        Dim oData24 As DataRow = Nothing
+                        Dim drLis As DataRow = Nothing
                         Dim cPO1_CODLIS As String = oPedWeb.ValorCampo(pedido.produtos.Item(i).referencia).Replace(".", "")
                         If Empty(cPO1_CODLIS) Then
                             ' This fallback code is used when the product has no reference or the
@@ -389,9 +389,9 @@ Public Class csPlom
                             ' This expects seven digits after the dots are removed. For example,
                             ' "0102003" becomes "01.02.003".
                             cPO1_CODLIS = Left(cPO1_CODLIS, 2) & "." & cPO1_CODLIS.Substring(2, 2) & "." & Right(cPO1_CODLIS, 3)
-                            mxConn.ExecuteSQL(String.Format("SELECT CFIDESLIS FROM MXLISCFI WHERE CFICODLIS = '{0}' LIMIT 1", cPO1_CODLIS.Replace("'", "''")), oData24)
-                            If ContemDados(oData24) Then
-                                cnomeitem = oData24.Item("CFIDESLIS").ToString.Trim
+                            mxConn.ExecuteSQL(String.Format("SELECT CFIDESLIS FROM MXLISCFI WHERE CFICODLIS = '{0}' LIMIT 1", cPO1_CODLIS.Replace("'", "''")), drLis)
+                            If ContemDados(drLis) Then
+                                cnomeitem = drLis.Item("CFIDESLIS").ToString.Trim
                             Else
                                 cPO1_CODLIS = "99.99.999"
                                 cnomeitem = oPedWeb.ValorCampo(pedido.produtos.Item(i).nome).Trim
@@ -415,10 +415,10 @@ Public Class csPlom
                                         cCodigoItem = Left(cCodigoItem, 2) & "." & cCodigoItem.Substring(2, 2) & "." & Right(cCodigoItem, 3)
                                     End If
                                     '
-                                    mxConn.ExecuteSQL(String.Format("SELECT CFIDESLIS FROM MXLISCFI WHERE CFICODLIS = '{0}' LIMIT 1", cCodigoItem.Replace("'", "''")), oData24)
+                                    mxConn.ExecuteSQL(String.Format("SELECT CFIDESLIS FROM MXLISCFI WHERE CFICODLIS = '{0}' LIMIT 1", cCodigoItem.Replace("'", "''")), drLis)
                                     '
-                                    If ContemDados(oData24) Then
-                                        cDescricaoItem = oData24.Item("CFIDESLIS").ToString.Trim
+                                    If ContemDados(drLis) Then
+                                        cDescricaoItem = drLis.Item("CFIDESLIS").ToString.Trim
                                     Else
                                         cCodigoItem = "99.99.999"
                                         cDescricaoItem = oPedWeb.ValorCampo(pedido.produtos.Item(i).complementos.Item(iC).nome).Trim
