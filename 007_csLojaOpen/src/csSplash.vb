@@ -14,7 +14,7 @@ Public Class csSplash
 
     End Property
 
-    Private Sub csSplashNew_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub csSplash_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Pumps pending messages so the borderless splash paints before startup work blocks the
         ' thread.

@@ -5,7 +5,7 @@ Imports maxUtilitarios.Componentes.Configuracoes
 Imports maxUtilitarios.Extensoes
 Public Class frmConfigReplica
 
-    Private Sub csOutConfigReplica_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmConfigReplica_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Destino para replicação"
         edEnderecoIp.Focus()
         CarregaCfg()
