@@ -137,8 +137,7 @@ Public Class Form1
             .Host = If(cDefaultServerIP.Contains("="), cDefaultServerIP.Split("=")(1), cDefaultServerIP)
             .Database = If(cDefaultServerBD.Contains("="), cDefaultServerBD.Split("=")(1), cDefaultServerBD)
 
-            ' Requires a host of at least two characters, or Substring throws.
-            If .Host.Substring(0, 2) = "\\" Then
+            If .Host.StartsWith("\\") Then
                 .Host = .Host.Substring(2)
                 If .Host.Contains("\") Then
                     .Host = .Host.Split("\")(0)
