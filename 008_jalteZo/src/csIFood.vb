@@ -508,6 +508,7 @@ Public Class csIFood
     End Function
 
     Private Sub bw_IFood_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then oIF.AddMsg(e.Error.Message)
         ' pedido_IFood is set by any order event, but aOperacoes is filled only for PLACED.
         ' Notices are shown only for accepted orders.
         If pedido_IFood IsNot Nothing And aOperacoes IsNot Nothing Then

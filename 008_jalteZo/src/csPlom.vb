@@ -224,6 +224,7 @@ Public Class csPlom
     End Sub
 
     Private Sub bw_Plom_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then oPL.AddMsg(e.Error.Message, Nothing)
 
         If oPlom.nPedidoId <> 0 Then
             Dim cMsg As String = "Pedido recebido " & oPlom.nPedidoId.ToString

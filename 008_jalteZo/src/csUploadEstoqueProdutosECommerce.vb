@@ -71,6 +71,7 @@ Public Class csUploadEstoqueProdutosECommerce
     End Sub
 
     Private Sub bwExecuteEst_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then oUE.AddMsg(e.Error.Message)
         oUE.ToolStripStatusLabel1.Text = cMsgAux
 
         tmUploadEst.Start()
