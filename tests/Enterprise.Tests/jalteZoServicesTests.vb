@@ -406,4 +406,43 @@ Public Class jalteZoServicesTests
         Assert.Single(Enviado("ECONNEX", "estoque", """sku"": """ & cCod & """"))
         Assert.Equal(CObj(CDec(nBase - 3)), Sql("SELECT CFIUPEEST FROM MXESTCFI WHERE CFIPROEST = @p0", cCod))
     End Sub
+
+    <Fact>
+    Public Sub AccountCards_RefusedSettlementStatusLeavesEveryInstalmentAsItWas()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        Dim nLoja = 100 + nBase Mod 9000
+        Sql("INSERT INTO MXLOJCFI (CFICODLOJ, CFIFANLOJ, CFICTKLOJ) VALUES (@p0, 'LOJA', 'KEY')", nLoja)
+        Sql("INSERT INTO MXCCDCFI (CFICODCCD, CFINPCCCD, CFINLJCCD, CFIHRLCCD) VALUES (@p0, 1, @p1, '10:00'), (@p0, 2, @p1, '10:00')", nBase, nLoja)
+        Sql("DELETE FROM MXDICCFI WHERE CFINOMDIC IN ('CFIDTCCCD', 'CFITXCCCD', 'CFIVLCCCD')")
+        Sql("INSERT INTO MXDICCFI (CFINOMDIC, CFIDESDIC, CFITIPDIC, CFITAMDIC, CFIDECDIC, CFISTADIC) VALUES ('CFIDTCCCD', 'Recebimento', 'D', 8, 0, '2'), ('CFITXCCCD', 'Taxa', 'N', 6, 2, '2'), ('CFIVLCCCD', 'Líquido', 'N', 12, 2, '2')")
+        Arquivo("CONCILIADOR", "token.json", "{'token': 'tk'}")
+        Arquivo("CONCILIADOR", "baixas.json", String.Join(",", {1, 2}.Select(Function(n) "{'parcelaId': " & (nBase + n) & ", 'referencia': '" & nBase & "', 'parcela': " & n & ", 'unidadeNegocioId': " & nLoja & ", 'dataRecebimento': '" & Today.ToString("yyyy-MM-dd") & "', 'taxa': 8.75, 'valorLiquido': 241.25}")).Insert(0, "[") & "]")
+        Arquivo("CONCILIADOR", "erros/status_baixa.txt", "recusado")
+        Dim o As New csAccountCards(Celula())
+        Try
+            Chama(o, "ExecuteBaixa", Campo(o, "oAC"))
+        Finally
+            File.Delete(Path.Combine(maxServicoWeb.Pasta("CONCILIADOR"), "erros", "status_baixa.txt"))
+        End Try
+
+        ' Each instalment's change is rolled back with its history when the service refuses its status.
+        Assert.Equal(CObj(0L), Sql("SELECT COUNT(*) FROM MXCCDCFI WHERE CFICODCCD = @p0 AND CFINLJCCD = @p1 AND CFIVLCCCD = 241.25", nBase, nLoja))
+        Assert.Equal(CObj(0L), Sql("SELECT COUNT(*) FROM MXMCDCFI WHERE CFICCDMCD = @p0 AND CFINLJMCD = @p1", nBase, nLoja))
+    End Sub
+
+    <Fact>
+    Public Sub EConnex_AtivarOnAStoppedServiceDownloadsAtTheNextTick()
+        Dim cId = "A" & nBase
+        Arquivo("ECONNEX", "vendas.json", Venda(cId))
+        Dim o As New csDownloadVendasEConnex(Celula())
+        Try
+            Chama(o, "btService", Nothing, EventArgs.Empty)
+            Chama(o, "tmrExecuta_Elapsed", Nothing, EventArgs.Empty)
+            Assert.True(Espera(Function() CLng(Sql("SELECT COUNT(*) FROM MXPEDCFI WHERE CFIORIPED = 'X' AND CFISEUPED = @p0", cId)) = 1))
+        Finally
+            maxSTD.mxIntegraDownLoadEConnex_Ativo = False
+            Espera(Function() Not CType(Campo(o, "bwExecute"), BackgroundWorker).IsBusy)
+            CType(Campo(o, "tmrExecute"), System.Windows.Forms.Timer).Stop()
+        End Try
+    End Sub
 End Class
