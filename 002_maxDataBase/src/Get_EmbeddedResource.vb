@@ -83,7 +83,7 @@ Public Class Get_EmbeddedResource
     Private ReadOnly Property resourceName(cName As String, cExtension As String) As String
         Get
             If cName.ToLower.EndsWith("." & cExtension.ToLower) Then
-                Dim iRemove As Integer = cName.ToLower.IndexOf("." & cExtension.ToLower)
+                Dim iRemove As Integer = cName.ToLower.LastIndexOf("." & cExtension.ToLower)
                 cName = cName.Remove(iRemove, ("." & cExtension.ToLower).Count)
             End If
             Return String.Join(".", currentAssembly.GetName.Name, cName, cExtension)

@@ -40,7 +40,7 @@ Public Class Get_EmbeddedResource
         ' The suffix test ignores case, so "Logo.JPG" with "jpg" also drops its extension before
         ' the extension is added back.
         If cName.ToLower.EndsWith("." & cExtension.ToLower) Then
-            cName = cName.Remove(cName.ToLower.IndexOf("." & cExtension.ToLower), ("." & cExtension).Length)
+            cName = cName.Remove(cName.ToLower.LastIndexOf("." & cExtension.ToLower), ("." & cExtension).Length)
         End If
 
         ' Builds "<assembly name>.<name>.<extension>", so "logo_demo.jpg" with "jpg" in an
