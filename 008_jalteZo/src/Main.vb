@@ -62,7 +62,7 @@ Module Main
         ' This is an exact match and the first hit wins. cMyIp stays empty when nothing
         ' matches.
         If String.Equals(.Host, CStr(aIP(i)), StringComparison.OrdinalIgnoreCase) Then
-          cMyIp = CStr(aIP(i))
+          cMyIp = If(String.Equals(CStr(aIP(i)), "localhost", StringComparison.OrdinalIgnoreCase), "127.0.0.1", CStr(aIP(i)))
           Exit For
         End If
       Next

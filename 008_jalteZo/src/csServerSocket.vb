@@ -140,6 +140,7 @@ Public Class csServerSocket
 
         clientSocket.Send(htmlByte, 0, htmlByte.Length, System.Net.Sockets.SocketFlags.DontRoute)
         clientSocket.Disconnect(False)
+        clientSocket.Close()
         clientSocket = Nothing
 
     End Sub
