@@ -45,6 +45,20 @@ Public Class csPrintServerCysaniaTests
     End Sub
 
     <Fact>
+    Public Sub ServerCheck_LocalhostInTestModeBindsTheLoopbackAddress()
+        ' A failing Load goes to Application.ThreadException (else Mono shows its error dialog and waits).
+        Dim oErro As Exception = Nothing
+        Dim oTrata As Threading.ThreadExceptionEventHandler = Sub(s, e) oErro = e.Exception
+        AddHandler Application.ThreadException, oTrata
+        Try
+            ComForm("localhost", Sub(f) Assert.Equal("Web Server Started ...[127.0.0.1:4040]", f.Text))
+        Finally
+            RemoveHandler Application.ThreadException, oTrata
+        End Try
+        Assert.Null(oErro)
+    End Sub
+
+    <Fact>
     Public Sub ServerCheck_TakesTheHostOfAUncPath()
         ComForm("\\127.0.0.1\PG", Sub(f)
                                       Assert.Equal("127.0.0.1", maxUtilitarios.Componentes.BancoDados.maxConexaoParametros.Values(0).Host)
@@ -52,13 +66,15 @@ Public Class csPrintServerCysaniaTests
                                   End Sub)
     End Sub
 
-    <Fact>
-    Public Sub ServerCheck_AnotherHostStopsAtTheMessageWithoutStarting()
+    <Theory>
+    <InlineData("outroservidor")>
+    <InlineData("127.0.0.10")>
+    Public Sub ServerCheck_AnotherHostStopsAtTheMessageWithoutStarting(cUnidade As String)
         ' The program itself (it ends its own process), with its own registry (Mono: $HOME/.mono/registry).
         Dim cHome = Path.Combine(Path.GetTempPath(), "h005_" & Guid.NewGuid.ToString("N"))
         Dim cReg = Path.Combine(cHome, ".mono", "registry", "CurrentUser", "software", "norrilia", "control shop")
         Directory.CreateDirectory(cReg)
-        File.WriteAllText(Path.Combine(cReg, "values.xml"), "<values><value name=""UnidadePadrao"" type=""string"">outroservidor</value></values>")
+        File.WriteAllText(Path.Combine(cReg, "values.xml"), "<values><value name=""UnidadePadrao"" type=""string"">" & cUnidade & "</value></values>")
         Dim oInfo As New ProcessStartInfo("mono", "csPrintServerCysania.exe") With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
         oInfo.EnvironmentVariables("HOME") = cHome
         Using oProc = Process.Start(oInfo)
