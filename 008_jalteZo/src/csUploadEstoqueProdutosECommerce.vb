@@ -219,12 +219,15 @@ Public Class csUploadEstoqueProdutosECommerce
         Dim dtAgora As DateTime = Now
         Dim cDif As String
         Dim cMsg As String = ""
+        Dim lFalha As Boolean = False
 
         Dim cSql As String = cSqlLIS
         cSql = cSql.Replace("<SEQ_UPEEST>", NumToStr(nUpeEst))
         cSql = cSql.Replace("<NLJEST>", NumToStr(nLojaPrincipal))
 
         mxConn.ExecuteSQL(cSql, dtUpd)
+        dtUpd.DefaultView.Sort = "CFIUPEEST"
+        dtUpd = dtUpd.DefaultView.ToTable()
 
         ' Upper limit for this run. If no value is read, the current sequence is used.
         nUpdMAX = CType(mxConn.mxGetField("SQC", "CFICODSQC", "CFIARQSQC='EST' AND CFIREFSQC='UPE'", nUpeEst), Long)
@@ -269,16 +272,20 @@ Public Class csUploadEstoqueProdutosECommerce
                             oAux.AddMsg(wsMagento.mxErroMsg & " - " & wsMagento.mxDadosProduto.cCodigo)
                         End If
 
+                        lFalha = True
                         Call mxErrorLog("csECommerceUploadProdutos:Upload_Product", wsMagento.mxErroMsg, False, False)
                         mxErroMsg = ""
                         mxErro = Nothing
 
                     Else
-                        ' Move the saved sequence forward to this row's value, but never past the
-                        ' limit read at the start of the run.
-                        nUpeEst = Math.Min(dtUpd.Rows(nReg)("CFIUPEEST"), nUpdMAX)
+                        ' Move the saved sequence forward to this row's value while no earlier row
+                        ' of this run has failed, but never past the limit read at the start of the
+                        ' run.
+                        If Not lFalha Then
+                            nUpeEst = Math.Min(dtUpd.Rows(nReg)("CFIUPEEST"), nUpdMAX)
 
-                        SequenciaUpload("ECO", "EST", nUpeEst)
+                            SequenciaUpload("ECO", "EST", nUpeEst)
+                        End If
 
                         ' Mark this stock row with the sequence just used, so a later query with a
                         ' higher sequence leaves it out.
