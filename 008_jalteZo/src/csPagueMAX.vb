@@ -98,6 +98,7 @@ Public Class csPagueMAX
 
     Private Sub bwPagueMax_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
         oPS.ToolStripStatusLabel1.Text = ""
+        If e.Error IsNot Nothing Then oPS.AddMsg(e.Error.Message)
         tmrExecute.Start()
     End Sub
 

@@ -325,8 +325,9 @@ Public Class csProcessaOrcamento
     Processar()
   End Sub
 
-  Private Sub bwExecute_RunWorkerCompleted()
+  Private Sub bwExecute_RunWorkerCompleted(sender As Object, e As ComponentModel.RunWorkerCompletedEventArgs)
     oPO.ToolStripStatusLabel1.Text = ""
+    If e.Error IsNot Nothing Then oPO.AddMsg(e.Error.Message)
     tmrExecute.Start()
   End Sub
 End Class

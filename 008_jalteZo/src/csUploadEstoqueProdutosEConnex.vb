@@ -170,6 +170,7 @@ Public Class csUploadEstoqueProdutosEConnex
     Private Sub bwExecuteEst_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
         ' Restore the status text that Tick saved before the pass.
         _oUX.ToolStripStatusLabel1.Text = _cMsgAux
+        If e.Error IsNot Nothing Then _oUX.AddMsg(e.Error.Message, Nothing)
         _tmUploadEst.Start()
     End Sub
 

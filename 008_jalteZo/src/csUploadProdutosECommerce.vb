@@ -203,6 +203,7 @@ Public Class csUploadProdutosECommerce
 
     Private Sub bwExecute_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
         oUE.ToolStripStatusLabel1.Text = ""
+        If (e.Error IsNot Nothing) Then oUE.AddMsg(e.Error.Message)
         If (Not oUE.mxHeader.ToUpper.Contains("PARADO")) Then
             tmrExecute.Start()
         End If
