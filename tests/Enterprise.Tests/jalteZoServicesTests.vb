@@ -445,4 +445,29 @@ Public Class jalteZoServicesTests
             CType(Campo(o, "tmrExecute"), System.Windows.Forms.Timer).Stop()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Replicacao_ChangeTheRemoteRefusesHoldsBackNoLaterChange()
+        Sql("UPDATE MXCTRCFI SET CFIRENCTR = '127.0.0.1', CFIRPOCTR = 5432, CFIRBDCTR = 'cs_replica'")
+        Call New maxCFG().StartCFG()
+        Sql("DELETE FROM MXDICCFI WHERE CFINOMDIC IN ('CFICODLIS', 'CFIDESLIS', 'CFIESPLIS')")
+        Sql("INSERT INTO MXDICCFI (CFINOMDIC, CFIDESDIC, CFITIPDIC, CFITAMDIC, CFIDECDIC, CFISTADIC) VALUES ('CFICODLIS', 'Código', 'C', 9, 0, '2'), ('CFIDESLIS', 'Descrição', 'C', 60, 0, '2'), ('CFIESPLIS', 'Especificação', 'M', 10, 0, '2')")
+        SqlEm("cs_replica", "ALTER TABLE MXLISCFI DROP CONSTRAINT IF EXISTS ck_recusado, ADD CONSTRAINT ck_recusado CHECK (CFIDESLIS <> 'RECUSADO') NOT VALID")
+        ' A failure's message also goes to the host window's tray icon.
+        If frmMain.mxNotificacao Is Nothing Then frmMain.mxNotificacao = New System.Windows.Forms.NotifyIcon
+        Dim o = NovaReplicacao()
+        Dim nId1 = Sql("INSERT INTO MXLISCFI (CFICODLIS, CFIDESLIS) VALUES (@p0, 'RECUSADO') RETURNING ID", "F" & nBase)
+        Dim nId2 = Sql("INSERT INTO MXLISCFI (CFICODLIS, CFIDESLIS) VALUES (@p0, 'ACEITO') RETURNING ID", "G" & nBase)
+        Try
+            ' Each failed batch makes the next run send one change; the refused one must not stay first.
+            For i = 1 To 20
+                Chama(o, "Execute", Campo(o, "oRP"))
+                If SqlEm("cs_replica", "SELECT COUNT(*) FROM MXLISCFI WHERE ID = @p0", nId2).Equals(1L) Then Exit For
+            Next
+            Assert.Equal(CObj("ACEITO"), SqlEm("cs_replica", "SELECT CFIDESLIS FROM MXLISCFI WHERE ID = @p0", nId2))
+        Finally
+            SqlEm("cs_replica", "ALTER TABLE MXLISCFI DROP CONSTRAINT IF EXISTS ck_recusado")
+            Sql("DELETE FROM MXRPLCFI WHERE CFITABRPL = 'MXLISCFI' AND CFIKEYRPL = @p0", nId1.ToString)
+        End Try
+    End Sub
 End Class
