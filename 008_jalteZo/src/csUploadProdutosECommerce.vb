@@ -55,6 +55,7 @@ Public Class csUploadProdutosECommerce
     Private _mxNiveis As List(Of String) = Nothing
 
     Private oEst As maxProdutos.maxEstoque
+    Private oEstoque As csUploadEstoqueProdutosECommerce
 
     Private oUE As csPanelService
     Private MyOwner As Control
@@ -338,6 +339,7 @@ Public Class csUploadProdutosECommerce
             EncerrarProcesso(Me, lGrava:=True)
 
         Else
+            Configuracoes.maxSTD.mxIntegraUploadECommerce_Ativo = True
             IniciarProcesso()
 
         End If
@@ -360,6 +362,7 @@ Public Class csUploadProdutosECommerce
 
         'Backgroud Worker e Timer
         bwExecute = New BackgroundWorker()
+        RemoveHandler tmrExecute.Tick, AddressOf Tick
         AddHandler tmrExecute.Tick, AddressOf Tick
         AddHandler bwExecute.DoWork, AddressOf bwExecute_DoWork
         AddHandler bwExecute.RunWorkerCompleted, AddressOf bwExecute_RunWorkerCompleted
@@ -384,9 +387,11 @@ Public Class csUploadProdutosECommerce
     End Sub
 
     Private Sub IniciarProcessoEstoque()
-        Dim ouese As New csUploadEstoqueProdutosECommerce(MyOwner, oUE)
-
-        ouese.IniciaProcesso()
+        ' The stock upload runs on its own timer, which goes on through a stop; it is started once.
+        If oEstoque Is Nothing Then
+            oEstoque = New csUploadEstoqueProdutosECommerce(MyOwner, oUE)
+            oEstoque.IniciaProcesso()
+        End If
 
     End Sub
 

@@ -166,6 +166,7 @@ Public Class csUploadProdutosEConnex
             ' unchanged.
             EncerrarProcesso(Me, True)
         Else
+            mxIntegraUploadEConnex_Ativo = True
             IniciarProcesso()
         End If
     End Sub
