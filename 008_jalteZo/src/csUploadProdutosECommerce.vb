@@ -523,7 +523,7 @@ Public Class csUploadProdutosECommerce
     ''' Opens a new shop context on every run and loads its categories. Returns False, after
     ''' logging, when the connection or category read fails.
     ''' </summary>
-    Private Function Execute_Parte1() As Boolean
+    Private Function AbreContextoMagento() As Boolean
         Dim lOk As Boolean = True
         Dim cMsg As String = ""
 
@@ -662,7 +662,7 @@ Public Class csUploadProdutosECommerce
         If (Not Extensoes.maxDataBase.ContemDados(dtUpd)) Then
             Exit Sub
 
-        ElseIf (Not (Execute_Parte1())) Then
+        ElseIf (Not (AbreContextoMagento())) Then
             Exit Sub
 
         End If
