@@ -100,9 +100,9 @@ Public Class csMain
             If csFuncoes.IsConfiguredWorkSpace() OrElse csFuncoes.IsConfiguredAnotherWorkSpace(mxAnotherWorkSpace) Then
 
                 SetMessageToSplash("Aguarde, verificando arquivos ...")
-                Dim lIsRetrying As Boolean = True
-                Dim lNotToCopyFiles As String = Nothing
-                If csFuncoes.IsToCopyExists(lIsRetrying, lNotToCopyFiles) Then
+                Dim lMsg As Boolean = True
+                Dim cFileToCopy As String = Nothing
+                If csFuncoes.IsToCopyExists(lMsg, cFileToCopy) Then
 
                     Dim lFiles As List(Of csFiles) = csFuncoes.FilesToCompare(False)
 
