@@ -230,7 +230,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub BackgroundWorker2_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bwSocket.DoWork
+    Private Sub bwSocket_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bwSocket.DoWork
         Try
             ' Accept blocks until a client connects. The fixed response is sent without reading
             ' the request, and exactly one connection is served per run.
@@ -248,12 +248,12 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub BackgroundWorker2_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwSocket.RunWorkerCompleted
+    Private Sub bwSocket_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwSocket.RunWorkerCompleted
         tmSocket.Start()
         Application.DoEvents()
     End Sub
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles tmImprimir.Tick
+    Private Sub tmImprimir_Tick(sender As Object, e As EventArgs) Handles tmImprimir.Tick
         Dim oPrnc As New ComponentModel.BackgroundWorker
         Dim oConn2 As maxConexao = Nothing
 
@@ -334,7 +334,7 @@ Public Class Form1
         oPrnc.RunWorkerAsync()
     End Sub
 
-    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles tmSocket.Tick
+    Private Sub tmSocket_Tick(sender As Object, e As EventArgs) Handles tmSocket.Tick
         ' Disabled before starting the worker because RunWorkerAsync throws while the worker is
         ' busy. RunWorkerCompleted turns the timer back on.
         tmSocket.Enabled = False
@@ -362,7 +362,7 @@ Public Class Form1
         bwImpressaoConta.RunWorkerAsync()
     End Sub
 
-    Private Sub BackgroundWorker3_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bwImpressaoConta.DoWork
+    Private Sub bwImpressaoConta_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bwImpressaoConta.DoWork
 
         Dim lDadosRP As DataTable = Nothing
 
@@ -407,7 +407,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub BackgroundWorker3_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwImpressaoConta.RunWorkerCompleted
+    Private Sub bwImpressaoConta_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwImpressaoConta.RunWorkerCompleted
         Me.tmImpressaoConta.Start()
         Application.DoEvents()
     End Sub

@@ -120,7 +120,7 @@ Public Class csPrintServerCysaniaTests
         Dim f As New csPrintServerCysania.Form1
         For i = 1 To 20
             If CInt(Sql("select cfistarpa from mxrpacfi where cficodrpa = @p0", nRpa)) <> CInt(maxCysania.eStatusRPA.Imprimir) Then Exit For
-            Chama(f, "BackgroundWorker3_DoWork", f, Nothing)
+            Chama(f, "bwImpressaoConta_DoWork", f, Nothing)
         Next
         f.Dispose()
         Assert.Equal(CInt(maxCysania.eStatusRPA.Interno), CInt(Sql("select cfistarpa from mxrpacfi where cficodrpa = @p0", nRpa)))
@@ -131,7 +131,7 @@ Public Class csPrintServerCysaniaTests
     <Fact>
     Public Sub Port4040AnswersTheAlivePage()
         ComForm("127.0.0.1", Sub(f)
-                                 Chama(f, "Timer2_Tick", f, EventArgs.Empty)
+                                 Chama(f, "tmSocket_Tick", f, EventArgs.Empty)
                                  Using oCli As New Net.WebClient
                                      Assert.Contains("<h1>csPrinterServer Ativo</h1>", oCli.DownloadString("http://127.0.0.1:4040/"))
                                  End Using
