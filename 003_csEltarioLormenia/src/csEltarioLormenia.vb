@@ -104,7 +104,7 @@ Public Sub New()
 
 End Sub
 
-Private Sub csIntegraEltario_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+Private Sub csEltarioLormenia_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
    ' With no manufacturer code the form stays open with export disabled. The warning appears only
    ' when a path is already saved.
@@ -127,7 +127,7 @@ Private Sub csIntegraEltario_Shown(sender As Object, e As EventArgs) Handles Me.
 
 End Sub
 
-Private Sub csIntegraEltario_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+Private Sub csEltarioLormenia_Resize(sender As Object, e As EventArgs) Handles Me.Resize
 
    ' In the tray (icon shown) the form is already minimized: under Mono the export's MinimizeBox changes and the
    ' restore's Show() raise a Resize that says Minimized, which is skipped.

@@ -120,7 +120,7 @@ Public Class csEltarioLormeniaTests
             Dim ni = DirectCast(Campo(frm, "niExporta"), Windows.Forms.NotifyIcon), tmr = DirectCast(Campo(frm, "tmrExporta"), Windows.Forms.Timer)
             frm.GetType().Assembly.GetType("csEltarioLormenia.Program").GetMethod("LigaRestauracao").Invoke(Nothing, {frm})
             frm.WindowState = Windows.Forms.FormWindowState.Minimized
-            Chama(frm, "csIntegraEltario_Resize", frm, EventArgs.Empty)
+            Chama(frm, "csEltarioLormenia_Resize", frm, EventArgs.Empty)
             Chama(frm, "tmrExporta_Tick", frm, EventArgs.Empty)
             Assert.True(ni.Visible And tmr.Enabled)
             Assert.NotEmpty(FileLines("SELLOUT"))
