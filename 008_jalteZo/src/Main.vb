@@ -28,7 +28,7 @@ Module Main
   <STAThread()>
   Sub Main()
 
-    Dim Reader As FileStream = Nothing
+    Dim oFileControl As FileStream = Nothing
     Dim cUnidPadrao As String
     Dim cBDPadrao As String
     Dim oLoja As maxConexaoParametros.Loja
@@ -75,7 +75,7 @@ Module Main
     mxCFG.StartCFG(False)
 
     ' If initialisation fails, the application exits before any form is shown.
-    If Not utiInit(Reader, mxConn) Then
+    If Not utiInit(oFileControl, mxConn) Then
       Application.Exit()
       Return
     End If
