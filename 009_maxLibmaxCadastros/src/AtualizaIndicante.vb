@@ -157,13 +157,13 @@ Public Class AtualizaIndicante
     End Sub
 
     Private Sub ProcessaIndicados(cCpfPin As String, nCodCli As Integer)
-        Dim cTable = New maxDataSet(mxConn)
-        cTable.mxOpenQuery("CLI", String.Format("SELECT * FROM MXCLICFI WHERE CFICC5CLI = '{0}'", Replace(maxStr.FormataCnpjCpf(cCpfPin), "'", "''")))
+        Dim oTable = New maxDataSet(mxConn)
+        oTable.mxOpenQuery("CLI", String.Format("SELECT * FROM MXCLICFI WHERE CFICC5CLI = '{0}'", Replace(maxStr.FormataCnpjCpf(cCpfPin), "'", "''")))
 
-        If maxDataBase.ContemDados(cTable.mxRetTable) Then
-            Do While Not cTable.mxEof
-                cTable.mxLockReplace("", "CFICINCLI", nCodCli, True)
-                cTable.mxSkip()
+        If maxDataBase.ContemDados(oTable.mxRetTable) Then
+            Do While Not oTable.mxEof
+                oTable.mxLockReplace("", "CFICINCLI", nCodCli, True)
+                oTable.mxSkip()
             Loop
         End If
     End Sub
