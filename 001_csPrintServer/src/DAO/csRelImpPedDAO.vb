@@ -270,9 +270,9 @@ Namespace DAO
             item.IDS = maxCFG.CFIIDSCTR
             item.CEE = maxCFG.CFICEECTR
             item.IDG = maxCFG.CFIIDGCTR
-            item.lImpEndereco = CType(lImpEndereco.ToString, Boolean)
-            item.lImpTelefone = CType(lImpTelefone.ToString, Boolean)
-            item.lImpFax = CType(lImpFax.ToString, Boolean)
+            item.lImpEndereco = lImpEndereco
+            item.lImpTelefone = lImpTelefone
+            item.lImpFax = lImpFax
 
             item.ImpCnpjInscricaoEstadualLoja = (maxCFG.CFIICICTR = "S")
             item.ImpCnpjInscricaoEstadual = (maxCFG.CFIIICCTR = "S")
