@@ -120,8 +120,8 @@ Public Class csReplicacaoDados
       .mxHeader = String.Format("{0} - Parado", cHeader)
       .mxToolBarVisible = True
 
-      CType(.btConfig, BaseItem).Visible = True
-      CType(.btService, BaseItem).Visible = False
+      .btConfig.Visible = True
+      .btService.Visible = False
 
       .pnService.TitleStyle.ForeColor.Color = Color.DarkRed
       .btService.Text = If(maxSTD.mxIntegraReplicacao_Ativo, "Parar", "Ativar")
@@ -618,8 +618,6 @@ Public Class csReplicacaoDados
   Private Function retKey(cMOD As String, cKey As String, cFields As String) As String
 
     retKey = ""
-
-    Dim oDtb As New DataTable
 
     If cFields.ToUpper.Contains("NLJ") AndAlso cKey.Split("|").Count > 1 Then
 
