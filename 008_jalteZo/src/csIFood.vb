@@ -387,7 +387,6 @@ Public Class csIFood
                 oDb.MXPEDCFI.mxUnlock()
 
                 Dim oItens As items
-                Dim cOBS As String
                 Dim cDesOBS As String = ""
                 Dim nSeq As Integer = 1
                 Dim ITE As New maxLib.maxComercial.maxOperacoesComerciais.TInsertITE
