@@ -205,10 +205,8 @@ Public Class csPrintServerCysania
             RemoveHandler tmPS1.Tick, AddressOf tmPS1_Tick
             RemoveHandler tmPS3.Tick, AddressOf tmPS3_Tick
             RemoveHandler tmPS4.Tick, AddressOf tmPS4_Tick
-            tmPS1.Stop()
-            tmPS3.Stop()
-            tmPS4.Stop()
 
+            ' A worker that ends meanwhile starts its timer again, so they are stopped after the wait.
             Do While bwPS1.IsBusy OrElse bwPS3.IsBusy OrElse bwPS4.IsBusy
                 Application.DoEvents()
                 System.Threading.Thread.Sleep(50)
