@@ -877,11 +877,11 @@ Public Class csUploadProdutosECommerce
                                 oDS.MXPRCCFI.mxSkip(1)
                             End While
 
-                            ' The base price becomes the top entry of the descending sort of
-                            ' the numeric price values plus 0.01. Val only reads a dot as the decimal
+                            ' The base price becomes the highest of the numeric price values
+                            ' plus 0.01. Val only reads a dot as the decimal
                             ' separator, hence the comma replacement. For example, "12,00"
                             ' becomes 12.01.
-                            wsMagento.mxDadosProduto.nPreco = Val(wsMagento.mxDadosProduto.aPrecos.OrderByDescending(Function(x) Val(x(1).ToString.Replace(",", "."))).ToList()(0)(1).ToString.Replace(",", ".")) + 0.01
+                            wsMagento.mxDadosProduto.nPreco = wsMagento.mxDadosProduto.aPrecos.Max(Function(x) Val(x(1).ToString.Replace(",", "."))) + 0.01
                         End If
                     End If
 
