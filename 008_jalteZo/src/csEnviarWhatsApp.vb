@@ -61,7 +61,7 @@ Public Class csEnviarWhatsApp
 
                     oResultado = New maxFuncoes.WhatsAppMsg
 
-                    oResultado.Send("5511900000000".ToString.Trim, cTexto)
+                    oResultado.Send(item("CFIFONMWH").ToString.Trim, cTexto)
 
                     Do While oResultado.mxIsBusy
                         mxSleep()

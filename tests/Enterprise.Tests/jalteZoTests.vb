@@ -163,7 +163,7 @@ Public Class jalteZoTests
         Dim cOpe = "W" & (nBase Mod 100000)
         Sql("INSERT INTO MXPEDCFI (CFICODPED, CFINLJPED, CFINCLPED, CFIVALPED) VALUES (@p0, 1, 'MARIA', 42)", nBase)
         Sql("INSERT INTO MXMSECFI (CFIOPEMSE, CFITXTMSE) VALUES (@p0, 'Ola <CFINCLPED>, pedido <CFICODPED><BR>Obrigado')", cOpe)
-        Sql("INSERT INTO MXMWHCFI (CFICODMWH, CFINLJMWH, CFIOPEMWH, CFIORIMWH, CFIDOCMWH) VALUES (@p0, 1, @p1, 'PED', @p2)", nBase, cOpe, nBase.ToString)
+        Sql("INSERT INTO MXMWHCFI (CFICODMWH, CFINLJMWH, CFIOPEMWH, CFIORIMWH, CFIDOCMWH, CFIFONMWH) VALUES (@p0, 1, @p1, 'PED', @p2, @p3)", nBase, cOpe, nBase.ToString, "55659" & nBase)
         maxSTD.mxWhatsApp_Ativo = True
         Dim oWA As New csEnviarWhatsApp(Celula())
         oWA.IniciaProcesso()
@@ -174,6 +174,6 @@ Public Class jalteZoTests
             Para(oWA)
         End Try
         Assert.Contains(maxUtilitarios.maxServicoWeb.Enviados("WHATSAPP", "mensagem").Select(Function(c) File.ReadAllText(c)),
-                        Function(c) c.Contains("Ola MARIA, pedido " & nBase & "\r\nObrigado"))
+                        Function(c) c.Contains("""fone"": ""55659" & nBase & """") AndAlso c.Contains("Ola MARIA, pedido " & nBase & "\r\nObrigado"))
     End Sub
 End Class
