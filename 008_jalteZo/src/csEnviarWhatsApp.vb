@@ -140,7 +140,7 @@ Public Class csEnviarWhatsApp
         oMWH.mxHeader = $"{TXT_HEADER} - Parado"
         oMWH.pnService.TitleStyle.ForeColor.Color = Color.DarkRed
 
-        If Not oConexao Is Nothing Then
+        If Not oConexao Is Nothing AndAlso Not bwMWH.IsBusy Then
             If oConexao.mxIsConnected Then oConexao.mxClose()
         End If
     End Sub

@@ -185,8 +185,9 @@ Public Class csPagueMAX
 
         oPS.btService.Text = "Ativar"
         oPS.pnService.TitleStyle.ForeColor.Color = Color.DarkRed
-        ' Reading mxConexao creates a connection if none exists. Only a connected one is closed.
-        If mxConexao IsNot Nothing AndAlso mxConexao.mxIsConnected Then
+        ' Reading mxConexao creates a connection if none exists. Only a connected one is closed, and
+        ' not while a pass uses it: the next tick closes it then.
+        If Not bwExecute.IsBusy AndAlso mxConexao IsNot Nothing AndAlso mxConexao.mxIsConnected Then
             mxConexao.mxClose()
         End If
 

@@ -91,7 +91,7 @@ Public Class csProcessaOrcamento
     oPO.mxHeader = String.Concat(cHeader, " - Parado")
     oPO.pnService.TitleStyle.ForeColor.Color = Color.DarkRed
 
-    If oConexao IsNot Nothing AndAlso oConexao.mxIsConnected Then
+    If Not bwExecute.IsBusy AndAlso oConexao IsNot Nothing AndAlso oConexao.mxIsConnected Then
       oConexao.mxClose()
     End If
 
