@@ -430,13 +430,14 @@ Public Class csAccountCards
                     Dim nCCU As Integer = mxConnEnvio.mxGetField("OCA", "CFICC1OCA", $"CFICODOCA = {dtOCD(nReg)("CFIOCAOCD")}", Nothing, Nothing) 'CentroCusto
                     Dim nCUN As Integer = mxConnEnvio.mxGetField("CAR", "CFICC1CAR", $"CFICODCAR = {dtOCD(nReg)("CFICACOCD")}", Nothing, Nothing) 'UnidadeNegocio
 
-                    ' Without a cost centre or business unit mapping, the record is marked 'E'
-                    ' locally and skipped, with no log entry and no panel message.
+                    ' Without a cost centre or business unit mapping, the record is marked 'F'
+                    ' locally and skipped, with no log entry and no panel message, and is tried
+                    ' again on later passes.
                     If nCCU = 0 Then
-                        GravaOCD(status_cancelado, dtOCD(nReg)("CFICODOCD"), dtOCD(nReg)("CFINLJOCD"), 0, False)
+                        GravaOCD(status_enviado_erro, dtOCD(nReg)("CFICODOCD"), dtOCD(nReg)("CFINLJOCD"), 0, False)
                         Continue For
                     ElseIf nCUN = 0 Then
-                        GravaOCD(status_cancelado, dtOCD(nReg)("CFICODOCD"), dtOCD(nReg)("CFINLJOCD"), 0, False)
+                        GravaOCD(status_enviado_erro, dtOCD(nReg)("CFICODOCD"), dtOCD(nReg)("CFINLJOCD"), 0, False)
                         Continue For
                     Else
                         Dim dtCCD As New DataTable

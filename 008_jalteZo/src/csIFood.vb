@@ -99,55 +99,60 @@ Public Class csIFood
 
         If oEvent IsNot Nothing Then
             aOperacoes = New List(Of Object())
-            For i As Integer = 0 To oEvent.Count - 1
-                ' Every event is acknowledged except a cancellation whose local update failed.
-                ' That one stays unacknowledged.
-                If oEvent(i).code.Equals("CANCELLED") Then
-                    pedido_IFood = obj.retornaPedido(oEvent(i).correlationId)
-                    ' A cancellation for an order that is not in the local database still returns
-                    ' True and is acknowledged.
-                    If ifood_CancelarPedido(pedido_IFood) Then
+            ' The events handled so far are acknowledged even when a later one throws, so an
+            ' order already inserted is not taken again at the next poll.
+            Try
+                For i As Integer = 0 To oEvent.Count - 1
+                    ' Every event is acknowledged except a cancellation whose local update failed.
+                    ' That one stays unacknowledged.
+                    If oEvent(i).code.Equals("CANCELLED") Then
+                        pedido_IFood = obj.retornaPedido(oEvent(i).correlationId)
+                        ' A cancellation for an order that is not in the local database still returns
+                        ' True and is acknowledged.
+                        If ifood_CancelarPedido(pedido_IFood) Then
+                            oConfirm.Add(New Confirmacao With {.id = oEvent(i).id.ToString})
+                            ' ReportProgress delivers the text to ProgressChanged on the UI thread,
+                            ' which adds a row to the grid.
+                            bwIFood.ReportProgress(1, pedido_IFood.shortReference.ToString & " CANCELADO")
+                        End If
+
+                    ElseIf oEvent(i).code.Equals("INTEGRATED") Then
+                        pedido_IFood = obj.retornaPedido(oEvent(i).correlationId)
                         oConfirm.Add(New Confirmacao With {.id = oEvent(i).id.ToString})
-                        ' ReportProgress delivers the text to ProgressChanged on the UI thread,
-                        ' which adds a row to the grid.
-                        bwIFood.ReportProgress(1, pedido_IFood.shortReference.ToString & " CANCELADO")
-                    End If
+                        bwIFood.ReportProgress(1, pedido_IFood.shortReference.ToString & " integrado")
 
-                ElseIf oEvent(i).code.Equals("INTEGRATED") Then
-                    pedido_IFood = obj.retornaPedido(oEvent(i).correlationId)
-                    oConfirm.Add(New Confirmacao With {.id = oEvent(i).id.ToString})
-                    bwIFood.ReportProgress(1, pedido_IFood.shortReference.ToString & " integrado")
+                    ElseIf oEvent(i).code.Equals("PLACED") Then
+                        pedido_IFood = obj.retornaPedido(oEvent(i).correlationId)
+                        ' A PLACED event is acknowledged whether the insert succeeded or was rejected.
+                        ' cErro is a field filled ByRef and is cleared in RunWorkerCompleted.
+                        If ifood_InserirPedido_V2(pedido_IFood, cErro) Then
+                            obj.ifoodConfirmaIntegracao(pedido_IFood.reference)
+                            ' Each entry holds the short reference, then "Aceito" or "Erro", then the
+                            ' order. Only "Erro" entries have the error text at index 3, which
+                            ' RunWorkerCompleted reads.
+                            aOperacoes.Add(New Object() {pedido_IFood.shortReference, "Aceito", pedido_IFood})
+                        Else
+                            obj.ifoodPedidoRejeitado(pedido_IFood.reference, cErro)
+                            aOperacoes.Add(New Object() {pedido_IFood.shortReference, "Erro", pedido_IFood, cErro})
+                        End If
 
-                ElseIf oEvent(i).code.Equals("PLACED") Then
-                    pedido_IFood = obj.retornaPedido(oEvent(i).correlationId)
-                    ' A PLACED event is acknowledged whether the insert succeeded or was rejected.
-                    ' cErro is a field filled ByRef and is cleared in RunWorkerCompleted.
-                    If ifood_InserirPedido_V2(pedido_IFood, cErro) Then
-                        obj.ifoodConfirmaIntegracao(pedido_IFood.reference)
-                        ' Each entry holds the short reference, then "Aceito" or "Erro", then the
-                        ' order. Only "Erro" entries have the error text at index 3, which
-                        ' RunWorkerCompleted reads.
-                        aOperacoes.Add(New Object() {pedido_IFood.shortReference, "Aceito", pedido_IFood})
+                        oConfirm.Add(New Confirmacao With {.id = oEvent(i).id.ToString})
+
+                    ElseIf oEvent(i).code.Equals("CONFIRMED") Then
+                        pedido_IFood = obj.retornaPedido(oEvent(i).correlationId)
+                        oConfirm.Add(New Confirmacao With {.id = oEvent(i).id.ToString})
+                        bwIFood.ReportProgress(1, pedido_IFood.shortReference.ToString & " confirmado")
+
                     Else
-                        obj.ifoodPedidoRejeitado(pedido_IFood.reference, cErro)
-                        aOperacoes.Add(New Object() {pedido_IFood.shortReference, "Erro", pedido_IFood, cErro})
+                        oConfirm.Add(New Confirmacao With {.id = oEvent(i).id.ToString})
                     End If
 
-                    oConfirm.Add(New Confirmacao With {.id = oEvent(i).id.ToString})
-
-                ElseIf oEvent(i).code.Equals("CONFIRMED") Then
-                    pedido_IFood = obj.retornaPedido(oEvent(i).correlationId)
-                    oConfirm.Add(New Confirmacao With {.id = oEvent(i).id.ToString})
-                    bwIFood.ReportProgress(1, pedido_IFood.shortReference.ToString & " confirmado")
-
-                Else
-                    oConfirm.Add(New Confirmacao With {.id = oEvent(i).id.ToString})
+                Next
+            Finally
+                If oConfirm.Count > 0 Then
+                    obj.enviaConfirmacao(oConfirm)
                 End If
-
-            Next
-            If oConfirm.Count > 0 Then
-                obj.enviaConfirmacao(oConfirm)
-            End If
+            End Try
 
         End If
         obj = Nothing
@@ -301,10 +306,11 @@ Public Class csIFood
                 If pedido.benefits IsNot Nothing Then
                     For i As Integer = 0 To pedido.benefits.Count - 1
                         oBenefit = pedido.benefits(i)
-                        ' MER_DESCIFOOD_DOC collects the platform's CART share and the merchant's
-                        ' DELIVERY_FEE share, and all of it is taken off the fee below.
+                        ' MER_DESCASSOC collects both shares of a CART benefit, taken off the total
+                        ' below. The ITEM shares are taken off the subtotal and the DELIVERY_FEE
+                        ' shares off the fee.
                         If oBenefit.target = "CART" Then
-                            MER_DESCIFOOD_DOC += CType(oIF.ValorCampo(oBenefit.sponsorshipValues.IFOOD), Decimal)
+                            MER_DESCASSOC += CType(oIF.ValorCampo(oBenefit.sponsorshipValues.IFOOD), Decimal)
                             MER_DESCASSOC += CType(oIF.ValorCampo(oBenefit.sponsorshipValues.MERCHANT), Decimal)
 
                         ElseIf oBenefit.target = "ITEM" Then
@@ -315,8 +321,8 @@ Public Class csIFood
                             DESCIFOOD_DOC += CType(oBenefit.sponsorshipValues.IFOOD, Decimal)
                             MER_DESCIFOOD_DOC += CType(oBenefit.sponsorshipValues.MERCHANT, Decimal)
                         End If
-                        ' Every benefit adds both sponsor shares to DESTOT, whatever its target,
-                        ' including targets not matched above.
+                        ' Every benefit adds both sponsor shares to DESTOT, the order's discount,
+                        ' whatever its target, including targets not matched above.
                         DESTOT += CType(oBenefit.sponsorshipValues.MERCHANT, Decimal) + CType(oBenefit.sponsorshipValues.IFOOD, Decimal)
                     Next
                 End If
@@ -328,11 +334,11 @@ Public Class csIFood
                 ' The stored total is rebuilt from subtotal, fee and benefits, so the totalPrice
                 ' read above is overwritten. Example: subtotal 50, fee 8 and one ITEM benefit of 2
                 ' from the platform and 3 from the merchant give VAL_IFOOD 45, FRE 8, DESTOT 5 and
-                ' VAL 48.
+                ' VAL 53.
                 Dim VAL_IFOOD As Decimal = TIT_VAL - (DESCIFOOD_ITE + MER_DESCIFOOD_ITE)
                 FRE = FRE - (DESCIFOOD_DOC + MER_DESCIFOOD_DOC)
 
-                VAL = (VAL_IFOOD + FRE - DESTOT)
+                VAL = (VAL_IFOOD + FRE - MER_DESCASSOC)
 
                 Dim _dia As DateTime = DateAdd(DateInterval.Hour, -2, pedido.createdAt)
 

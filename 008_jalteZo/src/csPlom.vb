@@ -388,8 +388,8 @@ Public Class csPlom
                             cnomeitem = oPedWeb.ValorCampo(pedido.produtos.Item(i).nome).Trim
                         Else
                             ' This expects seven digits after the dots are removed. For example,
-                            ' "0102003" becomes "01.02.003".
-                            cPO1_CODLIS = Left(cPO1_CODLIS, 2) & "." & cPO1_CODLIS.Substring(2, 2) & "." & Right(cPO1_CODLIS, 3)
+                            ' "0102003" becomes "01.02.003". A shorter one is not found.
+                            cPO1_CODLIS = Left(cPO1_CODLIS, 2) & "." & Mid(cPO1_CODLIS, 3, 2) & "." & Right(cPO1_CODLIS, 3)
                             mxConn.ExecuteSQL(String.Format("SELECT CFIDESLIS FROM MXLISCFI WHERE CFICODLIS = '{0}' LIMIT 1", cPO1_CODLIS.Replace("'", "''")), drLis)
                             If ContemDados(drLis) Then
                                 cnomeitem = drLis.Item("CFIDESLIS").ToString.Trim

@@ -35,11 +35,11 @@ Public Class jalteZoServicesTests
     End Function
 
     Private Function PedidoIFood(cRef As String, cCpf As String) As String
-        Return "{'reference': '" & cRef & "', 'shortReference': '" & nBase & "', 'createdAt': '2026-12-14T20:10:00', 'subTotal': 50, 'deliveryFee': 8, 'totalPrice': 58," &
+        Return "{'reference': '" & cRef & "', 'shortReference': '" & nBase & "', 'createdAt': '2026-12-14T20:10:00', 'subTotal': 50, 'deliveryFee': 8, 'totalPrice': 49," &
                "'customer': {'name': 'CLIENTE " & cRef & "', 'taxPayerIdentificationNumber': '" & cCpf & "', 'phone': '11 5555 ID: 123', 'email': ''}," &
                "'deliveryAddress': {'streetName': 'RUA A', 'streetNumber': '10', 'complement': '', 'neighborhood': 'CENTRO', 'city': 'SAO PAULO', 'state': 'SP', 'postalCode': '01001000', 'reference': ''}," &
-               "'payments': [{'name': 'CREDIT', 'value': 53, 'changeFor': 0, 'prepaid': true}]," &
-               "'benefits': [{'target': 'ITEM', 'sponsorshipValues': {'IFOOD': 2, 'MERCHANT': 3}}]," &
+               "'payments': [{'name': 'CREDIT', 'value': 49, 'changeFor': 0, 'prepaid': true}]," &
+               "'benefits': [{'target': 'ITEM', 'sponsorshipValues': {'IFOOD': 2, 'MERCHANT': 3}}, {'target': 'CART', 'sponsorshipValues': {'IFOOD': 4, 'MERCHANT': 0}}]," &
                "'items': [{'externalCode': '', 'name': 'PIZZA', 'price': 40, 'quantity': 1, 'observations': 'SEM CEBOLA'}," &
                "          {'externalCode': '0102003', 'name': 'SUCO', 'price': 5, 'quantity': 2, 'observations': ''}]}"
     End Function
@@ -53,8 +53,8 @@ Public Class jalteZoServicesTests
 
         Chama(o, "bw_IFood_DoWork", Nothing, New DoWorkEventArgs(Nothing))
 
-        ' Subtotal 50 less the item benefit (2 + 3), plus the fee 8, less the benefits again: 48.
-        Assert.Equal(CObj("I|48|5|Orçam"), Sql("SELECT CFIORIPED || '|' || CFIVALPED::int || '|' || CFIDSCPED::int || '|' || CFISTAPED FROM MXPEDCFI WHERE CFISEUPED = @p0", cRef))
+        ' Subtotal 50 less the item benefit (2 + 3), plus the whole fee 8, less the cart benefit 4: 49; discount 9.
+        Assert.Equal(CObj("I|49|8|9|Orçam"), Sql("SELECT CFIORIPED || '|' || CFIVALPED::int || '|' || CFIFREPED::int || '|' || CFIDSCPED::int || '|' || CFISTAPED FROM MXPEDCFI WHERE CFISEUPED = @p0", cRef))
         Assert.Equal(CObj(2L), Sql("SELECT COUNT(*) FROM MXITECFI I JOIN MXPEDCFI P ON P.CFICODPED = I.CFIPEDITE AND P.CFINLJPED = I.CFINLJITE WHERE P.CFISEUPED = @p0", cRef))
         Assert.Equal(CObj("CLIENTE " & cRef), Sql("SELECT C.CFINOMCLI FROM MXCLICFI C JOIN MXPEDCFI P ON P.CFICLIPED = C.CFICODCLI WHERE P.CFISEUPED = @p0 AND C.CFICPICLI = @p1", cRef, cCpf))
         Assert.Single(Enviado("IFOOD", "acknowledgment", "P" & cRef))
@@ -70,6 +70,21 @@ Public Class jalteZoServicesTests
         Chama(o, "btIfood_Click", Nothing, EventArgs.Empty)
         Espera(Function() maxServicoWeb.Enviados("IFOOD", "status").Length > nAntes)
         Assert.Contains("UNAVAILABLE", File.ReadAllText(maxServicoWeb.Enviados("IFOOD", "status").Last))
+    End Sub
+
+    <Fact>
+    Public Sub IFood_EventThatFailsAfterAnInsertedOrderLeavesThatOrderAcknowledged()
+        Dim cRef = "IA" & nBase
+        Arquivo("IFOOD", "orders/" & cRef & ".json", PedidoIFood(cRef, (nBase * 10L + 5).ToString))
+        Arquivo("IFOOD", "events.json", "[{'id': 'P" & cRef & "', 'code': 'PLACED', 'correlationId': '" & cRef & "'}, {'id': 'I" & cRef & "', 'code': 'INTEGRATED', 'correlationId': 'X" & cRef & "'}]")
+        Dim o = NovoIFood()
+
+        ' The service gives no order for the second event.
+        Assert.ThrowsAny(Of Exception)(Function() Chama(o, "bw_IFood_DoWork", Nothing, New DoWorkEventArgs(Nothing)))
+        Record.Exception(Function() Chama(o, "bw_IFood_DoWork", Nothing, New DoWorkEventArgs(Nothing)))
+
+        Assert.Single(Enviado("IFOOD", "acknowledgment", "P" & cRef))
+        Assert.Equal(CObj(1L), Sql("SELECT COUNT(*) FROM MXPEDCFI WHERE CFISEUPED = @p0", cRef))
     End Sub
 
     <Fact>
@@ -106,7 +121,7 @@ Public Class jalteZoServicesTests
                 "'usuario': {'nome': 'CLIENTE " & nPed & "', 'cpf': '" & cCpf & "', 'email': 'c@example.com', 'telefones': '11988887777'}," &
                 "'endereco': {'logradouro': 'AV B', 'numero': '2', 'complemento': '', 'bairro': 'X', 'cidade': 'Y', 'estado': 'SP', 'cep': '13000000'}," &
                 "'formaPagamento': {'nome': 'Dinheiro', 'tipo': {'nome': 'Na entrega'}}, 'etapa': {'entrada': '2026-12-14 19:30:00'}," &
-                "'produtos': [{'referencia': '', 'nome': 'LANCHE', 'preco': 30, 'quantidade': 1, 'observacao': ''}, {'referencia': '', 'nome': 'BATATA', 'preco': 10, 'quantidade': 2, 'observacao': ''}]}")
+                "'produtos': [{'referencia': '', 'nome': 'LANCHE', 'preco': 30, 'quantidade': 1, 'observacao': ''}, {'referencia': '1.2', 'nome': 'BATATA', 'preco': 10, 'quantidade': 2, 'observacao': ''}]}")
         Arquivo("PLOM", "polling.json", "[{'id': " & nBase & ", 'pedidosId': " & nPed & ", 'etapasId': 2}]")
         Dim o As New csPlom(Celula())
         o.IniciaProcesso()
@@ -233,7 +248,7 @@ Public Class jalteZoServicesTests
         Sql("INSERT INTO MXLOJCFI (CFICODLOJ, CFIFANLOJ, CFICTKLOJ) VALUES (@p0, 'LOJA', 'KEY')", nLoja)
         Sql("INSERT INTO MXOCACFI (CFICODOCA, CFICC1OCA) VALUES (@p0, 11)", nBase)
         Sql("INSERT INTO MXCARCFI (CFICODCAR, CFICC1CAR) VALUES (@p0, 12)", nBase)
-        Sql("INSERT INTO MXOCDCFI (CFICODOCD, CFINLJOCD, CFIOCAOCD, CFICACOCD, CFIDTEOCD, CFITXPOCD, CFIVLPOCD, CFIPAROCD) VALUES (@p0, @p1, @p0, @p0, CURRENT_DATE, 3.5, 250, 1)", nBase, nLoja)
+        Sql("INSERT INTO MXOCDCFI (CFICODOCD, CFINLJOCD, CFIOCAOCD, CFICACOCD, CFIDTEOCD, CFITXPOCD, CFIVLPOCD, CFIPAROCD) VALUES (@p0, @p1, @p0, @p0, CURRENT_DATE, 3.5, 250, 1), (@p2, @p1, @p2, @p0, CURRENT_DATE, 3.5, 100, 1)", nBase, nLoja, nBase + 1)
         Sql("INSERT INTO MXCCDCFI (CFICODCCD, CFINPCCCD, CFINLJCCD, CFIHRLCCD) VALUES (@p0, 1, @p1, '10:00')", nBase, nLoja)
         Sql("DELETE FROM MXDICCFI WHERE CFINOMDIC IN ('CFIDTCCCD', 'CFITXCCCD', 'CFIVLCCCD')")
         Sql("INSERT INTO MXDICCFI (CFINOMDIC, CFIDESDIC, CFITIPDIC, CFITAMDIC, CFIDECDIC, CFISTADIC) VALUES ('CFIDTCCCD', 'Recebimento', 'D', 8, 0, '2'), ('CFITXCCCD', 'Taxa', 'N', 6, 2, '2'), ('CFIVLCCCD', 'Líquido', 'N', 12, 2, '2')")
@@ -247,6 +262,8 @@ Public Class jalteZoServicesTests
         Assert.True(CDec(nId) > 0)
         ' 250.00 at 3.5 % gives a fee of 8.75.
         Assert.Single(Enviado("CONCILIADOR", "envio", """taxa_valor"": 8.75").Where(Function(t) t.Contains("""referencia"": """ & nBase & """")))
+        ' The sale without a cost centre mapping is marked failed, to be sent again, not cancelled.
+        Assert.Equal(CObj("F"), Sql("SELECT CFICNCOCD FROM MXOCDCFI WHERE CFICODOCD = @p0 AND CFINLJOCD = @p1", nBase + 1, nLoja))
 
         Chama(o, "ExecuteBaixa", Campo(o, "oAC"))
 
