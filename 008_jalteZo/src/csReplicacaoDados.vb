@@ -176,8 +176,10 @@ Public Class csReplicacaoDados
     oRP.mxHeader = String.Format("{0} - Parado", cHeader)
     oRP.pnService.TitleStyle.ForeColor.Color = Color.DarkRed
 
-    If Not bwExecute.IsBusy AndAlso oConnLocal IsNot Nothing AndAlso oConnLocal.mxIsConnected Then oConnLocal.mxClose()
-    If Not bwExecute.IsBusy AndAlso oConnRepli IsNot Nothing AndAlso oConnRepli.mxIsConnected Then oConnRepli.mxClose()
+    If Not bwExecute.IsBusy Then
+      If oConnLocal IsNot Nothing AndAlso oConnLocal.mxIsConnected Then oConnLocal.mxClose()
+      If oConnRepli IsNot Nothing AndAlso oConnRepli.mxIsConnected Then oConnRepli.mxClose()
+    End If
 
     If lProcessoAtivo Then
 
